@@ -1,0 +1,112 @@
+Imports System
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' COM interface for file-group records. Its Guid and member order must match the server's
+''' interface. No InterfaceType is given, so the interface is dual and declaration order fixes the
+''' vtable slots. TypeIdentifier makes this copy the same type as other embedded copies with this
+''' Guid.
+''' </summary>
+<ComImport>
+<Guid("3830BDB2-6260-5930-A25B-D19AFE68CDDF")>
+<TypeIdentifier>
+Public Interface IDateiGruppe
+    ''' <summary>
+    ''' Late-bound callers reach members by these DispIds, so none may change or move to another
+    ''' member.
+    ''' </summary>
+    <DispId(1610743808)>
+    Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+    <DispId(1610743809)>
+    Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+    <DispId(1610743810)>
+    Function ObjektLeseFelder() As Object
+    <DispId(1610743811)>
+    Function ObjektSchreibFelder() As Object
+    <DispId(1610743812)>
+    Function ObjektIdentifikationsFelder() As Object
+    ''' <summary>
+    ''' Every argument is ByRef, so the call can fill it in. All are optional, so a caller passes
+    ''' only the fields it wants, and an omitted Object argument arrives as Missing.
+    ''' </summary>
+    <DispId(1610743813)>
+    Sub DateiGruppeLesen(<[Optional]> ByRef Nummer As Object, <[Optional]> ByRef Eigentümer As Object, <[Optional]> ByRef Typ As Object, <[Optional]> ByRef GesetzesVorlageNr As Object, <[Optional]> ByRef Verzeichnis As Object, <[Optional]> ByRef Muster As Object, <[Optional]> ByRef SatzEnde As Object, <[Optional]> ByRef Zeichencode As Object, <[Optional]> ByRef VerfahrenNr As Object, <[Optional]> ByRef DateiEinleseService As Object, <[Optional]> ByRef NachrichtenInEigeneDateien As Object, <[Optional]> ByRef Vorsystem As Object, <[Optional]> ByRef DateiKHproKKG As Object, <[Optional]> ByRef DateiKHfürIK As Object, <[Optional]> ByRef Transfernummer As Object)
+    <DispId(1610743814)>
+    Sub ModifikationsNachweisLesen(<[Optional]> ByRef ZeitHinzugefügt As Object, <[Optional]> ByRef BenutzerHinzugefügt As Object, <[Optional]> ByRef ZeitModifiziert As Object, <[Optional]> ByRef BenutzerModifiziert As Object)
+    ''' <summary>
+    ''' Only Nummer is ByRef, so the number the call leaves in it reaches the caller. The other
+    ''' fields are input only.
+    ''' </summary>
+    <DispId(1610743815)>
+    Sub DateiGruppeSchreiben(<[Optional]> ByRef Nummer As Object, <[Optional]> ByVal Eigentümer As Object, <[Optional]> ByVal Typ As Object, <[Optional]> ByVal GesetzesVorlageNr As Object, <[Optional]> ByVal Verzeichnis As Object, <[Optional]> ByVal Muster As Object, <[Optional]> ByVal SatzEnde As Object, <[Optional]> ByVal Zeichencode As Object, <[Optional]> ByVal VerfahrenNr As Object, <[Optional]> ByVal DateiEinleseService As Object, <[Optional]> ByVal NachrichtenInEigeneDateien As Object, <[Optional]> ByVal Vorsystem As Object, <[Optional]> ByVal DateiKHproKKG As Object, <[Optional]> ByVal DateiKHfürIK As Object, <[Optional]> ByVal Transfernummer As Object)
+    <DispId(1610743816)>
+    ReadOnly Property Nummer() As Integer
+    <DispId(1610743817)>
+    Default Property [Feld](ByVal [sFeldName] As String) As Object
+    <DispId(1610743819)>
+    ReadOnly Property ObjektKennung() As Object
+    <DispId(1610743820)>
+    ReadOnly Property ObjektEintrag() As String
+    <DispId(1610743821)>
+    ReadOnly Property ObjektKriterien() As Object
+    <DispId(1610743822)>
+    Function [RecordSetAusgabe](<[Optional]> ByVal sFelder As Object) As Object
+    <DispId(1610743823)>
+    Sub [OpenObject](ByVal [sSessionId] As String)
+    <DispId(1610743824)>
+    Sub [CloseObject]()
+    <DispId(1610743825)>
+    Sub [OpenRecordSet](<[Optional]> ByVal [sWhere] As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal [bNoReadFirst] As Object)
+    <DispId(1610743826)>
+    Sub [CloseRecordSet]()
+    ''' <summary>
+    ''' set_RecordSet and get_RecordSet share one DispId as the put and get halves of a single
+    ''' indexed RecordSet member, so both must keep it.
+    ''' </summary>
+    <DispId(1610743827)>
+    Sub set_RecordSet(ByVal [sFelder] As Object, ByVal Wert As Object)
+    <DispId(1610743827)>
+    Function get_RecordSet(ByVal [sFelder] As Object) As Object
+    <DispId(1610743829)>
+    Function [Objekt](<[Optional]> ByVal sFelder As Object) As Object
+    <DispId(1610743830)>
+    ReadOnly Property Liste() As Object
+    <DispId(1610743831)>
+    Function [FeldLesen](ByRef [Feld] As String, ByVal [Where] As String) As Object
+    <DispId(1610743832)>
+    Function [FelderLesen](ByVal [Felder] As Object, ByVal [Where] As String) As Object
+    <DispId(1610743833)>
+    Function [RecordSetLesen](ByVal [Felder] As Object, ByVal [Where] As String) As Object
+    <DispId(1610743834)>
+    Property [AbsolutePosition]() As Integer
+    <DispId(1610743836)>
+    ReadOnly Property [EOF]() As Boolean
+    <DispId(1610743837)>
+    ReadOnly Property RowCount() As Integer
+    <DispId(1610743838)>
+    Function [NummerZiehen]() As Integer
+    <DispId(1610743839)>
+    Sub Edit()
+    <DispId(1610743840)>
+    Sub AddNew(<[Optional]> ByVal Nummer As Object)
+    <DispId(1610743841)>
+    Sub Update()
+    <DispId(1610743842)>
+    Sub Delete(<[Optional]> ByVal Nummer As Object)
+    <DispId(1610743843)>
+    Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
+    <DispId(1610743844)>
+    Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
+    <DispId(1610743845)>
+    Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
+    <DispId(1610743846)>
+    Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
+    <DispId(1610743847)>
+    Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+    <DispId(1610743848)>
+    Sub Requery(ByVal nZeilen As Integer)
+    <DispId(1610743849)>
+    Property [StringRef] As String
+    <DispId(1610743851)>
+    Property [NoDestroy] As Boolean
+End Interface
