@@ -9,6 +9,7 @@ Partial Module ClntOrbHelper
     ''' Calls sFunction with no in-arguments and hands nothing back; the caller sees only a user
     ''' exception or a transport error.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String)
         Try
             Dim req As Request = oObjRef.Request(sFunction, False)
@@ -34,6 +35,7 @@ Partial Module ClntOrbHelper
     ''' Sends a1 as one byte sequence and replaces it with the sequence the server returns. a1 must
     ''' be a dimensioned array: UBound on Nothing throws before anything is sent.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_ray(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1() As Byte)
         Try
             Dim req As Request = oObjRef.Request(sFunction, False)
@@ -140,6 +142,7 @@ Partial Module ClntOrbHelper
     ''' <summary>
     ''' Same pattern as prc_rvrv for four variants; sArgs needs at least four entries.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_rvrvrvrv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object)
         Try
             Dim req As Request = oObjRef.Request(sFunction, False)

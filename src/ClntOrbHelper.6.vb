@@ -2,6 +2,243 @@ Imports System.Runtime.InteropServices
 Partial Module ClntOrbHelper
 
     ''' <summary>
+    ''' Same steps as the ten-value version, with 3 values. sArgs needs at least 3 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the ten-value version, with 4 values. sArgs needs at least 4 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+            OrbHelper.writeVariant(os, a4, sArgs(3))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the ten-value version, with 5 values. sArgs needs at least 5 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, _
+        ByRef a5 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+            OrbHelper.writeVariant(os, a4, sArgs(3))
+            OrbHelper.writeVariant(os, a5, sArgs(4))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the ten-value version, with 6 values. sArgs needs at least 6 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, _
+        ByRef a5 As Object, ByRef a6 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+            OrbHelper.writeVariant(os, a4, sArgs(3))
+            OrbHelper.writeVariant(os, a5, sArgs(4))
+            OrbHelper.writeVariant(os, a6, sArgs(5))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the ten-value version, with 7 values. sArgs needs at least 7 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, _
+        ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+            OrbHelper.writeVariant(os, a4, sArgs(3))
+            OrbHelper.writeVariant(os, a5, sArgs(4))
+            OrbHelper.writeVariant(os, a6, sArgs(5))
+            OrbHelper.writeVariant(os, a7, sArgs(6))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the ten-value version, with 8 values. sArgs needs at least 8 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, _
+        ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+            OrbHelper.writeVariant(os, a4, sArgs(3))
+            OrbHelper.writeVariant(os, a5, sArgs(4))
+            OrbHelper.writeVariant(os, a6, sArgs(5))
+            OrbHelper.writeVariant(os, a7, sArgs(6))
+            OrbHelper.writeVariant(os, a8, sArgs(7))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the ten-value version, with 9 values. sArgs needs at least 9 entries.
+    ''' Only a1 is overwritten from the reply.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, _
+        ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object, _
+        ByRef a9 As Object)
+
+        Try
+            Dim Req As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim os As IDB.Orb.Stream = Req.InArg
+
+            OrbHelper.writeVariant(os, a1, sArgs(0))
+            OrbHelper.writeVariant(os, a2, sArgs(1))
+            OrbHelper.writeVariant(os, a3, sArgs(2))
+            OrbHelper.writeVariant(os, a4, sArgs(3))
+            OrbHelper.writeVariant(os, a5, sArgs(4))
+            OrbHelper.writeVariant(os, a6, sArgs(5))
+            OrbHelper.writeVariant(os, a7, sArgs(6))
+            OrbHelper.writeVariant(os, a8, sArgs(7))
+            OrbHelper.writeVariant(os, a9, sArgs(8))
+
+            If Req.invokeReqst(True) Then
+                Throw ReadUserException(Req)
+            End If
+            Dim _is As IDB.Orb.Stream = Req.OutRes
+
+            _is.readStructStart("_a")
+            a1 = OrbHelper.readVariant(_is, a1, sArgs(0))
+            _is.readStructEnd()
+
+        Catch ex As Exception
+            Call IDB.Orb.Orb.logErr("", "", ex)
+            Throw
+        End Try
+
+    End Sub
+
+    ''' <summary>
     ''' Sends ten values to the remote procedure named by sFunction and returns the reply's single
     ''' value in a1. a2 through a10 are ByRef but never reassigned, so callers see them unchanged.
     ''' sArgs must hold at least ten type codes; sArgs(i) belongs to a(i+1), so sArgs(9) is the code
@@ -428,6 +665,7 @@ Partial Module ClntOrbHelper
     ''' Same steps with twenty-five values. sArgs needs at least twenty-five entries, indexed 0
     ''' through 24. Only a1 is read back.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_rvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvv(ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, _
         ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object, _
         ByRef a9 As Object, ByRef a10 As Object, ByRef a11 As Object, ByRef a12 As Object, _

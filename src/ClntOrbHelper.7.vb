@@ -74,6 +74,61 @@ Partial Module ClntOrbHelper
     End Sub
 
     ''' <summary>
+    ''' Follows the same protocol with 30 arguments. sArgs must hold at least 30 type codes, and
+    ''' only a1 is written back.
+    ''' The name is longer than the argument list: the helper takes the 30 arguments its caller
+    ''' sends.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvv(
+    ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String,
+    ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object, ByRef a9 As Object, ByRef a10 As Object, ByRef a11 As Object, ByRef a12 As Object, ByRef a13 As Object, ByRef a14 As Object, ByRef a15 As Object, ByRef a16 As Object, ByRef a17 As Object, ByRef a18 As Object, ByRef a19 As Object, ByRef a20 As Object, ByRef a21 As Object, ByRef a22 As Object, ByRef a23 As Object, ByRef a24 As Object, ByRef a25 As Object, ByRef a26 As Object, ByRef a27 As Object, ByRef a28 As Object, ByRef a29 As Object, ByRef a30 As Object)
+        Try
+            Dim rq As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim oInS As IDB.Orb.Stream = rq.InArg
+            OrbHelper.writeVariant(oInS, a1, sArgs(0))
+            OrbHelper.writeVariant(oInS, a2, sArgs(1))
+            OrbHelper.writeVariant(oInS, a3, sArgs(2))
+            OrbHelper.writeVariant(oInS, a4, sArgs(3))
+            OrbHelper.writeVariant(oInS, a5, sArgs(4))
+            OrbHelper.writeVariant(oInS, a6, sArgs(5))
+            OrbHelper.writeVariant(oInS, a7, sArgs(6))
+            OrbHelper.writeVariant(oInS, a8, sArgs(7))
+            OrbHelper.writeVariant(oInS, a9, sArgs(8))
+            OrbHelper.writeVariant(oInS, a10, sArgs(9))
+            OrbHelper.writeVariant(oInS, a11, sArgs(10))
+            OrbHelper.writeVariant(oInS, a12, sArgs(11))
+            OrbHelper.writeVariant(oInS, a13, sArgs(12))
+            OrbHelper.writeVariant(oInS, a14, sArgs(13))
+            OrbHelper.writeVariant(oInS, a15, sArgs(14))
+            OrbHelper.writeVariant(oInS, a16, sArgs(15))
+            OrbHelper.writeVariant(oInS, a17, sArgs(16))
+            OrbHelper.writeVariant(oInS, a18, sArgs(17))
+            OrbHelper.writeVariant(oInS, a19, sArgs(18))
+            OrbHelper.writeVariant(oInS, a20, sArgs(19))
+            OrbHelper.writeVariant(oInS, a21, sArgs(20))
+            OrbHelper.writeVariant(oInS, a22, sArgs(21))
+            OrbHelper.writeVariant(oInS, a23, sArgs(22))
+            OrbHelper.writeVariant(oInS, a24, sArgs(23))
+            OrbHelper.writeVariant(oInS, a25, sArgs(24))
+            OrbHelper.writeVariant(oInS, a26, sArgs(25))
+            OrbHelper.writeVariant(oInS, a27, sArgs(26))
+            OrbHelper.writeVariant(oInS, a28, sArgs(27))
+            OrbHelper.writeVariant(oInS, a29, sArgs(28))
+            OrbHelper.writeVariant(oInS, a30, sArgs(29))
+            If rq.invokeReqst(True) Then
+                Throw ReadUserException(rq)
+            End If
+            Dim oOutS As IDB.Orb.Stream = rq.OutRes
+            oOutS.readStructStart("_a")
+            a1 = OrbHelper.readVariant(oOutS, a1, sArgs(0))
+            oOutS.readStructEnd()
+        Catch e As Exception
+            IDB.Orb.Orb.logErr("", "", e)
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Follows the same protocol as the 30-argument routine, with 31 arguments. sArgs must hold at
     ''' least 31 type codes, and only a1 is written back.
     ''' </summary>
@@ -185,6 +240,72 @@ Partial Module ClntOrbHelper
             Dim oOutS As IDB.Orb.Stream = rq.OutRes
             oOutS.readStructStart("_a")
             ' The reply still carries only the value typed by sArgs(0), which replaces a1.
+            a1 = OrbHelper.readVariant(oOutS, a1, sArgs(0))
+            oOutS.readStructEnd()
+        Catch e As Exception
+            IDB.Orb.Orb.logErr("", "", e)
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Follows the same protocol with 43 arguments. sArgs must hold at least 43 type codes, and
+    ''' only a1 is written back.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvv(
+    ByVal oObjRef As IDB.Orb.OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String,
+    ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object, ByRef a9 As Object, ByRef a10 As Object, ByRef a11 As Object, ByRef a12 As Object, ByRef a13 As Object, ByRef a14 As Object, ByRef a15 As Object, ByRef a16 As Object, ByRef a17 As Object, ByRef a18 As Object, ByRef a19 As Object, ByRef a20 As Object, ByRef a21 As Object, ByRef a22 As Object, ByRef a23 As Object, ByRef a24 As Object, ByRef a25 As Object, ByRef a26 As Object, ByRef a27 As Object, ByRef a28 As Object, ByRef a29 As Object, ByRef a30 As Object, ByRef a31 As Object, ByRef a32 As Object, ByRef a33 As Object, ByRef a34 As Object, ByRef a35 As Object, ByRef a36 As Object, ByRef a37 As Object, ByRef a38 As Object, ByRef a39 As Object, ByRef a40 As Object, ByRef a41 As Object, ByRef a42 As Object, ByRef a43 As Object)
+        Try
+            Dim rq As IDB.Orb.Request = oObjRef.Request(sFunction, False)
+            Dim oInS As IDB.Orb.Stream = rq.InArg
+            OrbHelper.writeVariant(oInS, a1, sArgs(0))
+            OrbHelper.writeVariant(oInS, a2, sArgs(1))
+            OrbHelper.writeVariant(oInS, a3, sArgs(2))
+            OrbHelper.writeVariant(oInS, a4, sArgs(3))
+            OrbHelper.writeVariant(oInS, a5, sArgs(4))
+            OrbHelper.writeVariant(oInS, a6, sArgs(5))
+            OrbHelper.writeVariant(oInS, a7, sArgs(6))
+            OrbHelper.writeVariant(oInS, a8, sArgs(7))
+            OrbHelper.writeVariant(oInS, a9, sArgs(8))
+            OrbHelper.writeVariant(oInS, a10, sArgs(9))
+            OrbHelper.writeVariant(oInS, a11, sArgs(10))
+            OrbHelper.writeVariant(oInS, a12, sArgs(11))
+            OrbHelper.writeVariant(oInS, a13, sArgs(12))
+            OrbHelper.writeVariant(oInS, a14, sArgs(13))
+            OrbHelper.writeVariant(oInS, a15, sArgs(14))
+            OrbHelper.writeVariant(oInS, a16, sArgs(15))
+            OrbHelper.writeVariant(oInS, a17, sArgs(16))
+            OrbHelper.writeVariant(oInS, a18, sArgs(17))
+            OrbHelper.writeVariant(oInS, a19, sArgs(18))
+            OrbHelper.writeVariant(oInS, a20, sArgs(19))
+            OrbHelper.writeVariant(oInS, a21, sArgs(20))
+            OrbHelper.writeVariant(oInS, a22, sArgs(21))
+            OrbHelper.writeVariant(oInS, a23, sArgs(22))
+            OrbHelper.writeVariant(oInS, a24, sArgs(23))
+            OrbHelper.writeVariant(oInS, a25, sArgs(24))
+            OrbHelper.writeVariant(oInS, a26, sArgs(25))
+            OrbHelper.writeVariant(oInS, a27, sArgs(26))
+            OrbHelper.writeVariant(oInS, a28, sArgs(27))
+            OrbHelper.writeVariant(oInS, a29, sArgs(28))
+            OrbHelper.writeVariant(oInS, a30, sArgs(29))
+            OrbHelper.writeVariant(oInS, a31, sArgs(30))
+            OrbHelper.writeVariant(oInS, a32, sArgs(31))
+            OrbHelper.writeVariant(oInS, a33, sArgs(32))
+            OrbHelper.writeVariant(oInS, a34, sArgs(33))
+            OrbHelper.writeVariant(oInS, a35, sArgs(34))
+            OrbHelper.writeVariant(oInS, a36, sArgs(35))
+            OrbHelper.writeVariant(oInS, a37, sArgs(36))
+            OrbHelper.writeVariant(oInS, a38, sArgs(37))
+            OrbHelper.writeVariant(oInS, a39, sArgs(38))
+            OrbHelper.writeVariant(oInS, a40, sArgs(39))
+            OrbHelper.writeVariant(oInS, a41, sArgs(40))
+            OrbHelper.writeVariant(oInS, a42, sArgs(41))
+            OrbHelper.writeVariant(oInS, a43, sArgs(42))
+            If rq.invokeReqst(True) Then
+                Throw ReadUserException(rq)
+            End If
+            Dim oOutS As IDB.Orb.Stream = rq.OutRes
+            oOutS.readStructStart("_a")
             a1 = OrbHelper.readVariant(oOutS, a1, sArgs(0))
             oOutS.readStructEnd()
         Catch e As Exception

@@ -95,6 +95,82 @@ Partial Friend Module ClntOrbHelper
     End Sub
 
     ''' <summary>
+    ''' Sends a1 to a53 like the helper above and reads back only a1; sArgs needs at least 53
+    ''' entries.
+    ''' </summary>
+    Public Sub prc_rvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object, ByRef a9 As Object, ByRef a10 As Object, ByRef a11 As Object, ByRef a12 As Object, ByRef a13 As Object, ByRef a14 As Object, ByRef a15 As Object, ByRef a16 As Object, ByRef a17 As Object, ByRef a18 As Object, ByRef a19 As Object, ByRef a20 As Object, ByRef a21 As Object, ByRef a22 As Object, ByRef a23 As Object, ByRef a24 As Object, ByRef a25 As Object, ByRef a26 As Object, ByRef a27 As Object, ByRef a28 As Object, ByRef a29 As Object, ByRef a30 As Object, ByRef a31 As Object, ByRef a32 As Object, ByRef a33 As Object, ByRef a34 As Object, ByRef a35 As Object, ByRef a36 As Object, ByRef a37 As Object, ByRef a38 As Object, ByRef a39 As Object, ByRef a40 As Object, ByRef a41 As Object, ByRef a42 As Object, ByRef a43 As Object, ByRef a44 As Object, ByRef a45 As Object, ByRef a46 As Object, ByRef a47 As Object, ByRef a48 As Object, ByRef a49 As Object, ByRef a50 As Object, ByRef a51 As Object, ByRef a52 As Object, ByRef a53 As Object)
+        Try
+            Dim oRequest As Request = oObjRef.Request(sFunction)
+            Dim oIn As Stream = oRequest.InArg
+            writeVariant(oIn, a1, sArgs(0))
+            writeVariant(oIn, a2, sArgs(1))
+            writeVariant(oIn, a3, sArgs(2))
+            writeVariant(oIn, a4, sArgs(3))
+            writeVariant(oIn, a5, sArgs(4))
+            writeVariant(oIn, a6, sArgs(5))
+            writeVariant(oIn, a7, sArgs(6))
+            writeVariant(oIn, a8, sArgs(7))
+            writeVariant(oIn, a9, sArgs(8))
+            writeVariant(oIn, a10, sArgs(9))
+            writeVariant(oIn, a11, sArgs(10))
+            writeVariant(oIn, a12, sArgs(11))
+            writeVariant(oIn, a13, sArgs(12))
+            writeVariant(oIn, a14, sArgs(13))
+            writeVariant(oIn, a15, sArgs(14))
+            writeVariant(oIn, a16, sArgs(15))
+            writeVariant(oIn, a17, sArgs(16))
+            writeVariant(oIn, a18, sArgs(17))
+            writeVariant(oIn, a19, sArgs(18))
+            writeVariant(oIn, a20, sArgs(19))
+            writeVariant(oIn, a21, sArgs(20))
+            writeVariant(oIn, a22, sArgs(21))
+            writeVariant(oIn, a23, sArgs(22))
+            writeVariant(oIn, a24, sArgs(23))
+            writeVariant(oIn, a25, sArgs(24))
+            writeVariant(oIn, a26, sArgs(25))
+            writeVariant(oIn, a27, sArgs(26))
+            writeVariant(oIn, a28, sArgs(27))
+            writeVariant(oIn, a29, sArgs(28))
+            writeVariant(oIn, a30, sArgs(29))
+            writeVariant(oIn, a31, sArgs(30))
+            writeVariant(oIn, a32, sArgs(31))
+            writeVariant(oIn, a33, sArgs(32))
+            writeVariant(oIn, a34, sArgs(33))
+            writeVariant(oIn, a35, sArgs(34))
+            writeVariant(oIn, a36, sArgs(35))
+            writeVariant(oIn, a37, sArgs(36))
+            writeVariant(oIn, a38, sArgs(37))
+            writeVariant(oIn, a39, sArgs(38))
+            writeVariant(oIn, a40, sArgs(39))
+            writeVariant(oIn, a41, sArgs(40))
+            writeVariant(oIn, a42, sArgs(41))
+            writeVariant(oIn, a43, sArgs(42))
+            writeVariant(oIn, a44, sArgs(43))
+            writeVariant(oIn, a45, sArgs(44))
+            writeVariant(oIn, a46, sArgs(45))
+            writeVariant(oIn, a47, sArgs(46))
+            writeVariant(oIn, a48, sArgs(47))
+            writeVariant(oIn, a49, sArgs(48))
+            writeVariant(oIn, a50, sArgs(49))
+            writeVariant(oIn, a51, sArgs(50))
+            writeVariant(oIn, a52, sArgs(51))
+            writeVariant(oIn, a53, sArgs(52))
+            If oRequest.invokeReqst Then
+                Throw ReadUserException(oRequest)
+            End If
+            Dim oOut As Stream = oRequest.OutRes
+            oOut.readStructStart("_a")
+            a1 = readVariant(oOut, a1, sArgs(0))
+            oOut.readStructEnd()
+        Catch oExc As Exception
+            Dim sVal1 As String = ""
+            Dim sVal2 As String = ""
+            Orb.logErr(sVal1, sVal2, oExc)
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Writes an Int16 and then a String. The server reads by position, so the order here must
     ''' match its signature, and sArgs needs at least two labels.
     ''' </summary>
@@ -123,6 +199,7 @@ Partial Friend Module ClntOrbHelper
     ''' <summary>
     ''' Sends a single Int32 through writeLong and reads nothing back.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_vl(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Int32)
         Try
             Dim oRequest As Request = oObjRef.Request(sFunction)
@@ -210,6 +287,7 @@ Partial Friend Module ClntOrbHelper
         End Try
     End Sub
     
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String)
         Try
             Dim oRequest As Request = oObjRef.Request(sFunction)
@@ -272,6 +350,7 @@ Partial Friend Module ClntOrbHelper
     ''' a1 is ByRef but is only sent here; no reply is read, so the caller's value is left
     ''' unchanged.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_vv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object)
         Try
             Dim oRequest As Request = oObjRef.Request(sFunction)
@@ -293,6 +372,7 @@ Partial Friend Module ClntOrbHelper
     ''' The Int32 is written before the variant. The variant is only sent, even though it is passed
     ''' ByRef.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_vlvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Int32, ByRef a2 As Object)
         Try
             Dim oRequest As Request = oObjRef.Request(sFunction)
@@ -378,6 +458,95 @@ Partial Friend Module ClntOrbHelper
     End Sub
     
     ''' <summary>
+    ''' Sends a1 to a34 in order; a1 is sent only, and a2 to a34 are read back from "_a".
+    ''' sArgs needs at least 34 entries.
+    ''' </summary>
+    Public Sub prc_vvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrvrv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object, ByRef a3 As Object, ByRef a4 As Object, ByRef a5 As Object, ByRef a6 As Object, ByRef a7 As Object, ByRef a8 As Object, ByRef a9 As Object, ByRef a10 As Object, ByRef a11 As Object, ByRef a12 As Object, ByRef a13 As Object, ByRef a14 As Object, ByRef a15 As Object, ByRef a16 As Object, ByRef a17 As Object, ByRef a18 As Object, ByRef a19 As Object, ByRef a20 As Object, ByRef a21 As Object, ByRef a22 As Object, ByRef a23 As Object, ByRef a24 As Object, ByRef a25 As Object, ByRef a26 As Object, ByRef a27 As Object, ByRef a28 As Object, ByRef a29 As Object, ByRef a30 As Object, ByRef a31 As Object, ByRef a32 As Object, ByRef a33 As Object, ByRef a34 As Object)
+        Try
+            Dim oRequest As Request = oObjRef.Request(sFunction)
+            Dim oIn As Stream = oRequest.InArg
+            writeVariant(oIn, a1, sArgs(0))
+            writeVariant(oIn, a2, sArgs(1))
+            writeVariant(oIn, a3, sArgs(2))
+            writeVariant(oIn, a4, sArgs(3))
+            writeVariant(oIn, a5, sArgs(4))
+            writeVariant(oIn, a6, sArgs(5))
+            writeVariant(oIn, a7, sArgs(6))
+            writeVariant(oIn, a8, sArgs(7))
+            writeVariant(oIn, a9, sArgs(8))
+            writeVariant(oIn, a10, sArgs(9))
+            writeVariant(oIn, a11, sArgs(10))
+            writeVariant(oIn, a12, sArgs(11))
+            writeVariant(oIn, a13, sArgs(12))
+            writeVariant(oIn, a14, sArgs(13))
+            writeVariant(oIn, a15, sArgs(14))
+            writeVariant(oIn, a16, sArgs(15))
+            writeVariant(oIn, a17, sArgs(16))
+            writeVariant(oIn, a18, sArgs(17))
+            writeVariant(oIn, a19, sArgs(18))
+            writeVariant(oIn, a20, sArgs(19))
+            writeVariant(oIn, a21, sArgs(20))
+            writeVariant(oIn, a22, sArgs(21))
+            writeVariant(oIn, a23, sArgs(22))
+            writeVariant(oIn, a24, sArgs(23))
+            writeVariant(oIn, a25, sArgs(24))
+            writeVariant(oIn, a26, sArgs(25))
+            writeVariant(oIn, a27, sArgs(26))
+            writeVariant(oIn, a28, sArgs(27))
+            writeVariant(oIn, a29, sArgs(28))
+            writeVariant(oIn, a30, sArgs(29))
+            writeVariant(oIn, a31, sArgs(30))
+            writeVariant(oIn, a32, sArgs(31))
+            writeVariant(oIn, a33, sArgs(32))
+            writeVariant(oIn, a34, sArgs(33))
+            If oRequest.invokeReqst Then
+                Throw ReadUserException(oRequest)
+            End If
+            Dim oOut As Stream = oRequest.OutRes
+            oOut.readStructStart("_a")
+            a2 = readVariant(oOut, a2, sArgs(1))
+            a3 = readVariant(oOut, a3, sArgs(2))
+            a4 = readVariant(oOut, a4, sArgs(3))
+            a5 = readVariant(oOut, a5, sArgs(4))
+            a6 = readVariant(oOut, a6, sArgs(5))
+            a7 = readVariant(oOut, a7, sArgs(6))
+            a8 = readVariant(oOut, a8, sArgs(7))
+            a9 = readVariant(oOut, a9, sArgs(8))
+            a10 = readVariant(oOut, a10, sArgs(9))
+            a11 = readVariant(oOut, a11, sArgs(10))
+            a12 = readVariant(oOut, a12, sArgs(11))
+            a13 = readVariant(oOut, a13, sArgs(12))
+            a14 = readVariant(oOut, a14, sArgs(13))
+            a15 = readVariant(oOut, a15, sArgs(14))
+            a16 = readVariant(oOut, a16, sArgs(15))
+            a17 = readVariant(oOut, a17, sArgs(16))
+            a18 = readVariant(oOut, a18, sArgs(17))
+            a19 = readVariant(oOut, a19, sArgs(18))
+            a20 = readVariant(oOut, a20, sArgs(19))
+            a21 = readVariant(oOut, a21, sArgs(20))
+            a22 = readVariant(oOut, a22, sArgs(21))
+            a23 = readVariant(oOut, a23, sArgs(22))
+            a24 = readVariant(oOut, a24, sArgs(23))
+            a25 = readVariant(oOut, a25, sArgs(24))
+            a26 = readVariant(oOut, a26, sArgs(25))
+            a27 = readVariant(oOut, a27, sArgs(26))
+            a28 = readVariant(oOut, a28, sArgs(27))
+            a29 = readVariant(oOut, a29, sArgs(28))
+            a30 = readVariant(oOut, a30, sArgs(29))
+            a31 = readVariant(oOut, a31, sArgs(30))
+            a32 = readVariant(oOut, a32, sArgs(31))
+            a33 = readVariant(oOut, a33, sArgs(32))
+            a34 = readVariant(oOut, a34, sArgs(33))
+            oOut.readStructEnd()
+        Catch oExc As Exception
+            Dim sVal1 As String = ""
+            Dim sVal2 As String = ""
+            Orb.logErr(sVal1, sVal2, oExc)
+            Throw
+        End Try
+    End Sub
+    
+    ''' <summary>
     ''' Twenty values go out in order. Position 14 is the only Int32 among the strings, so moving
     ''' it, or adding a string ahead of it, shifts every later argument on the server side.
     ''' </summary>
@@ -424,6 +593,7 @@ Partial Friend Module ClntOrbHelper
     ''' <summary>
     ''' The string comes first and then the variant, which is sent only and never read back.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Sub prc_vsvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByRef a2 As Object)
         Try
             Dim oRequest As Request = oObjRef.Request(sFunction)

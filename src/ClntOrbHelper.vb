@@ -6,6 +6,593 @@ Imports PriteRia.ClntOrbHelper
 Imports Microsoft.VisualBasic.Information
 
 Partial Module ClntOrbHelper
+    ' The client's process-wide state. CorbaClient.InitClient sets it up under oInitLock and
+    ' Disconnect releases it again, so that InitClient can set it up anew.
+    Public ReadOnly oInitLock As New Object
+    Public gProtokoll As String
+    Public oOrb As OrbImpl
+    Public oFactRef As OrbObjRef
+    Public oFactory As SessionFactory
+
+    ''' <summary>
+    ''' Fails when there is no factory reference, that is before CorbaClient.InitClient or after
+    ''' CorbaClient.Disconnect.
+    ''' </summary>
+    Public Sub CheckFactRef()
+        If oFactRef Is Nothing Then
+            Throw New InvalidOperationException("Keine Verbindung zum Server: CorbaClient.InitClient wurde nicht aufgerufen.")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Called when a proxy gets its reference. The reference already names the ORB it belongs to,
+    ''' so nothing has to be registered for it.
+    ''' </summary>
+    Public Sub Connect(ByVal oObject As OrbObject)
+    End Sub
+
+    ''' <summary>
+    ''' Releases what CorbaClient.InitClient set up: the factory proxy (NoDestroy, so the server's
+    ''' factory stays), its reference and the ORB.
+    ''' </summary>
+    Public Sub Disconnect()
+        SyncLock oInitLock
+            If oFactory IsNot Nothing Then oFactory.Dispose()
+            oFactory = Nothing
+            oFactRef = Nothing
+            oOrb = Nothing
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The proxy object for a reference: an object of the class of this assembly that the interface
+    ''' name in sTypeId names ("IDL:IXRORIO/Auftrag:1.0" gives Auftrag); with sTypeId Nothing the
+    ''' reference's own type id. The class's constructor does not run, so no second remote object
+    ''' is created (Session's constructor would create one). Nothing for no reference.
+    ''' </summary>
+    Public Function ObjectIn(ByVal oObject As OrbObject, ByVal sTypeId As String) As Object
+        If oObject Is Nothing Then Return Nothing
+        Dim oRef As OrbObjRef = oObject.getObjRef()
+        If sTypeId Is Nothing Then sTypeId = oRef.TypeId
+        Dim sName As String = sTypeId.Substring(0, sTypeId.LastIndexOf(":"c))
+        sName = sName.Substring(sName.LastIndexOfAny(New Char() {"/"c, ":"c}) + 1)
+        Dim oType As Type = GetType(ClntOrbHelper).Assembly.GetType(GetType(ClntOrbHelper).Namespace & "." & sName, True, True)
+        Dim oProxy As OrbObject = CType(System.Runtime.Serialization.FormatterServices.GetUninitializedObject(oType), OrbObject)
+        oProxy.setObjRef(oRef, False)
+        Return oProxy
+    End Function
+
+    ''' <summary>
+    ''' The reference to send for a proxy (or for a reference).
+    ''' </summary>
+    Public Function ObjectOut(ByVal oObject As Object) As OrbObjRef
+        Return CType(oObject, OrbObject).getObjRef()
+    End Function
+
+    Public Function ObjRef2Str(ByVal oObject As OrbObject) As String
+        Return oOrb.objectToString(oObject)
+    End Function
+
+    Public Function Str2ObjRef(ByVal sRef As String) As OrbObjRef
+        Return oOrb.stringToObject(sRef)
+    End Function
+
+    ''' <summary>
+    ''' The user exception in the reply of request: the server's IDL:PCS/VBException:1.0 as a
+    ''' PCSVBException; any other type id as an OrbException that names it.
+    ''' </summary>
+    Public Function ReadUserException(ByVal request As Request) As OrbException
+        With request.OutRes
+            .readStructStart()
+            Dim sTypeId As String = .readString(, "TypeId")
+            If sTypeId = PCSVBException.TypeId Then
+                Dim oException As New PCSVBException(sTypeId)
+                oException.initByRead(request.OutRes)
+                Return oException
+            End If
+            Return New OrbException("Unbekannte Ausnahme des Servers: " & sTypeId)
+        End With
+    End Function
+
+    <System.Runtime.CompilerServices.Extension()>
+    Public Function fnb_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_ = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vbvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Boolean, ByRef a2 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeBoolean(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vbvv = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vl(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Integer) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeLong(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vl = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vsvbvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByVal a2 As Boolean, ByRef a3 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                .writeBoolean(a2, sArgs(1))
+                writeVariant(request.InArg, a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vsvbvv = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vsvlvyvlvsvsvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByVal a2 As Integer, ByVal a3 As Byte, ByVal a4 As Integer, ByVal a5 As String, ByVal a6 As String, ByRef a7 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                .writeLong(a2, sArgs(1))
+                .writeOctet(a3, sArgs(2))
+                .writeLong(a4, sArgs(3))
+                .writeString(a5, sArgs(4))
+                .writeString(a6, sArgs(5))
+                writeVariant(request.InArg, a7, sArgs(6))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vsvlvyvlvsvsvv = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vsvsvb(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByVal a2 As String, ByVal a3 As Boolean) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                .writeString(a2, sArgs(1))
+                .writeBoolean(a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vsvsvb = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vsvsvsrv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByVal a2 As String, ByVal a3 As String, ByRef a4 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                .writeString(a2, sArgs(1))
+                .writeString(a3, sArgs(2))
+                writeVariant(request.InArg, a4, sArgs(3))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            With request.OutRes
+                fnb_vsvsvsrv = .readBoolean("_")
+                .readStructStart("_a")
+                a4 = readVariant(request.OutRes, a4, sArgs(3))
+                .readStructEnd()
+            End With
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vsvvrv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByRef a2 As Object, ByRef a3 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+                writeVariant(request.InArg, a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            With request.OutRes
+                fnb_vsvvrv = .readBoolean("_")
+                .readStructStart("_a")
+                a3 = readVariant(request.OutRes, a3, sArgs(2))
+                .readStructEnd()
+            End With
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vsvvvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByRef a2 As Object, ByRef a3 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+                writeVariant(request.InArg, a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vsvvvv = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            writeVariant(request.InArg, a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vv = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnb_vvvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByRef a2 As Object) As Boolean
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                writeVariant(request.InArg, a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnb_vvvv = request.OutRes.readBoolean("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnd_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Date
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnd_ = readDate(request.OutRes, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnd_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String) As Date
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeString(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnd_vs = readDate(request.OutRes, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnf_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Single
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnf_ = request.OutRes.readFloat("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fni_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Short
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fni_ = request.OutRes.readShort("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    <System.Runtime.CompilerServices.Extension()>
+    Public Function fnl_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Integer
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnl_ = request.OutRes.readLong("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnl_vi(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Short) As Integer
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeShort(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnl_vi = request.OutRes.readLong("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnl_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String) As Integer
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeString(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnl_vs = request.OutRes.readLong("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnl_vsvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByRef a2 As Object) As Integer
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnl_vsvv = request.OutRes.readLong("_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fno_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Object
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fno_ = ObjectIn(request.OutRes.readObject("_"), Nothing)
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fno_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String) As Object
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeString(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fno_vs = ObjectIn(request.OutRes.readObject("_"), Nothing)
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fno_vsvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByRef a2 As Object) As Object
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fno_vsvv = ObjectIn(request.OutRes.readObject("_"), Nothing)
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnr_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As OrbObjRef
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnr_ = CType(request.OutRes.readObject("_"), OrbObjRef)
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnr_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String) As OrbObjRef
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeString(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnr_vs = CType(request.OutRes.readObject("_"), OrbObjRef)
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    <System.Runtime.CompilerServices.Extension()>
+    Public Function fns_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_ = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vi(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Short) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeShort(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_vi = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vl(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Integer) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeLong(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_vl = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vlrv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Integer, ByRef a2 As Object) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeLong(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            With request.OutRes
+                fns_vlrv = .readString(, "_")
+                .readStructStart("_a")
+                a2 = readVariant(request.OutRes, a2, sArgs(1))
+                .readStructEnd()
+            End With
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vlvvvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As Integer, ByRef a2 As Object, ByRef a3 As Object) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeLong(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+                writeVariant(request.InArg, a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_vlvvvv = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            request.InArg.writeString(a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_vs = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vsvsrv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByVal a2 As String, ByRef a3 As Object) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                .writeString(a2, sArgs(1))
+                writeVariant(request.InArg, a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            With request.OutRes
+                fns_vsvsrv = .readString(, "_")
+                .readStructStart("_a")
+                a3 = readVariant(request.OutRes, a3, sArgs(2))
+                .readStructEnd()
+            End With
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vsvvvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String, ByRef a2 As Object, ByRef a3 As Object) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeString(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+                writeVariant(request.InArg, a3, sArgs(2))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_vsvvvv = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fns_vv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object) As String
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            writeVariant(request.InArg, a1, sArgs(0))
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fns_vv = request.OutRes.readString(, "_")
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    <System.Runtime.CompilerServices.Extension()>
+    Public Function fnv_(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String) As Object
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            fnv_ = readVariant(request.OutRes)
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
+    Public Function fnv_rlvv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Integer, ByRef a2 As Object) As Object
+        Try
+            Dim request As Request = oObjRef.Request(sFunction)
+            With request.InArg
+                .writeLong(a1, sArgs(0))
+                writeVariant(request.InArg, a2, sArgs(1))
+            End With
+            If request.invokeReqst() Then Throw ReadUserException(request)
+            With request.OutRes
+                fnv_rlvv = readVariant(request.OutRes)
+                .readStructStart("_a")
+                a1 = .readLong(sArgs(0))
+                .readStructEnd()
+            End With
+        Catch e As Exception
+            logErr("", "", e)
+            Throw
+        End Try
+    End Function
+
     Public Function fnv_rs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As String) As Object
         Try
             Dim request As Request = oObjRef.Request(sFunction)
@@ -62,6 +649,7 @@ Partial Module ClntOrbHelper
         End Try
     End Function
 
+    <System.Runtime.CompilerServices.Extension()>
     Public Function fnv_rsvs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As String, ByVal a2 As String) As Object
         Try
             Dim request As Request = oObjRef.Request(sFunction)
@@ -317,6 +905,7 @@ Partial Module ClntOrbHelper
         End Try
     End Function
 
+    <System.Runtime.CompilerServices.Extension()>
     Public Function fnv_vs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByVal a1 As String) As Object
         Try
             Dim request As Request = oObjRef.Request(sFunction)
@@ -474,6 +1063,7 @@ Partial Module ClntOrbHelper
         End Try
     End Function
 
+    <System.Runtime.CompilerServices.Extension()>
     Public Function fnv_vv(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object) As Object
         Try
             Dim request As Request = oObjRef.Request(sFunction)
@@ -487,6 +1077,7 @@ Partial Module ClntOrbHelper
         End Try
     End Function
 
+    <System.Runtime.CompilerServices.Extension()>
     Public Function fnv_vvvs(ByVal oObjRef As OrbObjRef, ByVal sFunction As String, ByVal sArgs() As String, ByRef a1 As Object, ByVal a2 As String) As Object
         Try
             Dim request As Request = oObjRef.Request(sFunction)

@@ -28,7 +28,7 @@ Public Interface ISession
 	''' writes into it reaches the caller's variable.
 	''' </summary>
 	<DispId(1610743810)>
-	Function SessionAnmelden(<MarshalAs(UnmanagedType.BStr)> sKennung As String, <MarshalAs(UnmanagedType.BStr)> sKennwort As String, <MarshalAs(UnmanagedType.BStr)> sSessionId As String, <[Optional]> <MarshalAs(UnmanagedType.Struct)> ByRef dLetztesLogin As Object) As Boolean
+	Function SessionAnmelden(<MarshalAs(UnmanagedType.BStr)> sKennung As String, <MarshalAs(UnmanagedType.BStr)> sKennwort As String, <MarshalAs(UnmanagedType.BStr)> sSessionId As String, <MarshalAs(UnmanagedType.Struct)> Optional ByRef dLetztesLogin As Object = Nothing) As Boolean
 	<DispId(1610743811)>
 	Sub SessionAbmelden()
 	<DispId(1610743812)>
@@ -52,7 +52,7 @@ Public Interface ISession
 	<DispId(1610743821)>
 	Sub ServerWindowsRestarten()
 	<DispId(1610743822)>
-	Function BerechtigungPrüfen(<[Optional]> <MarshalAs(UnmanagedType.Struct)> nMandant As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> nFunktion As Object) As Boolean
+	Function BerechtigungPrüfen(<MarshalAs(UnmanagedType.Struct)> Optional nMandant As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional nFunktion As Object = Nothing) As Boolean
 	<DispId(1610743823)>
 	ReadOnly Property BenutzerKennung As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743824)>
@@ -144,7 +144,7 @@ Public Interface ISession
 	<DispId(1610743866)>
 	ReadOnly Property Lizenzen As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743867)>
-	Function IsLizenz(<MarshalAs(UnmanagedType.BStr)> sLizenz As String, <[Optional]> <MarshalAs(UnmanagedType.Struct)> sIK As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> bTest As Object) As Boolean
+	Function IsLizenz(<MarshalAs(UnmanagedType.BStr)> sLizenz As String, <MarshalAs(UnmanagedType.Struct)> Optional sIK As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional bTest As Object = Nothing) As Boolean
 	''' <summary>
 	''' As the Default property, this can be read with index syntax on an ISession reference, as
 	''' session(sIK, bTest, vGesetzesVorlage). Unlike IsLizenz, all three arguments are required
@@ -209,7 +209,7 @@ Public Interface ISession
 	<DispId(1610743896)>
 	Function StrukturTabellenListe(<MarshalAs(UnmanagedType.BStr)> sStrukturTabelle As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743897)>
-	Sub StrukturTabellenErneutLaden(<[Optional]> <MarshalAs(UnmanagedType.Struct)> sStrukturTabelle As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> lNummer As Object)
+	Sub StrukturTabellenErneutLaden(<MarshalAs(UnmanagedType.Struct)> Optional sStrukturTabelle As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional lNummer As Object = Nothing)
 	<DispId(1610743898)>
 	Function NutzerBereich() As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743899)>
@@ -224,7 +224,7 @@ Public Interface ISession
 	''' server.
 	''' </summary>
 	<DispId(1610743902)>
-	Function ProtokollSchreiben(<MarshalAs(UnmanagedType.BStr)> sTyp As String, nCode As Integer, nObjektTyp As Byte, nObjektNummer As Integer, <MarshalAs(UnmanagedType.BStr)> sBenutzer As String, <MarshalAs(UnmanagedType.BStr)> sMeldung As String, <[Optional]> <MarshalAs(UnmanagedType.Struct)> dZeitpunkt As Object) As Boolean
+	Function ProtokollSchreiben(<MarshalAs(UnmanagedType.BStr)> sTyp As String, nCode As Integer, nObjektTyp As Byte, nObjektNummer As Integer, <MarshalAs(UnmanagedType.BStr)> sBenutzer As String, <MarshalAs(UnmanagedType.BStr)> sMeldung As String, <MarshalAs(UnmanagedType.Struct)> Optional dZeitpunkt As Object = Nothing) As Boolean
 	<DispId(1610743903)>
 	Function DBHinweise() As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743904)>
@@ -241,17 +241,17 @@ Public Interface ISession
 	''' server sets is wanted back.
 	''' </summary>
 	<DispId(1610743908)>
-	Function Einlesen(Test As Boolean, Speichern As Boolean, <MarshalAs(UnmanagedType.BStr)> Datei As String, <[Optional]> <MarshalAs(UnmanagedType.Struct)> ByRef DateiNr As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> DateiName As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> Bereich As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> Inkrementell As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> Auftrag As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> ExistPrüfen As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> Verfahren As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> ByRef MandantenIK As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Einlesen(Test As Boolean, Speichern As Boolean, <MarshalAs(UnmanagedType.BStr)> Datei As String, <MarshalAs(UnmanagedType.Struct)> Optional ByRef DateiNr As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional DateiName As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional Bereich As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional Inkrementell As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional Auftrag As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ExistPrüfen As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional Verfahren As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef MandantenIK As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743909)>
-	Function AbholListe(<[Optional]> <MarshalAs(UnmanagedType.Struct)> Bereich As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function AbholListe(<MarshalAs(UnmanagedType.Struct)> Optional Bereich As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	''' <summary>
 	''' AuftragsDatei is ByRef. Pass a variable to receive what the server puts there; an expression
 	''' gets a temporary copy and the result is lost.
 	''' </summary>
 	<DispId(1610743910)>
-	Function DateiAbholen(<MarshalAs(UnmanagedType.BStr)> Nummer As String, <MarshalAs(UnmanagedType.BStr)> Name As String, <[Optional]> <MarshalAs(UnmanagedType.Struct)> ByRef AuftragsDatei As Object) As <MarshalAs(UnmanagedType.BStr)> String
+	Function DateiAbholen(<MarshalAs(UnmanagedType.BStr)> Nummer As String, <MarshalAs(UnmanagedType.BStr)> Name As String, <MarshalAs(UnmanagedType.Struct)> Optional ByRef AuftragsDatei As Object = Nothing) As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743911)>
-	Function FallInfo(<MarshalAs(UnmanagedType.BStr)> sIKKH As String, <MarshalAs(UnmanagedType.Struct)> vFallNrKH As Object, <[Optional]> <MarshalAs(UnmanagedType.Struct)> dVon As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function FallInfo(<MarshalAs(UnmanagedType.BStr)> sIKKH As String, <MarshalAs(UnmanagedType.Struct)> vFallNrKH As Object, <MarshalAs(UnmanagedType.Struct)> Optional dVon As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743912)>
 	Function GetStati(<MarshalAs(UnmanagedType.Struct)> vDOKIDs As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743913)>
@@ -267,7 +267,7 @@ Public Interface ISession
 	<DispId(1610743918)>
 	Function GetDBMS() As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743919)>
-	Function Verzeichnis(<MarshalAs(UnmanagedType.BStr)> sKennung As String, <[Optional]> <MarshalAs(UnmanagedType.Struct)> sPfad As Object) As <MarshalAs(UnmanagedType.IDispatch)> Object
+	Function Verzeichnis(<MarshalAs(UnmanagedType.BStr)> sKennung As String, <MarshalAs(UnmanagedType.Struct)> Optional sPfad As Object = Nothing) As <MarshalAs(UnmanagedType.IDispatch)> Object
 	<DispId(1610743920)>
 	Function InfoListenAnzeigen() As Boolean
 	<DispId(1610743921)>
@@ -286,7 +286,7 @@ Public Interface ISession
 	''' DatumVon and DatumBis are marshalled as OLE Automation dates. BerichtNummer may be left out.
 	''' </summary>
 	<DispId(1610743928)>
-	Function DALEBerichtStatus(<MarshalAs(UnmanagedType.BStr)> IKMandant As String, DatumVon As Date, DatumBis As Date, <[Optional]> <MarshalAs(UnmanagedType.Struct)> BerichtNummer As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function DALEBerichtStatus(<MarshalAs(UnmanagedType.BStr)> IKMandant As String, DatumVon As Date, DatumBis As Date, <MarshalAs(UnmanagedType.Struct)> Optional BerichtNummer As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743929)>
 	Function KatalogListe(<MarshalAs(UnmanagedType.Struct)> Kataloge As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743930)>

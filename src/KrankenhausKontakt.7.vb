@@ -5,7 +5,7 @@ Imports IXRORIOVb.Konstanten
 Imports at.ixrorio.pcsobjects.typenlib
 
 Partial Public NotInheritable Class KrankenhausKontakt
-    Inherits IXRORIOVb.IXRORIOObject
+    Inherits PCSObject
     Implements IKrankenhausKontakt
 
 

@@ -69,7 +69,7 @@ Friend Module OrbHelper
     ''' elements are read with Nothing, so they keep their wire types, and arrays and object
     ''' references ignore oOrigVal.
     ''' </summary>
-    Public Function readVariant(oStream As Stream, oOrigVal As Object, Optional ByVal sLabel As String = "") As Object
+    Public Function readVariant(oStream As Stream, Optional oOrigVal As Object = Nothing, Optional ByVal sLabel As String = "") As Object
         If oStream.isHttp Then
             oStream.readLabel(sLabel)
             If oStream.readMaybeNull Then Return sameType(Nothing, oOrigVal)

@@ -29,7 +29,7 @@ Public MustInherit Class PCSObject : Inherits IDB.Orb.AbstractBase
     ''' Returns True only for Nothing; the reference is stored and connected either way, so passing
     ''' Nothing clears it.
     ''' </summary>
-    Public Function setObjRef(ObjRef As OrbObjRef, Check As Boolean) As Boolean
+    Public Function setObjRef(ObjRef As OrbObjRef, Check As Boolean) As Boolean Implements OrbObject.setObjRef
         Dim bClient As Boolean
         If ObjRef Is Nothing Then
             bClient = True
@@ -42,7 +42,7 @@ Public MustInherit Class PCSObject : Inherits IDB.Orb.AbstractBase
         Return bClient
     End Function
 
-    Public Function getObjRef() As OrbObjRef
+    Public Function getObjRef() As OrbObjRef Implements OrbObject.getObjRef
         Return _oObjRef
     End Function
 

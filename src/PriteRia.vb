@@ -112,9 +112,9 @@ Partial Public NotInheritable Class Session
         Return IsLizenz(sLizenz, sIK, bTest)
     End Function
 
-    Private ReadOnly Property ISession_Item(ByVal sIK As String, ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean Implements ISession.Item
+    Private ReadOnly Property ISession_Item(ByVal sIK As String, ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean Implements ISession.IsIKLizenz
         Get
-            Return Me.Item(sIK, bTest, vGesetzesVorlage)
+            Return Me.IsIKLizenz(sIK, bTest, vGesetzesVorlage)
         End Get
     End Property
     Private ReadOnly Property ISession_IsGVLizenz(ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean Implements ISession.IsGVLizenz
@@ -511,7 +511,7 @@ Public NotInheritable Class SessionFactory
     End Sub
 
     Public Function Create(ByVal [Class] As String) As Object Implements ISessionFactory.Create
-        Static asIn() As String = {"[Class]"}
+        Static asIn() As String = {"Class"}
         Try
             Create = ClntOrbHelper.fno_vs(CheckRef, "Create", asIn, [Class])
         Catch oIXRORIOEx As PCSVBException

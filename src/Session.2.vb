@@ -9,7 +9,7 @@ Partial Public NotInheritable Class Session
 	''' PCSVBException is turned into a COMException; any other exception reaches the caller
 	''' unchanged.
 	''' </summary>
-	Public Function SessionAnmelden(ByVal sKennung As String, ByVal sKennwort As String, ByVal sSessionId As String, Optional ByRef dLetztesLogin As Object = Nothing) As Boolean Implements ISession.SessionAnmelden
+	Public Function SessionAnmelden(ByVal sKennung As String, ByVal sKennwort As String, ByVal sSessionId As String, Optional ByRef dLetztesLogin As Object = Nothing) As Boolean
 
 		' Static, so the array is built on the first call and then reused. Its names must stay in
 		' the same order as the arguments passed to the helper.
@@ -25,7 +25,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Function
 
-	Public Sub SessionAbmelden() Implements ISession.SessionAbmelden
+	Public Sub SessionAbmelden()
 
 		Static paramNamen() As String = {}
 
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub SessionPasswordÄndern(ByVal sPassAlt As String, ByVal sPassNeu As String) Implements ISession.SessionPasswordÄndern
+	Public Sub SessionPasswordÄndern(ByVal sPassAlt As String, ByVal sPassNeu As String)
 
 		Static paramNamen() As String = {"sPassAlt", "sPassNeu"}
 
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub MandantenDatenÄndern(ByVal IK As String, ByVal Name As String, ByVal Straße As String, ByVal PLZ As String, ByVal Ort As String, ByVal EMail As String, ByVal AnsprechpartnerRuf As String, ByVal Hinweis As String, ByVal AnsprechpartnerName As String, ByVal AnsprechpartnerVorname As String, ByVal AnsprechpartnerTelefon As String, ByVal AnsprechpartnerFax As String, ByVal AnsprechpartnerVertreter As String, ByVal GesetzesVorlage As Integer, ByVal AbrechnungsCode As String, ByVal Tarifkennzeichen As String, ByVal Rechnungsart As String, ByVal Bundesland As String, ByVal KVBezirk As String, ByVal Passwort As String) Implements ISession.MandantenDatenÄndern
+	Public Sub MandantenDatenÄndern(ByVal IK As String, ByVal Name As String, ByVal Straße As String, ByVal PLZ As String, ByVal Ort As String, ByVal EMail As String, ByVal AnsprechpartnerRuf As String, ByVal Hinweis As String, ByVal AnsprechpartnerName As String, ByVal AnsprechpartnerVorname As String, ByVal AnsprechpartnerTelefon As String, ByVal AnsprechpartnerFax As String, ByVal AnsprechpartnerVertreter As String, ByVal GesetzesVorlage As Integer, ByVal AbrechnungsCode As String, ByVal Tarifkennzeichen As String, ByVal Rechnungsart As String, ByVal Bundesland As String, ByVal KVBezirk As String, ByVal Passwort As String)
 
 		' There are twenty names for twenty arguments, and GesetzesVorlage is the only Integer,
 		' fourteenth in both lists. Adding or moving a parameter means changing this array, the
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Function SessionAktuell() As Boolean Implements ISession.SessionAktuell
+	Public Function SessionAktuell() As Boolean
 
 		Static paramNamen() As String = {}
 
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class Session
 	''' Klasse is sent as given. The returned object comes straight from the helper without further
 	''' checks here.
 	''' </summary>
-	Public Function CreateObject(ByVal Klasse As String) As Object Implements ISession.CreateObject
+	Public Function CreateObject(ByVal Klasse As String) As Object
 
 		Static paramNamen() As String = {"Klasse"}
 
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Function
 
-	Public Sub BeginTrans() Implements ISession.BeginTrans
+	Public Sub BeginTrans()
 
 		Static paramNamen() As String = {}
 
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub CommitTrans() Implements ISession.CommitTrans
+	Public Sub CommitTrans()
 
 		Static paramNamen() As String = {}
 
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub RollbackTrans() Implements ISession.RollbackTrans
+	Public Sub RollbackTrans()
 
 		Static paramNamen() As String = {}
 
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub ServerBeenden() Implements ISession.ServerBeenden
+	Public Sub ServerBeenden()
 
 		Static paramNamen() As String = {}
 
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub ServerRestarten() Implements ISession.ServerRestarten
+	Public Sub ServerRestarten()
 
 		Static paramNamen() As String = {}
 
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Sub ServerWindowsRestarten() Implements ISession.ServerWindowsRestarten
+	Public Sub ServerWindowsRestarten()
 
 		Static paramNamen() As String = {}
 
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Sub
 
-	Public Function BerechtigungPrüfen(Optional ByVal nMandant As Object = Nothing, Optional ByVal nFunktion As Object = Nothing) As Boolean Implements ISession.BerechtigungPrüfen
+	Public Function BerechtigungPrüfen(Optional ByVal nMandant As Object = Nothing, Optional ByVal nFunktion As Object = Nothing) As Boolean
 
 		Static paramNamen() As String = {"nMandant", "nFunktion"}
 
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class Session
 		End Try
 	End Function
 
-	Public ReadOnly Property BenutzerKennung() As String Implements ISession.BenutzerKennung
+	Public ReadOnly Property BenutzerKennung() As String
 		Get
 
 			Static paramNamen() As String = {}
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property BenutzerNummer() As Integer Implements ISession.BenutzerNummer
+	Public ReadOnly Property BenutzerNummer() As Integer
 		Get
 
 			Static paramNamen() As String = {}
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property BenutzerDrucker() As String Implements ISession.BenutzerDrucker
+	Public ReadOnly Property BenutzerDrucker() As String
 		Get
 
 			Static paramNamen() As String = {}
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property BerechtigungAlleVorsysteme() As Boolean Implements ISession.BerechtigungAlleVorsysteme
+	Public ReadOnly Property BerechtigungAlleVorsysteme() As Boolean
 		Get
 
 			Static paramNamen() As String = {}
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property BerechtigteVorsysteme() As Object Implements ISession.BerechtigteVorsysteme
+	Public ReadOnly Property BerechtigteVorsysteme() As Object
 		Get
 
 			Static paramNamen() As String = {}
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property SessionNummer() As Short Implements ISession.SessionNummer
+	Public ReadOnly Property SessionNummer() As Short
 		Get
 
 			Static paramNamen() As String = {}
@@ -250,7 +250,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property SessionId() As String Implements ISession.SessionId
+	Public ReadOnly Property SessionId() As String
 		Get
 
 			Static paramNamen() As String = {}
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property SperrKennzeichen() As Boolean Implements ISession.SperrKennzeichen
+	Public ReadOnly Property SperrKennzeichen() As Boolean
 		Get
 
 			Static paramNamen() As String = {}
@@ -276,7 +276,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property BerechtigungBenutzerAnzeigen() As Boolean Implements ISession.BerechtigungBenutzerAnzeigen
+	Public ReadOnly Property BerechtigungBenutzerAnzeigen() As Boolean
 		Get
 
 			Static paramNamen() As String = {}

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class Session
     ''' is spelled "Ae" in the remote name, so a rename must change both spellings together, or the
     ''' lookup no longer matches.
     ''' </summary>
-    Public ReadOnly Property BerechtigungBenutzerÄndern As Boolean Implements ISession.BerechtigungBenutzerÄndern
+    Public ReadOnly Property BerechtigungBenutzerÄndern As Boolean
         Get
             ' The remote getters take no arguments, so this is a zero-length array. Static keeps
             ' one empty array per instance instead of allocating one on every read.
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungKrankenhausAnzeigen As Boolean Implements ISession.BerechtigungKrankenhausAnzeigen
+    Public ReadOnly Property BerechtigungKrankenhausAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungKrankenhausÄndern As Boolean Implements ISession.BerechtigungKrankenhausÄndern
+    Public ReadOnly Property BerechtigungKrankenhausÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungKrankenkasseAnzeigen As Boolean Implements ISession.BerechtigungKrankenkasseAnzeigen
+    Public ReadOnly Property BerechtigungKrankenkasseAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungKrankenkasseÄndern As Boolean Implements ISession.BerechtigungKrankenkasseÄndern
+    Public ReadOnly Property BerechtigungKrankenkasseÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungKatalogAnzeigen As Boolean Implements ISession.BerechtigungKatalogAnzeigen
+    Public ReadOnly Property BerechtigungKatalogAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungKatalogÄndern As Boolean Implements ISession.BerechtigungKatalogÄndern
+    Public ReadOnly Property BerechtigungKatalogÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungTerminAnzeigen As Boolean Implements ISession.BerechtigungTerminAnzeigen
+    Public ReadOnly Property BerechtigungTerminAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungTerminÄndern As Boolean Implements ISession.BerechtigungTerminÄndern
+    Public ReadOnly Property BerechtigungTerminÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungServiceAnzeigen As Boolean Implements ISession.BerechtigungServiceAnzeigen
+    Public ReadOnly Property BerechtigungServiceAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property ProzessAnzeige As Boolean Implements ISession.ProzessAnzeige
+    Public ReadOnly Property ProzessAnzeige As Boolean
         Get
             Static args(-1) As String
 
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungServiceÄndern As Boolean Implements ISession.BerechtigungServiceÄndern
+    Public ReadOnly Property BerechtigungServiceÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungNachrichtAnzeigen As Boolean Implements ISession.BerechtigungNachrichtAnzeigen
+    Public ReadOnly Property BerechtigungNachrichtAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungNachrichtÄndern As Boolean Implements ISession.BerechtigungNachrichtÄndern
+    Public ReadOnly Property BerechtigungNachrichtÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungVerfahrenAnzeigen As Boolean Implements ISession.BerechtigungVerfahrenAnzeigen
+    Public ReadOnly Property BerechtigungVerfahrenAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungVerfahrenÄndern As Boolean Implements ISession.BerechtigungVerfahrenÄndern
+    Public ReadOnly Property BerechtigungVerfahrenÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungProtokollAnzeigen As Boolean Implements ISession.BerechtigungProtokollAnzeigen
+    Public ReadOnly Property BerechtigungProtokollAnzeigen As Boolean
         Get
             Static args(-1) As String
 
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungProtokollÄndern As Boolean Implements ISession.BerechtigungProtokollÄndern
+    Public ReadOnly Property BerechtigungProtokollÄndern As Boolean
         Get
             Static args(-1) As String
 
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property BerechtigungMandant As String Implements ISession.BerechtigungMandant
+    Public ReadOnly Property BerechtigungMandant As String
         Get
             Static args(-1) As String
 
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property DefaultGesetzesvorlage As Integer Implements ISession.DefaultGesetzesvorlage
+    Public ReadOnly Property DefaultGesetzesvorlage As Integer
         Get
             Static args(-1) As String
 
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property AnzeigeTyp As Integer Implements ISession.AnzeigeTyp
+    Public ReadOnly Property AnzeigeTyp As Integer
         Get
             Static args(-1) As String
 
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property MenüBelvevik As Boolean Implements ISession.MenüBelvevik
+    Public ReadOnly Property MenüBelvevik As Boolean
         Get
             Static args(-1) As String
 
@@ -293,7 +293,7 @@ Partial Public NotInheritable Class Session
         End Get
     End Property
 
-    Public ReadOnly Property MenüKKSKH As Boolean Implements ISession.MenüKKSKH
+    Public ReadOnly Property MenüKKSKH As Boolean
         Get
             Static args(-1) As String
 

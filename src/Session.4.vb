@@ -12,7 +12,7 @@ Partial Public NotInheritable Class Session
 	''' using CheckRef, then returns the result or rethrows. Apart from the Static name arrays, this
 	''' class holds no state of its own.
 	''' </summary>
-	Public ReadOnly Property MenüEDialog() As Boolean Implements ISession.MenüEDialog
+	Public ReadOnly Property MenüEDialog() As Boolean
 		Get
             ' The server name spells Ü as Ue and carries a get_ prefix. It must match the name the
             ' server expects, not the .NET property name.
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property MenüSediGate() As Boolean Implements ISession.MenüSediGate
+	Public ReadOnly Property MenüSediGate() As Boolean
 		Get
             Const cMethodName As String = "get_MenueSediGate"
             Static vParamNames As String() = {}
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property MenüAnzeige() As Boolean Implements ISession.MenüAnzeige
+	Public ReadOnly Property MenüAnzeige() As Boolean
 		Get
             Const cMethodName As String = "get_MenueAnzeige"
             Static vParamNames As String() = {}
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property ÜberMeldungenInformieren() As Boolean Implements ISession.ÜberMeldungenInformieren
+	Public ReadOnly Property ÜberMeldungenInformieren() As Boolean
 		Get
             ' Ü is written as Ue here as well, so renaming the property does not change this
             ' string.
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property StartModul() As String Implements ISession.StartModul
+	Public ReadOnly Property StartModul() As String
 		Get
             Const cMethodName As String = "get_StartModul"
             Static vParamNames As String() = {}
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property BenutzerName() As String Implements ISession.BenutzerName
+	Public ReadOnly Property BenutzerName() As String
 		Get
             Const cMethodName As String = "get_BenutzerName"
             Static vParamNames As String() = {}
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public Property DialogText() As String Implements ISession.DialogText
+	Public Property DialogText() As String
 		Get
             Const cMethodName As String = "get_DialogText"
             Static vParamNames As String() = {}
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class Session
 		End Set
 	End Property
 
-	Public ReadOnly Property Version() As String Implements ISession.Version
+	Public ReadOnly Property Version() As String
 		Get
             Const cMethodName As String = "get_Version"
             Static vParamNames As String() = {}
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property VersionDatum() As Date Implements ISession.VersionDatum
+	Public ReadOnly Property VersionDatum() As Date
 		Get
             Const cMethodName As String = "get_VersionDatum"
             Static vParamNames As String() = {}
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property EinrichtungsTyp() As String Implements ISession.EinrichtungsTyp
+	Public ReadOnly Property EinrichtungsTyp() As String
 		Get
             Const cMethodName As String = "get_EinrichtungsTyp"
             Static vParamNames As String() = {}
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property Lizenzen() As Object Implements ISession.Lizenzen
+	Public ReadOnly Property Lizenzen() As Object
 		Get
             Const cMethodName As String = "get_Lizenzen"
             Static vParamNames As String() = {}
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public Function IsLizenz(ByVal sLizenz As String, Optional ByVal sIK As Object = Nothing, Optional ByVal bTest As Object = Nothing) As Boolean Implements ISession.IsLizenz
+	Public Function IsLizenz(ByVal sLizenz As String, Optional ByVal sIK As Object = Nothing, Optional ByVal bTest As Object = Nothing) As Boolean
         Const cMethodName As String = "IsLizenz"
         ' These names must stay in the same order as the arguments passed on. Reordering only one
         ' side pairs values with the wrong names. sIK and bTest default to Nothing and are passed
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class Session
 	''' This is the Default member, so a caller may write session(sIK, bTest, vGesetzesVorlage)
 	''' without naming the property. A Default property has to take parameters, which this one does.
 	''' </summary>
-	Default Public ReadOnly Property IsIKLizenz(ByVal sIK As String, ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean Implements ISession.IsIKLizenz
+	Default Public ReadOnly Property IsIKLizenz(ByVal sIK As String, ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean
 		Get
             Const cMethodName As String = "get_IsIKLizenz"
             Static vParamNames As String() = {"sIK", "bTest", "vGesetzesVorlage"}
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class Session
 		End Get
 	End Property
 
-	Public ReadOnly Property IsGVLizenz(ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean Implements ISession.IsGVLizenz
+	Public ReadOnly Property IsGVLizenz(ByVal bTest As Boolean, ByVal vGesetzesVorlage As Object) As Boolean
 		Get
             Const cMethodName As String = "get_IsGVLizenz"
             Static vParamNames As String() = {"bTest", "vGesetzesVorlage"}
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class Session
 	''' nNummer is declared Object and reaches the server without conversion here. The result also
 	''' comes back as Object, so its shape is whatever the server returns.
 	''' </summary>
-	Public Function dbGesetzesVorlage(ByVal nNummer As Object) As Object Implements ISession.dbGesetzesVorlage
+	Public Function dbGesetzesVorlage(ByVal nNummer As Object) As Object
 		Const cMethodName As String = "dbGesetzesVorlage"
         Static vParamNames As String() = {"nNummer"}
         Try
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class Session
         End Try
 	End Function
 
-	Public Function dbPrüfverfahren(ByVal nNummer As Object) As Object Implements ISession.dbPrüfverfahren
+	Public Function dbPrüfverfahren(ByVal nNummer As Object) As Object
 		' The server name uses Pruef rather than Prüf, so it differs from the .NET method name.
 		Const cMethodName As String = "dbPruefverfahren"
         Static vParamNames As String() = {"nNummer"}
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class Session
         End Try
 	End Function
 
-	Public Function dbNachrichtenGruppenTyp(ByVal nNummer As Object) As Object Implements ISession.dbNachrichtenGruppenTyp
+	Public Function dbNachrichtenGruppenTyp(ByVal nNummer As Object) As Object
         Const cMethodName As String = "dbNachrichtenGruppenTyp"
         Static vParamNames As String() = {"nNummer"}
         Try
@@ -243,7 +243,7 @@ Partial Public NotInheritable Class Session
         End Try
 	End Function
 
-	Public Function dbNachrichtenGruppenTypZuordnung(ByVal nNummer As Object) As Object Implements ISession.dbNachrichtenGruppenTypZuordnung
+	Public Function dbNachrichtenGruppenTypZuordnung(ByVal nNummer As Object) As Object
         Const cMethodName As String = "dbNachrichtenGruppenTypZuordnung"
         Static vParamNames As String() = {"nNummer"}
         Try
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class Session
         End Try
 	End Function
 
-	Public Function dbNachrichtenTyp(ByVal nNummer As Object) As Object Implements ISession.dbNachrichtenTyp
+	Public Function dbNachrichtenTyp(ByVal nNummer As Object) As Object
         Const cMethodName As String = "dbNachrichtenTyp"
         Static vParamNames As String() = {"nNummer"}
         Try
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class Session
         End Try
 	End Function
 
-	Public Function dbNachrichtenTypVariante(ByVal nNummer As Object) As Object Implements ISession.dbNachrichtenTypVariante
+	Public Function dbNachrichtenTypVariante(ByVal nNummer As Object) As Object
         Const cMethodName As String = "dbNachrichtenTypVariante"
         Static vParamNames As String() = {"nNummer"}
         Try
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class Session
         End Try
 	End Function
 
-	Public Function dbNachrichtenTypVariantenVorgabe(ByVal nNummer As Object) As Object Implements ISession.dbNachrichtenTypVariantenVorgabe
+	Public Function dbNachrichtenTypVariantenVorgabe(ByVal nNummer As Object) As Object
         Const cMethodName As String = "dbNachrichtenTypVariantenVorgabe"
         Static vParamNames As String() = {"nNummer"}
         Try

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class Session
   ''' Each lookup below passes its argument unchanged to the server method of the same name. The
   ''' untyped parameter is Object, so a COM caller may pass any Variant.
   ''' </summary>
-  Function dbNachrichtenTypZuordnung(nNummer) Implements ISession.dbNachrichtenTypZuordnung
+  Function dbNachrichtenTypZuordnung(nNummer)
     ' Static locals are built once per method and reused on every call. Keep the names in the same
     ' order as the arguments passed after them.
     Static asNamen As String() = New String() {"nNummer"}
@@ -21,7 +21,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbReferenzFeldTyp(nNummer) Implements ISession.dbReferenzFeldTyp
+  Function dbReferenzFeldTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbReferenzFeldTyp", asNamen, nNummer)
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbReferenzObjektTyp(nNummer) Implements ISession.dbReferenzObjektTyp
+  Function dbReferenzObjektTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbReferenzObjektTyp", asNamen, nNummer)
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbRegelnFachverfahren(nNummer) Implements ISession.dbRegelnFachverfahren
+  Function dbRegelnFachverfahren(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbRegelnFachverfahren", asNamen, nNummer)
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentGruppenTyp(nNummer) Implements ISession.dbSegmentGruppenTyp
+  Function dbSegmentGruppenTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentGruppenTyp", asNamen, nNummer)
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentGruppenTypVariante(nNummer) Implements ISession.dbSegmentGruppenTypVariante
+  Function dbSegmentGruppenTypVariante(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentGruppenTypVariante", asNamen, nNummer)
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentGruppenTypVariantenVorgabe(nNummer) Implements ISession.dbSegmentGruppenTypVariantenVorgabe
+  Function dbSegmentGruppenTypVariantenVorgabe(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentGruppenTypVariantenVorgabe", asNamen, nNummer)
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentGruppenTypZuordnung(nNummer) Implements ISession.dbSegmentGruppenTypZuordnung
+  Function dbSegmentGruppenTypZuordnung(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentGruppenTypZuordnung", asNamen, nNummer)
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentTyp(nNummer) Implements ISession.dbSegmentTyp
+  Function dbSegmentTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentTyp", asNamen, nNummer)
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentTypVariante(nNummer) Implements ISession.dbSegmentTypVariante
+  Function dbSegmentTypVariante(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentTypVariante", asNamen, nNummer)
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentTypVariantenVorgabe(nNummer) Implements ISession.dbSegmentTypVariantenVorgabe
+  Function dbSegmentTypVariantenVorgabe(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentTypVariantenVorgabe", asNamen, nNummer)
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class Session
   ''' This is the only lookup keyed by a segment type variant rather than by nNummer. The remote
   ''' argument name must stay "vSegmentTypVariante".
   ''' </summary>
-  Function dbSegmentFelder(vSegmentTypVariante) Implements ISession.dbSegmentFelder
+  Function dbSegmentFelder(vSegmentTypVariante)
     Static asNamen As String() = New String() {"vSegmentTypVariante"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentFelder", asNamen, vSegmentTypVariante)
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentFeldTyp(nNummer) Implements ISession.dbSegmentFeldTyp
+  Function dbSegmentFeldTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentFeldTyp", asNamen, nNummer)
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbSegmentFeldTypZuordnung(nNummer) Implements ISession.dbSegmentFeldTypZuordnung
+  Function dbSegmentFeldTypZuordnung(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbSegmentFeldTypZuordnung", asNamen, nNummer)
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbVersandEinheitsTyp(nNummer) Implements ISession.dbVersandEinheitsTyp
+  Function dbVersandEinheitsTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbVersandEinheitsTyp", asNamen, nNummer)
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbVerfahrensKennung(nNummer) Implements ISession.dbVerfahrensKennung
+  Function dbVerfahrensKennung(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbVerfahrensKennung", asNamen, nNummer)
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbVerfahrenTyp(nNummer) Implements ISession.dbVerfahrenTyp
+  Function dbVerfahrenTyp(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbVerfahrenTyp", asNamen, nNummer)
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbBenutzer(nNummer) Implements ISession.dbBenutzer
+  Function dbBenutzer(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbBenutzer", asNamen, nNummer)
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Function
-  Function dbModul(nNummer) Implements ISession.dbModul
+  Function dbModul(nNummer)
     Static asNamen As String() = New String() {"nNummer"}
     Try
       Return ClntOrbHelper.fnv_vv(CheckRef(), "dbModul", asNamen, nNummer)
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class Session
   ''' Unlike the lookups above, this parameter is typed String, so a COM caller's Variant is
   ''' converted to a string before the call.
   ''' </summary>
-  Function StrukturTabellenListe(sStrukturTabelle As String) Implements ISession.StrukturTabellenListe
+  Function StrukturTabellenListe(sStrukturTabelle As String)
     Static asNamen As String() = New String() {"sStrukturTabelle"}
     Try
       Return ClntOrbHelper.fnv_vs(CheckRef(), "StrukturTabellenListe", asNamen, sStrukturTabelle)
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class Session
   ''' Both arguments are optional. An omitted one reaches the server as Nothing, not as an empty
   ''' string or zero.
   ''' </summary>
-  Sub StrukturTabellenErneutLaden(Optional sStrukturTabelle = Nothing, Optional lNummer = Nothing) Implements ISession.StrukturTabellenErneutLaden
+  Sub StrukturTabellenErneutLaden(Optional sStrukturTabelle = Nothing, Optional lNummer = Nothing)
     ' There are two names because both arguments are always sent, even when omitted.
     Static asNamen As String() = New String() {"sStrukturTabelle", "lNummer"}
     Try
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class Session
       Throw New COMException(e.p_description, -2146828288 + e.number)
     End Try
   End Sub
-  Function NutzerBereich() As String Implements ISession.NutzerBereich
+  Function NutzerBereich() As String
     ' This is a zero-length array, not Nothing, because the server method takes no arguments.
     Static asNamen As String() = New String(-1) {}
     Try

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class Session
     ''' rethrow server errors as COMException. NutzArt takes no arguments, so its name list is
     ''' empty.
     ''' </summary>
-    Public Function NutzArt() As String Implements ISession.NutzArt
+    Public Function NutzArt() As String
         ' Static builds the array once and shares it across all calls and instances, so it must
         ' never be changed after creation.
         Static arg__() As String = {}
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function ProduktArt() As String Implements ISession.ProduktArt
+    Public Function ProduktArt() As String
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fns_(CheckRef, "ProduktArt", arg__)
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function ProduktKennung() As String Implements ISession.ProduktKennung
+    Public Function ProduktKennung() As String
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fns_(CheckRef, "ProduktKennung", arg__)
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class Session
                                        ByVal sBenutzer As String, ByVal sMeldung As String, _
                                        Optional ByVal dZeitpunkt As Object = Nothing _
     ) _
-        As Boolean Implements ISession.ProtokollSchreiben
+        As Boolean
         ' These names line up one to one with the seven values passed below. dZeitpunkt is an
         ' Object so that it can be left out.
         Static arg__() As String = {"sTyp", "nCode", "nObjektTyp", "nObjektNummer", _
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DBHinweise() As Object Implements ISession.DBHinweise
+    Public Function DBHinweise() As Object
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fnv_(CheckRef, "DBHinweise", arg__)
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DBDebug(ByVal Modus As Object) As Object Implements ISession.DBDebug
+    Public Function DBDebug(ByVal Modus As Object) As Object
         Static arg__() As String = {"Modus"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef, "DBDebug", arg__, Modus)
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function PrinterListeServer() As Object Implements ISession.PrinterListeServer
+    Public Function PrinterListeServer() As Object
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fnv_(CheckRef, "PrinterListeServer", arg__)
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function IKInfo(ByVal IKen As Object) As Object Implements ISession.IKInfo
+    Public Function IKInfo(ByVal IKen As Object) As Object
         Static arg__() As String = {"IKen"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef, "IKInfo", arg__, IKen)
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public ReadOnly Property JobinDir() As String Implements ISession.JobinDir
+    Public ReadOnly Property JobinDir() As String
         Get
             ' Static inside a getter is still one array for the whole class, shared by every
             ' instance and call.
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class Session
                              Optional ByVal Verfahren As Object = Nothing, _
                              Optional ByRef MandantenIK As Object = Nothing _
     ) _
-        As Object Implements ISession.Einlesen
+        As Object
         ' The name list must keep the same order and count as the values passed after it,
         ' including ExistPrüfen spelled with its umlaut. Omitted optionals are still passed as
         ' Nothing, so every name is always sent.
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class Session
             Throw New COMException(p_ex.p_description, &H800A0000 + p_ex.number)
         End Try
     End Function
-    Public Function AbholListe(Optional ByVal Bereich As Object = Nothing) As Object Implements ISession.AbholListe
+    Public Function AbholListe(Optional ByVal Bereich As Object = Nothing) As Object
         Static arg__() As String = {"Bereich"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef, "AbholListe", arg__, Bereich)
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class Session
     ''' AuftragsDatei is ByRef, so a value written to it during the call is returned to the caller.
     ''' </summary>
     Public Function DateiAbholen(ByVal Nummer As String, ByVal Name As String, _
-                                 Optional ByRef AuftragsDatei As Object = Nothing) As String Implements ISession.DateiAbholen
+                                 Optional ByRef AuftragsDatei As Object = Nothing) As String
         Static arg__() As String = {"Nummer", "Name", "AuftragsDatei"}
         Try
             ' Nummer and Name go first and AuftragsDatei last, matching the name list above.
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function FallInfo(ByVal sIKKH As String, ByVal vFallNrKH As Object, Optional ByVal dVon As Object = Nothing) As Object Implements ISession.FallInfo
+    Public Function FallInfo(ByVal sIKKH As String, ByVal vFallNrKH As Object, Optional ByVal dVon As Object = Nothing) As Object
         Static arg__() As String = {"sIKKH", "vFallNrKH", "dVon"}
         Try
             Return ClntOrbHelper.fnv_vsvvvv(CheckRef, "FallInfo", arg__, sIKKH, vFallNrKH, _
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function GetStati(ByVal vDOKIDs As Object) As Object Implements ISession.GetStati
+    Public Function GetStati(ByVal vDOKIDs As Object) As Object
         Static arg__() As String = {"vDOKIDs"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef, "GetStati", arg__, vDOKIDs)
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function ModulListe() As Object Implements ISession.ModulListe
+    Public Function ModulListe() As Object
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fnv_(CheckRef, "ModulListe", arg__)
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class Session
     ''' This member returns nothing, so it uses prc_ instead of a function helper. Failures still
     ''' arrive only as exceptions.
     ''' </summary>
-    Public Sub PatchLevelAktualisieren() Implements ISession.PatchLevelAktualisieren
+    Public Sub PatchLevelAktualisieren()
         Static arg__() As String = {}
         Try
             ClntOrbHelper.prc_(CheckRef, "PatchLevelAktualisieren", arg__)
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Sub
 
-    Public Function PatchLevelErmitteln() As String Implements ISession.PatchLevelErmitteln
+    Public Function PatchLevelErmitteln() As String
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fns_(CheckRef, "PatchLevelErmitteln", arg__)
@@ -243,7 +243,7 @@ Partial Public NotInheritable Class Session
     ''' Like PatchLevelAktualisieren, this returns nothing. The only way to detect a failure is the
     ''' COMException.
     ''' </summary>
-    Public Sub LizenzErmitteln() Implements ISession.LizenzErmitteln
+    Public Sub LizenzErmitteln()
         Static arg__() As String = {}
         Try
             ClntOrbHelper.prc_(CheckRef, "LizenzErmitteln", arg__)
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Sub
 
-    Public Function TabellenFelder(ByVal TabellenName As String) As Object Implements ISession.TabellenFelder
+    Public Function TabellenFelder(ByVal TabellenName As String) As Object
         Static arg__() As String = {"TabellenName"}
         Try
             Return ClntOrbHelper.fnv_vs(CheckRef, "TabellenFelder", arg__, TabellenName)
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function GetDBMS() As String Implements ISession.GetDBMS
+    Public Function GetDBMS() As String
         Static arg__() As String = {}
         Try
             Return ClntOrbHelper.fns_(CheckRef, "GetDBMS", arg__)
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function Verzeichnis(ByVal sKennung As String, Optional ByVal sPfad As Object = Nothing) As Object Implements ISession.Verzeichnis
+    Public Function Verzeichnis(ByVal sKennung As String, Optional ByVal sPfad As Object = Nothing) As Object
         Static arg__() As String = {"sKennung", "sPfad"}
         Try
             ' Unlike the other members, this uses fno_vsvv. sPfad is passed as Nothing when the

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class Session
     Implements ISession
 
 
-    Public Function InfoListenAnzeigen() As Boolean Implements ISession.InfoListenAnzeigen
+    Public Function InfoListenAnzeigen() As Boolean
         ' Static keeps one array per Session instance, built on the first call, and VB.NET locks
         ' that first initialization against concurrent callers. An empty array goes with a call
         ' that passes no arguments after sFuncs.
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function AnzeigeAMD() As Boolean Implements ISession.AnzeigeAMD
+    Public Function AnzeigeAMD() As Boolean
         Static sFuncs() As String = {}
         Try
             Return ClntOrbHelper.fnb_(CheckRef, "AnzeigeAMD", sFuncs)
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function EinstellungLesen(Kennung As String, Referenz1 As Object, Referenz2 As Object) As Object Implements ISession.EinstellungLesen
+    Public Function EinstellungLesen(Kennung As String, Referenz1 As Object, Referenz2 As Object) As Object
         ' The names follow the order of the arguments passed after sFuncs, so add, remove or
         ' reorder both together.
         Static sFuncs() As String = {"Kennung", "Referenz1", "Referenz2"}
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function Einstellungen(Kennung As String) As Object Implements ISession.Einstellungen
+    Public Function Einstellungen(Kennung As String) As Object
         Static sFuncs() As String = {"Kennung"}
         Try
             Return ClntOrbHelper.fnv_vs(CheckRef, "Einstellungen", sFuncs, Kennung)
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function EinstellungsReferenzen1(Kennung As String) As Object Implements ISession.EinstellungsReferenzen1
+    Public Function EinstellungsReferenzen1(Kennung As String) As Object
         Static sFuncs() As String = {"Kennung"}
         Try
             Return ClntOrbHelper.fnv_vs(CheckRef, "EinstellungsReferenzen1", sFuncs, Kennung)
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function EinstellungsReferenzen2(Kennung As String) As Object Implements ISession.EinstellungsReferenzen2
+    Public Function EinstellungsReferenzen2(Kennung As String) As Object
         Static sFuncs() As String = {"Kennung"}
         Try
             Return ClntOrbHelper.fnv_vs(CheckRef, "EinstellungsReferenzen2", sFuncs, Kennung)
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Property BenutzerEinstellung(sExeName As String) As Object Implements ISession.BenutzerEinstellung
+    Public Property BenutzerEinstellung(sExeName As String) As Object
 
         Get
             Static sFuncs() As String = {"sExeName"}
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class Session
     ''' An omitted BerichtNummer is forwarded as Nothing. DatumVon and DatumBis are passed as given,
     ''' with no check of their order here.
     ''' </summary>
-    Public Function DALEBerichtStatus(IKMandant As String, DatumVon As Date, DatumBis As Date, Optional BerichtNummer As Object = Nothing) As Object Implements ISession.DALEBerichtStatus
+    Public Function DALEBerichtStatus(IKMandant As String, DatumVon As Date, DatumBis As Date, Optional BerichtNummer As Object = Nothing) As Object
         Static sFuncs() As String = {"IKMandant", "DatumVon", "DatumBis", "BerichtNummer"}
         Try
             Return ClntOrbHelper.fnv_vsvdvdvv(CheckRef, "DALEBerichtStatus", sFuncs, IKMandant, DatumVon, DatumBis, BerichtNummer)
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function KatalogListe(Kataloge As Object) As Object Implements ISession.KatalogListe
+    Public Function KatalogListe(Kataloge As Object) As Object
         Static sFuncs() As String = {"Kataloge"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef, "KatalogListe", sFuncs, Kataloge)
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class Session
     '
     ' Eine Liste von Keys alphabetisch geordnet zurückgeben
     '
-    Public Function SchluesselListe(Schluessel As Object) As Object Implements ISession.SchluesselListe
+    Public Function SchluesselListe(Schluessel As Object) As Object
         Static sFuncs() As String = {"Schluessel"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef, "SchluesselListe", sFuncs, Schluessel)
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class Session
     ' Ende der Modifikationen 16.03.2011
     ' ------------------------------------------------------------------------------------------
 
-    Public Function SessionsAktiv() As Object Implements ISession.SessionsAktiv
+    Public Function SessionsAktiv() As Object
         Static sFuncs() As String = {}
         Try
             Return ClntOrbHelper.fnv_(CheckRef, "SessionsAktiv", sFuncs)
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DokumentAusgabeStarten(sTyp As String, vNummern As Object) As Integer Implements ISession.DokumentAusgabeStarten
+    Public Function DokumentAusgabeStarten(sTyp As String, vNummern As Object) As Integer
         Static sFuncs() As String = {"sTyp", "vNummern"}
         Try
             Return ClntOrbHelper.fnl_vsvv(CheckRef, "DokumentAusgabeStarten", sFuncs, sTyp, vNummern)
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DokumentAusgabeStatus(iAuftragsID As Integer) As String Implements ISession.DokumentAusgabeStatus
+    Public Function DokumentAusgabeStatus(iAuftragsID As Integer) As String
         Static sFuncs() As String = {"iAuftragsID"}
         Try
             Return ClntOrbHelper.fns_vl(CheckRef, "DokumentAusgabeStatus", sFuncs, iAuftragsID)
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DokumentAusgabeAuslesen(iAuftragsID As Integer) As Object Implements ISession.DokumentAusgabeAuslesen
+    Public Function DokumentAusgabeAuslesen(iAuftragsID As Integer) As Object
         Static sFuncs() As String = {"iAuftragsID"}
         Try
             Return ClntOrbHelper.fnv_vl(CheckRef, "DokumentAusgabeAuslesen", sFuncs, iAuftragsID)
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DokumentAusgabeAbbrechen(iAuftragsID As Integer) As Boolean Implements ISession.DokumentAusgabeAbbrechen
+    Public Function DokumentAusgabeAbbrechen(iAuftragsID As Integer) As Boolean
         Static sFuncs() As String = {"iAuftragsID"}
         Try
             Return ClntOrbHelper.fnb_vl(CheckRef, "DokumentAusgabeAbbrechen", sFuncs, iAuftragsID)
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DokumentAusgabeInfo(iAuftragsID As Integer) As String Implements ISession.DokumentAusgabeInfo
+    Public Function DokumentAusgabeInfo(iAuftragsID As Integer) As String
         Static sFuncs() As String = {"iAuftragsID"}
         Try
             Return ClntOrbHelper.fns_vl(CheckRef, "DokumentAusgabeInfo", sFuncs, iAuftragsID)
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class Session
         End Try
     End Function
 
-    Public Function DokumentAusgabeAktiveAuftragsID() As Integer Implements ISession.DokumentAusgabeAktiveAuftragsID
+    Public Function DokumentAusgabeAktiveAuftragsID() As Integer
         Static sFuncs() As String = {}
         Try
             Return ClntOrbHelper.fnl_(CheckRef, "DokumentAusgabeAktiveAuftragsID", sFuncs)

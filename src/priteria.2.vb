@@ -88,17 +88,17 @@ Public Class CorbaClient
     End SyncLock
   End Sub
 
-  Private Declare Auto Function GetPrivateProfileString Lib "kernel32.dll" (section As String,
-                                                                            key As String,
-                                                                            defaultValue As String,
+  Private Declare Auto Function GetPrivateProfileString Lib "kernel32.dll" (<MarshalAs(UnmanagedType.LPTStr)> section As String,
+                                                                            <MarshalAs(UnmanagedType.LPTStr)> key As String,
+                                                                            <MarshalAs(UnmanagedType.LPTStr)> defaultValue As String,
                                                                             bytes() As Byte,
                                                                             size As Integer,
-                                                                            filePath As String) As Integer
+                                                                            <MarshalAs(UnmanagedType.LPTStr)> filePath As String) As Integer
 
-  Private Declare Auto Function WritePrivateProfileString Lib "kernel32.dll" (section As String,
-                                                                              key As String,
-                                                                              val As String,
-                                                                              filePath As String) As Integer
+  Private Declare Auto Function WritePrivateProfileString Lib "kernel32.dll" (<MarshalAs(UnmanagedType.LPTStr)> section As String,
+                                                                              <MarshalAs(UnmanagedType.LPTStr)> key As String,
+                                                                              <MarshalAs(UnmanagedType.LPTStr)> val As String,
+                                                                              <MarshalAs(UnmanagedType.LPTStr)> filePath As String) As Integer
 
   ''' <summary>
   ''' Reads an ini value of any length through the Unicode API. The returned character count is
