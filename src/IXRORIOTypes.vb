@@ -107,7 +107,7 @@ Public Class PCSVBVariantSeq
             Throw New IDB.Orb.MarshalException(1, 1, arrLen & " > " & _seqBnd)
         End If
         _seqIsDim = False
-        For i = 0 To _seqLen - 1
+        For i = 0 To arrLen - 1
             Length = i + 1
             If oIn.readSeqEnd() Then
                 Exit For
@@ -254,7 +254,7 @@ Public Class PCSVBVariantSeqSeq
             Throw New IDB.Orb.MarshalException(1, 1, arrLen & " > " & _seqBnd)
         End If
         _seqIsDim = False
-        For i = 0 To _seqLen - 1
+        For i = 0 To arrLen - 1
             Length = i + 1
             If oIn.readSeqEnd() Then
                 Exit For

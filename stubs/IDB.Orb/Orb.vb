@@ -75,6 +75,7 @@ Public Class OrbImpl
     ''' gives back the reference it was made from.
     ''' </summary>
     Public Function stringToObject(sRef As String) As OrbObjRef
+        Trace("stringToObject " & sRef)
         If sRef.StartsWith("corbaloc:", StringComparison.OrdinalIgnoreCase) Then
             Dim iAt As Integer = sRef.IndexOf("@"c)
             Dim iSlash As Integer = sRef.IndexOf("/"c, iAt + 1)

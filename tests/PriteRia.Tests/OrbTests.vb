@@ -35,10 +35,10 @@ Public Class OrbTests
     Private Shared Sub Gleich(erwartet As Object, wert As Object)
         If TypeOf erwartet Is PCSObject Then
             Assert.Equal(erwartet.StringRef, wert.StringRef)
-        ElseIf erwartet IsNot Nothing Then
-            Assert.IsType(erwartet.GetType(), wert)
+            Return
         End If
-        If Not TypeOf erwartet Is PCSObject Then Assert.Equal(erwartet, wert)
+        If erwartet IsNot Nothing Then Assert.IsType(erwartet.GetType(), wert)
+        Assert.Equal(erwartet, wert)
     End Sub
 
     <Theory, MemberData(NameOf(Werte))>
@@ -99,6 +99,7 @@ Public Class OrbTests
     Public Sub TraceFileGetsInitWithProxiesRequestsAndErrors()
         Dim traceDir = Path.Combine(Path.GetTempPath(), "CorbaTrace")
         File.WriteAllText(Path.Combine(Dir, "belveVik.ini"), "[HTTP]" & vbCrLf & "proxy1=host:8080" & vbCrLf)
+        Dim vorher = Directory.Exists(traceDir)
         Directory.CreateDirectory(traceDir)
         Try
             Connect("HTTP")
@@ -107,7 +108,7 @@ Public Class OrbTests
             Assert.Matches("init .*http=True.*proxy1:host:8080(?s).*request SessionFactory NewSession.*request \S+ CreateObject.*error", t)
         Finally
             Call New CorbaClient().Disconnect()
-            Directory.Delete(traceDir, True)
+            If Not vorher Then Directory.Delete(traceDir, True)
             File.Delete(Path.Combine(Dir, "belveVik.ini"))
         End Try
     End Sub
