@@ -101,8 +101,9 @@ Public Class CBUnionMember
     Public p_type As TypeCode
 End Class
 
-Public Class CBStructMemberSeq
-    Private _items As CBStructMember() = {}
+''' <summary>A sequence of T whose Length can be set, indexed from 0.</summary>
+Public Class Seq(Of T)
+    Private _items As T() = {}
 
     Public Property Length As Integer
         Get
@@ -113,58 +114,23 @@ Public Class CBStructMemberSeq
         End Set
     End Property
 
-    Default Public Property Item(index As Integer) As CBStructMember
+    Default Public Property Item(index As Integer) As T
         Get
             Return _items(index)
         End Get
-        Set(value As CBStructMember)
+        Set(value As T)
             _items(index) = value
         End Set
     End Property
 End Class
 
-Public Class CBUnionMemberSeq
-    Private _items As CBUnionMember() = {}
-
-    Public Property Length As Integer
-        Get
-            Return _items.Length
-        End Get
-        Set(value As Integer)
-            ReDim Preserve _items(value - 1)
-        End Set
-    End Property
-
-    Default Public Property Item(index As Integer) As CBUnionMember
-        Get
-            Return _items(index)
-        End Get
-        Set(value As CBUnionMember)
-            _items(index) = value
-        End Set
-    End Property
+Public Class CBStructMemberSeq : Inherits Seq(Of CBStructMember)
 End Class
 
-Public Class StringSeq
-    Private _items As String() = {}
+Public Class CBUnionMemberSeq : Inherits Seq(Of CBUnionMember)
+End Class
 
-    Public Property Length As Integer
-        Get
-            Return _items.Length
-        End Get
-        Set(value As Integer)
-            ReDim Preserve _items(value - 1)
-        End Set
-    End Property
-
-    Default Public Property Item(index As Integer) As String
-        Get
-            Return _items(index)
-        End Get
-        Set(value As String)
-            _items(index) = value
-        End Set
-    End Property
+Public Class StringSeq : Inherits Seq(Of String)
 End Class
 
 ''' <summary>
