@@ -14,10 +14,10 @@ Public Interface ILeistungsKatalog302
     ''' VARIANTs.
     ''' </summary>
     <DispId(1610743808)>
-    Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     
     <DispId(1610743809)>
-    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
     
     <DispId(1610743810)>
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -34,20 +34,20 @@ Public Interface ILeistungsKatalog302
     ''' VARIANT.
     ''' </summary>
     <DispId(1610743813)>
-    Sub LeistungsKatalog302Lesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef nNummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sKennung As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sTyp As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lAnzahl As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lUhrzeitVon As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lUhrzeitBis As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lBetrag As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef bIsMwSt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sDatumLE As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZusatz As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sTypLeistungserbringer As Object)
+    Sub LeistungsKatalog302Lesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sKennung As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sTyp As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef lAnzahl As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef lUhrzeitVon As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef lUhrzeitBis As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef lBetrag As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef bIsMwSt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sDatumLE As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZusatz As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sTypLeistungserbringer As Object = Nothing)
     
     ''' <summary>
     ''' This uses the same by-reference VARIANT pattern as the read call, here for the time and user
     ''' of creation and of the last change.
     ''' </summary>
     <DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZeitHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZeitModifiziert As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitModifiziert As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerModifiziert As Object = Nothing)
     
     ''' <summary>
     ''' Unlike the read call, this takes no number, and Nummer is read-only on this interface.
     ''' </summary>
     <DispId(1610743815)>
-    Sub LeistungsKatalog302Schreiben(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sKennung As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sTyp As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal lAnzahl As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal lUhrzeitVon As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal lUhrzeitBis As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal lBetrag As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bIsMwSt As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sDatumLE As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sZusatz As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sTypLeistungserbringer As Object)
+    Sub LeistungsKatalog302Schreiben(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sKennung As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sTyp As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal lAnzahl As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal lUhrzeitVon As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal lUhrzeitBis As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal lBetrag As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bIsMwSt As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sDatumLE As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sZusatz As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sTypLeistungserbringer As Object = Nothing)
     <DispId(1610743816)>
     ReadOnly Property Nummer As Integer
     <DispId(1610743817)>
@@ -107,7 +107,7 @@ Public Interface ILeistungsKatalog302
     ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
     
     <DispId(1610743846)>
-    Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     
     <DispId(1610743847)>
     Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
@@ -120,7 +120,7 @@ Public Interface ILeistungsKatalog302
     ''' value, not as an empty string or False.
     ''' </summary>
     <DispId(1610743849)>
-    Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
     
     <DispId(1610743850)>
     Sub CloseRecordSet()
@@ -132,18 +132,13 @@ Public Interface ILeistungsKatalog302
     Function ObjektSchreibFelderAnzahl() As Integer
     
     ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId because they are the write and read halves
-    ''' of one indexed member, exposed here as methods. For that reason the next id skips one. Keep
-    ''' the pair together and in this order.
+    ''' RecordSet is one indexed read-write property. For that reason the next id skips one.
     ''' </summary>
     <DispId(1610743853)>
-    Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> ByVal __MIDL__ILeistungsKatalog3020038 As Object)
-    
-    <DispId(1610743853)>
-    Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
     
     <DispId(1610743855)>
-    Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743856)>
     ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
     
@@ -194,7 +189,7 @@ Public Interface ILeistungsKatalog302
     Sub Edit()
     
     <DispId(1610743876)>
-    Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal nNummer As Object)
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
     
     <DispId(1610743877)>
     Sub Update()
@@ -203,19 +198,19 @@ Public Interface ILeistungsKatalog302
     Sub Delete()
     
     <DispId(1610743879)>
-    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <DispId(1610743880)>
-    Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <DispId(1610743881)>
-    Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <DispId(1610743882)>
-    Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <DispId(1610743883)>
-    Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <DispId(1610743884)>
     Sub Requery(<[In]> ByVal nZeilen As Integer)

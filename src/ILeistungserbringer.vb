@@ -11,12 +11,12 @@ Public Interface ILeistungserbringer
     '-----------------------------------------------------------------
     ' Allgemeine Funktionen zur Herstellung der Objekt Architektur
     '-----------------------------------------------------------------
-    <DispId(1610743808)> Function Export(<[Optional]> isStruktur As Object) As Object
+    <DispId(1610743808)> Function Export(Optional isStruktur As Object = Nothing) As Object
     ''' <summary>
     ''' Both parameters are untyped Object, so whatever is passed goes through to the component
     ''' as a variant without any check on the .NET side.
     ''' </summary>
-    <DispId(1610743809)> Sub Import(vVorgabe As Object, <[Optional]> vDummy As Object)
+    <DispId(1610743809)> Sub Import(vVorgabe As Object, Optional vDummy As Object = Nothing)
 
     '-----------------------------------------------------------------
     ' Objektspezifische Kopfliste
@@ -28,46 +28,46 @@ Public Interface ILeistungserbringer
     '-----------------------------------------------------------------
     ' Objektspezifische Leseroutinen, Komfortbereich
     '-----------------------------------------------------------------
-    <DispId(1610743813)> Sub LeistungserbringerLesen(<[Optional]> ByRef nNummer As Object, <[Optional]> ByRef sIK As Object, <[Optional]> ByRef sName As Object,
-                            <[Optional]> ByRef sStraße As Object, <[Optional]> ByRef sPLZ As Object, <[Optional]> ByRef sOrt As Object,
-                            <[Optional]> ByRef sTelefon As Object, <[Optional]> ByRef sHinweis As Object, <[Optional]> ByRef vAnsprechpartner As Object,
-                            <[Optional]> ByRef lKrankenhausNr As Object, <[Optional]> ByRef vNachrichtenFilter As Object, <[Optional]> ByRef sAbrechnungsCode As Object,
-                            <[Optional]> ByRef sTarifKennzeichen As Object, <[Optional]> ByRef sRechnungsArt As Object, <[Optional]> ByRef sAbrechnungsCode105 As Object, <[Optional]> ByRef sTarifKennzeichen105 As Object,
-                            <[Optional]> ByRef sRechnungsArt105 As Object, <[Optional]> ByRef vZertifikat As Object, <[Optional]> ByRef vBindungen As Object, <[Optional]> ByRef vVerschlüsselung As Object,
-                            <[Optional]> ByRef vLEAbrSchlüssel As Object, <[Optional]> ByRef dMonatErsteAbrechnung As Object, <[Optional]> ByRef bIsVerdichtung302 As Object, <[Optional]> ByRef bAbrechnungsCodeÜberschreiben As Object,
-                            <[Optional]> ByRef bAbrechnungsCodeÜberschreiben105 As Object,
-                            <[Optional]> ByRef bAbrechnungsCodeÜberschreiben300 As Object, <[Optional]> ByRef sUmsatzsteuernummer As Object, <[Optional]> ByRef bUmsatzsteuerBefreit As Object,
-                            <[Optional]> ByRef vSkontoTabelle As Object, <[Optional]> ByRef sUmsatzsteuernummer105 As Object, <[Optional]> ByRef bUmsatzsteuerBefreit105 As Object, <[Optional]> ByRef vSkontoTabelle105 As Object,
-                            <[Optional]> ByRef sUmsatzsteuernummer300 As Object, <[Optional]> ByRef bUmsatzsteuerBefreit300 As Object, <[Optional]> ByRef vSkontoTabelle300 As Object,
-                            <[Optional]> ByRef sBundesland As Object, <[Optional]> ByRef sKVBezirk As Object, <[Optional]> ByRef sAbrechnungsCode300 As Object, <[Optional]> ByRef sTarifKennzeichen300 As Object,
-                            <[Optional]> ByRef sRechnungsArt300 As Object, <[Optional]> ByRef HinweisText As Object, <[Optional]> ByRef vAnsprechpartner105 As Object,
-                            <[Optional]> ByRef vAnsprechpartner300 As Object, <[Optional]> ByRef vAnsprechpartner295 As Object, <[Optional]> ByRef vSoftware As Object, <[Optional]> ByRef sVertragsbereich295 As Object, <[Optional]> ByRef vBank As Object,
-                            <[Optional]> ByRef Gekuendigt As Object, <[Optional]> ByRef GekuendigtAb As Object)
+    <DispId(1610743813)> Sub LeistungserbringerLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sIK As Object = Nothing, Optional ByRef sName As Object = Nothing,
+                            Optional ByRef sStraße As Object = Nothing, Optional ByRef sPLZ As Object = Nothing, Optional ByRef sOrt As Object = Nothing,
+                            Optional ByRef sTelefon As Object = Nothing, Optional ByRef sHinweis As Object = Nothing, Optional ByRef vAnsprechpartner As Object = Nothing,
+                            Optional ByRef lKrankenhausNr As Object = Nothing, Optional ByRef vNachrichtenFilter As Object = Nothing, Optional ByRef sAbrechnungsCode As Object = Nothing,
+                            Optional ByRef sTarifKennzeichen As Object = Nothing, Optional ByRef sRechnungsArt As Object = Nothing, Optional ByRef sAbrechnungsCode105 As Object = Nothing, Optional ByRef sTarifKennzeichen105 As Object = Nothing,
+                            Optional ByRef sRechnungsArt105 As Object = Nothing, Optional ByRef vZertifikat As Object = Nothing, Optional ByRef vBindungen As Object = Nothing, Optional ByRef vVerschlüsselung As Object = Nothing,
+                            Optional ByRef vLEAbrSchlüssel As Object = Nothing, Optional ByRef dMonatErsteAbrechnung As Object = Nothing, Optional ByRef bIsVerdichtung302 As Object = Nothing, Optional ByRef bAbrechnungsCodeÜberschreiben As Object = Nothing,
+                            Optional ByRef bAbrechnungsCodeÜberschreiben105 As Object = Nothing,
+                            Optional ByRef bAbrechnungsCodeÜberschreiben300 As Object = Nothing, Optional ByRef sUmsatzsteuernummer As Object = Nothing, Optional ByRef bUmsatzsteuerBefreit As Object = Nothing,
+                            Optional ByRef vSkontoTabelle As Object = Nothing, Optional ByRef sUmsatzsteuernummer105 As Object = Nothing, Optional ByRef bUmsatzsteuerBefreit105 As Object = Nothing, Optional ByRef vSkontoTabelle105 As Object = Nothing,
+                            Optional ByRef sUmsatzsteuernummer300 As Object = Nothing, Optional ByRef bUmsatzsteuerBefreit300 As Object = Nothing, Optional ByRef vSkontoTabelle300 As Object = Nothing,
+                            Optional ByRef sBundesland As Object = Nothing, Optional ByRef sKVBezirk As Object = Nothing, Optional ByRef sAbrechnungsCode300 As Object = Nothing, Optional ByRef sTarifKennzeichen300 As Object = Nothing,
+                            Optional ByRef sRechnungsArt300 As Object = Nothing, Optional ByRef HinweisText As Object = Nothing, Optional ByRef vAnsprechpartner105 As Object = Nothing,
+                            Optional ByRef vAnsprechpartner300 As Object = Nothing, Optional ByRef vAnsprechpartner295 As Object = Nothing, Optional ByRef vSoftware As Object = Nothing, Optional ByRef sVertragsbereich295 As Object = Nothing, Optional ByRef vBank As Object = Nothing,
+                            Optional ByRef Gekuendigt As Object = Nothing, Optional ByRef GekuendigtAb As Object = Nothing)
 
     ''' <summary>
     ''' Every argument is ByRef, so the call can write into the variables passed. An omitted
     ''' argument reaches the component as missing, not as Nothing.
     ''' </summary>
-    <DispId(1610743814)> Sub ModifikationsNachweisLesen(<[Optional]> ByRef sZeitHinzugefügt As Object, <[Optional]> ByRef sBenutzerHinzugefügt As Object, <[Optional]> ByRef sZeitModifiziert As Object,
-                                    <[Optional]> ByRef sBenutzerModifiziert As Object)
+    <DispId(1610743814)> Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing,
+                                    Optional ByRef sBenutzerModifiziert As Object = Nothing)
 
     '-----------------------------------------------------------------
     ' Objektspezifische Schreiberoutinen, Komfortbereich
     '-----------------------------------------------------------------
-    <DispId(1610743815)> Sub LeistungserbringerSchreiben(<[Optional]> sIK As Object, <[Optional]> sName As Object, <[Optional]> sStraße As Object,
-                            <[Optional]> sPLZ As Object, <[Optional]> sOrt As Object, <[Optional]> sTelefon As Object,
-                            <[Optional]> sHinweis As Object, <[Optional]> vAnsprechpartner As Object, <[Optional]> lKrankenhausNr As Object,
-                            <[Optional]> vNachrichtenFilter As Object, <[Optional]> sAbrechnungsCode As Object, <[Optional]> sTarifKennzeichen As Object,
-                            <[Optional]> sRechnungsArt As Object, <[Optional]> sAbrechnungsCode105 As Object, <[Optional]> sTarifKennzeichen105 As Object, <[Optional]> sRechnungsArt105 As Object,
-                            <[Optional]> vVerschlüsselung As Object, <[Optional]> vLEAbrSchlüssel As Object, <[Optional]> dMonatErsteAbrechnung As Object, <[Optional]> bIsVerdichtung302 As Object,
-                            <[Optional]> bAbrechnungsCodeÜberschreiben As Object, <[Optional]> bAbrechnungsCodeÜberschreiben105 As Object, <[Optional]> bAbrechnungsCodeÜberschreiben300 As Object,
-                            <[Optional]> sUmsatzsteuernummer As Object, <[Optional]> bUmsatzsteuerBefreit As Object, <[Optional]> vSkontoTabelle As Object,
-                            <[Optional]> sUmsatzsteuernummer105 As Object, <[Optional]> bUmsatzsteuerBefreit105 As Object, <[Optional]> vSkontoTabelle105 As Object,
-                            <[Optional]> sUmsatzsteuernummer300 As Object, <[Optional]> bUmsatzsteuerBefreit300 As Object, <[Optional]> vSkontoTabelle300 As Object,
-                            <[Optional]> sBundesland As Object, <[Optional]> sKVBezirk As Object,
-                            <[Optional]> sAbrechnungsCode300 As Object, <[Optional]> sTarifKennzeichen300 As Object, <[Optional]> sRechnungsArt300 As Object, <[Optional]> HinweisText As Object, <[Optional]> vAnsprechpartner105 As Object,
-                            <[Optional]> vAnsprechpartner300 As Object, <[Optional]> vAnsprechpartner295 As Object, <[Optional]> vSoftware As Object, <[Optional]> sVertragsbereich295 As Object, <[Optional]> vBank As Object,
-                            <[Optional]> Gekuendigt As Object, <[Optional]> GekuendigtAb As Object)
+    <DispId(1610743815)> Sub LeistungserbringerSchreiben(Optional sIK As Object = Nothing, Optional sName As Object = Nothing, Optional sStraße As Object = Nothing,
+                            Optional sPLZ As Object = Nothing, Optional sOrt As Object = Nothing, Optional sTelefon As Object = Nothing,
+                            Optional sHinweis As Object = Nothing, Optional vAnsprechpartner As Object = Nothing, Optional lKrankenhausNr As Object = Nothing,
+                            Optional vNachrichtenFilter As Object = Nothing, Optional sAbrechnungsCode As Object = Nothing, Optional sTarifKennzeichen As Object = Nothing,
+                            Optional sRechnungsArt As Object = Nothing, Optional sAbrechnungsCode105 As Object = Nothing, Optional sTarifKennzeichen105 As Object = Nothing, Optional sRechnungsArt105 As Object = Nothing,
+                            Optional vVerschlüsselung As Object = Nothing, Optional vLEAbrSchlüssel As Object = Nothing, Optional dMonatErsteAbrechnung As Object = Nothing, Optional bIsVerdichtung302 As Object = Nothing,
+                            Optional bAbrechnungsCodeÜberschreiben As Object = Nothing, Optional bAbrechnungsCodeÜberschreiben105 As Object = Nothing, Optional bAbrechnungsCodeÜberschreiben300 As Object = Nothing,
+                            Optional sUmsatzsteuernummer As Object = Nothing, Optional bUmsatzsteuerBefreit As Object = Nothing, Optional vSkontoTabelle As Object = Nothing,
+                            Optional sUmsatzsteuernummer105 As Object = Nothing, Optional bUmsatzsteuerBefreit105 As Object = Nothing, Optional vSkontoTabelle105 As Object = Nothing,
+                            Optional sUmsatzsteuernummer300 As Object = Nothing, Optional bUmsatzsteuerBefreit300 As Object = Nothing, Optional vSkontoTabelle300 As Object = Nothing,
+                            Optional sBundesland As Object = Nothing, Optional sKVBezirk As Object = Nothing,
+                            Optional sAbrechnungsCode300 As Object = Nothing, Optional sTarifKennzeichen300 As Object = Nothing, Optional sRechnungsArt300 As Object = Nothing, Optional HinweisText As Object = Nothing, Optional vAnsprechpartner105 As Object = Nothing,
+                            Optional vAnsprechpartner300 As Object = Nothing, Optional vAnsprechpartner295 As Object = Nothing, Optional vSoftware As Object = Nothing, Optional sVertragsbereich295 As Object = Nothing, Optional vBank As Object = Nothing,
+                            Optional Gekuendigt As Object = Nothing, Optional GekuendigtAb As Object = Nothing)
 
     '-----------------------------------------------------------------
     ' Objekt-Eigenschaften [Zugriffsmethoden]
@@ -201,7 +201,7 @@ Public Interface ILeistungserbringer
     <DispId(1610743960)> ReadOnly Property ObjektEintrag() As String
     <DispId(1610743961)> ReadOnly Property ObjektKriterien() As Object
 
-    <DispId(1610743962)> Function RecordSetAusgabe(<[Optional]> sFelder As Object) As Object
+    <DispId(1610743962)> Function RecordSetAusgabe(Optional sFelder As Object = Nothing) As Object
 
     <DispId(1610743963)> Sub SchlüsselAbholen()
     <DispId(1610743964)> Sub SchlüsselBeantragen()
@@ -219,18 +219,15 @@ Public Interface ILeistungserbringer
     ''' All three arguments are optional. An omitted one is passed as missing, which differs
     ''' from passing Nothing or an empty string.
     ''' </summary>
-    <DispId(1610743969)> Sub OpenRecordSet(<[Optional]> sWhere As Object, <[Optional]> sSortedBy As Object, <[Optional]> bNoReadFirst As Object)
+    <DispId(1610743969)> Sub OpenRecordSet(Optional sWhere As Object = Nothing, Optional sSortedBy As Object = Nothing, Optional bNoReadFirst As Object = Nothing)
     <DispId(1610743970)> Sub CloseRecordSet()
     <DispId(1610743971)> Function ObjektLeseFelderAnzahl() As Integer
     <DispId(1610743972)> Function ObjektSchreibFelderAnzahl() As Integer
     ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId as the two accessors of a single
-    ''' parameterized member, which is why the next id skips one. They must keep this id and
-    ''' stay adjacent in this order.
+    ''' RecordSet is a single parameterized read-write property, which is why the next id skips one.
     ''' </summary>
-    <DispId(1610743973)> Sub set_RecordSet(sFelder As Object, RHS As Object)
-    <DispId(1610743973)> Function get_RecordSet(sFelder As Object) As Object
-    <DispId(1610743975)> Function Objekt(<[Optional]> sFelder As Object) As Object
+    <DispId(1610743973)> Property RecordSet(sFelder As Object) As Object
+    <DispId(1610743975)> Function Objekt(Optional sFelder As Object = Nothing) As Object
     <DispId(1610743976)> ReadOnly Property Liste() As Object
     ''' <summary>
     ''' Feld is ByRef, so the call may overwrite the caller's string. Where is required here,
@@ -266,17 +263,17 @@ Public Interface ILeistungserbringer
     ''' The record number is optional here, and NummerZiehen is the separate call that returns
     ''' one.
     ''' </summary>
-    <DispId(1610743996)> Sub AddNew(<[Optional]> nNummer As Object)
+    <DispId(1610743996)> Sub AddNew(Optional nNummer As Object = Nothing)
     <DispId(1610743997)> Sub Update()
     <DispId(1610743998)> Sub Delete()
     ''' <summary>
     ''' nZeilen is a 32-bit signed Integer.
     ''' </summary>
-    <DispId(1610743999)> Sub Move(nZeilen As Integer, <[Optional]> KennungLesen As Object)
-    <DispId(1610744000)> Sub MoveFirst(<[Optional]> KennungLesen As Object)
-    <DispId(1610744001)> Sub MoveLast(<[Optional]> KennungLesen As Object)
-    <DispId(1610744002)> Sub MoveNext(<[Optional]> KennungLesen As Object)
-    <DispId(1610744003)> Sub MovePrevious(<[Optional]> KennungLesen As Object)
+    <DispId(1610743999)> Sub Move(nZeilen As Integer, Optional KennungLesen As Object = Nothing)
+    <DispId(1610744000)> Sub MoveFirst(Optional KennungLesen As Object = Nothing)
+    <DispId(1610744001)> Sub MoveLast(Optional KennungLesen As Object = Nothing)
+    <DispId(1610744002)> Sub MoveNext(Optional KennungLesen As Object = Nothing)
+    <DispId(1610744003)> Sub MovePrevious(Optional KennungLesen As Object = Nothing)
     <DispId(1610744004)> Sub Requery(nZeilen As Integer)
     <DispId(1610744005)> Property StringRef() As String
     <DispId(1610744007)> Property NoDestroy() As Boolean

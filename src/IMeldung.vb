@@ -13,9 +13,9 @@ Public Interface IMeldung
     ''' expected and are not free ids.
     ''' </summary>
     <DispId(1610743808)> _
-    Function Export(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As [Object] = Nothing) As <MarshalAs(UnmanagedType.Struct)> [Object]
     <DispId(1610743809)> _
-    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As [Object])
+    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As [Object], <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As [Object] = Nothing)
     <DispId(1610743810)> _
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> [Object]
     <DispId(1610743811)> _
@@ -23,14 +23,14 @@ Public Interface IMeldung
     <DispId(1610743812)> _
     Function ObjektIdentifikationsFelder() As <MarshalAs(UnmanagedType.Struct)> [Object]
     <DispId(1610743813)> _
-    Sub MeldungLesen(<[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef nNummer As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sKennung As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sBetreff As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef lBenutzer As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef vMeldung As [Object], _
-     <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef dDatumErstellt As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef dDatumGesehen As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef dDatumGelöscht As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef dDatumAntwort As [Object], _
-     <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sObjektTyp As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sObjektInstanz As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sStatus As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef dDatumEMail As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sEMail As [Object])
+    Sub MeldungLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sKennung As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBetreff As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef lBenutzer As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef vMeldung As [Object] = Nothing, _
+     <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef dDatumErstellt As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef dDatumGesehen As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef dDatumGelöscht As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef dDatumAntwort As [Object] = Nothing, _
+     <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sObjektTyp As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sObjektInstanz As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sStatus As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef dDatumEMail As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sEMail As [Object] = Nothing)
     <DispId(1610743814)> _
-    Sub ModifikationsNachweisLesen(<[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sZeitHinzugefügt As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerHinzugefügt As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sZeitModifiziert As [Object], <[Optional], [In], Out, MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerModifiziert As [Object])
+    Sub ModifikationsNachweisLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitHinzugefügt As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerHinzugefügt As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitModifiziert As [Object] = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerModifiziert As [Object] = Nothing)
     <DispId(1610743815)> _
-    Sub MeldungSchreiben(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sKennung As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sBetreff As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal lBenutzer As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal vMeldung As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal dDatumErstellt As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal dDatumGesehen As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal dDatumGelöscht As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal dDatumAntwort As [Object], _
-     <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sObjektTyp As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sObjektInstanz As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sStatus As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal dDatumEMail As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sEMail As [Object])
+    Sub MeldungSchreiben(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sKennung As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sBetreff As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal lBenutzer As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vMeldung As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal dDatumErstellt As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal dDatumGesehen As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal dDatumGelöscht As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal dDatumAntwort As [Object] = Nothing, _
+     <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sObjektTyp As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sObjektInstanz As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sStatus As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal dDatumEMail As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sEMail As [Object] = Nothing)
     <DispId(1610743816)> _
     ReadOnly Property Nummer() As Integer
     <DispId(1610743817)> _
@@ -79,13 +79,13 @@ Public Interface IMeldung
     <DispId(1610743851)> _
     ReadOnly Property ObjektKriterien() As [Object]
     <DispId(1610743852)> _
-    Function RecordSetAusgabe(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As [Object] = Nothing) As <MarshalAs(UnmanagedType.Struct)> [Object]
     <DispId(1610743853)> _
     Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
     <DispId(1610743854)> _
     Sub CloseObject()
     <DispId(1610743855)> _
-    Sub OpenRecordSet(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As [Object], <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As [Object])
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As [Object] = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As [Object] = Nothing)
     <DispId(1610743856)> _
     Sub CloseRecordSet()
     <DispId(1610743857)> _
@@ -93,11 +93,9 @@ Public Interface IMeldung
     <DispId(1610743858)> _
     Function ObjektSchreibFelderAnzahl() As Integer
     <DispId(1610743859)> _
-    Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object], <[In], MarshalAs(UnmanagedType.Struct)> ByVal vWert As [Object])
-    <DispId(1610743859)> _
-    Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
     <DispId(1610743861)> _
-    Function Objekt(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As [Object] = Nothing) As <MarshalAs(UnmanagedType.Struct)> [Object]
     <DispId(1610743862)> _
     ReadOnly Property Liste() As [Object]
     <DispId(1610743863)> _
@@ -135,21 +133,21 @@ Public Interface IMeldung
     <DispId(1610743881)> _
     Sub Edit()
     <DispId(1610743882)> _
-    Sub AddNew(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal nNummer As [Object])
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As [Object] = Nothing)
     <DispId(1610743883)> _
     Sub Update()
     <DispId(1610743884)> _
     Sub Delete()
     <DispId(1610743885)> _
-    Sub Move(<[In]> ByVal nZeilen As Integer, <[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object])
+    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing)
     <DispId(1610743886)> _
-    Sub MoveFirst(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object])
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing)
     <DispId(1610743887)> _
-    Sub MoveLast(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object])
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing)
     <DispId(1610743888)> _
-    Sub MoveNext(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object])
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing)
     <DispId(1610743889)> _
-    Sub MovePrevious(<[Optional], [In], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object])
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing)
     <DispId(1610743890)> _
     Sub Requery(<[In]> ByVal nZeilen As Integer)
     <DispId(1610743891)> _

@@ -13,9 +13,9 @@ Public Interface INachrichtenTyp
     ''' members.
     ''' </summary>
     <DispId(&H60020000)>
-    Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+    Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
     <DispId(&H60020001)>
-    Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+    Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
     <DispId(&H60020002)>
     Function ObjektLeseFelder() As Object
     <DispId(&H60020003)>
@@ -29,29 +29,29 @@ Public Interface INachrichtenTyp
     ''' </summary>
     <DispId(&H60020005)>
     Sub NachrichtenTypLesen(
-        <[Optional]> ByRef nNummer As Object,
-        <[Optional]> ByRef sKennung As Object,
-        <[Optional]> ByRef sBezeichnung As Object,
-        <[Optional]> ByRef sVarianteArt As Object,
-        <[Optional]> ByRef nVarianteFeldNr As Object,
-        <[Optional]> ByRef nGesetzesVorlage As Object,
-        <[Optional]> ByRef nNachrichtenGruppenTyp As Object,
-        <[Optional]> ByRef lVersandEinheitsTypNr As Object)
+        Optional ByRef nNummer As Object = Nothing,
+        Optional ByRef sKennung As Object = Nothing,
+        Optional ByRef sBezeichnung As Object = Nothing,
+        Optional ByRef sVarianteArt As Object = Nothing,
+        Optional ByRef nVarianteFeldNr As Object = Nothing,
+        Optional ByRef nGesetzesVorlage As Object = Nothing,
+        Optional ByRef nNachrichtenGruppenTyp As Object = Nothing,
+        Optional ByRef lVersandEinheitsTypNr As Object = Nothing)
     <DispId(&H60020006)>
     Sub ModifikationsNachweisLesen(
-        <[Optional]> ByRef sZeitHinzugefügt As Object,
-        <[Optional]> ByRef sBenutzerHinzugefügt As Object,
-        <[Optional]> ByRef sZeitModifiziert As Object,
-        <[Optional]> ByRef sBenutzerModifiziert As Object)
+        Optional ByRef sZeitHinzugefügt As Object = Nothing,
+        Optional ByRef sBenutzerHinzugefügt As Object = Nothing,
+        Optional ByRef sZeitModifiziert As Object = Nothing,
+        Optional ByRef sBenutzerModifiziert As Object = Nothing)
     <DispId(&H60020007)>
     Sub NachrichtenTypSchreiben(
-        <[Optional]> ByVal sKennung As Object,
-        <[Optional]> ByVal sBezeichnung As Object,
-        <[Optional]> ByVal sVarianteArt As Object,
-        <[Optional]> ByVal nVarianteFeldNr As Object,
-        <[Optional]> ByVal nGesetzesVorlage As Object,
-        <[Optional]> ByVal nNachrichtenGruppenTyp As Object,
-        <[Optional]> ByVal lVersandEinheitsTypNr As Object)
+        Optional ByVal sKennung As Object = Nothing,
+        Optional ByVal sBezeichnung As Object = Nothing,
+        Optional ByVal sVarianteArt As Object = Nothing,
+        Optional ByVal nVarianteFeldNr As Object = Nothing,
+        Optional ByVal nGesetzesVorlage As Object = Nothing,
+        Optional ByVal nNachrichtenGruppenTyp As Object = Nothing,
+        Optional ByVal lVersandEinheitsTypNr As Object = Nothing)
     <DispId(&H60020008)>
     ReadOnly Property Nummer() As Integer
     <DispId(&H60020009)>
@@ -89,16 +89,16 @@ Public Interface INachrichtenTyp
     <DispId(&H6002001D)> ReadOnly Property ObjektKennung() As Object
     <DispId(&H6002001E)> ReadOnly Property ObjektEintrag() As String
     <DispId(&H6002001F)> ReadOnly Property ObjektKriterien() As Object
-    <DispId(&H60020020)> Function RecordSetAusgabe(<[Optional]> ByVal sFelder As Object) As Object
+    <DispId(&H60020020)> Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(&H60020021)> Sub OpenObject(ByVal sSessionId As String)
     <DispId(&H60020022)> Sub CloseObject()
-    <DispId(&H60020023)> Sub OpenRecordSet(<[Optional]> ByVal sWhere As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal bNoReadFirst As Object)
+    <DispId(&H60020023)> Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing)
     <DispId(&H60020024)> Sub CloseRecordSet()
     <DispId(&H60020025)> Function ObjektLeseFelderAnzahl() As Integer
     <DispId(&H60020026)> Function ObjektSchreibFelderAnzahl() As Integer
     <DispId(&H60020027)>
     Property RecordSet(ByVal sFelder As Object) As Object
-    <DispId(&H60020029)> Function Objekt(<[Optional]> ByVal sFelder As Object) As Object
+    <DispId(&H60020029)> Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(&H6002002A)> ReadOnly Property Liste() As Object
     ''' <summary>
     ''' Feld is passed ByRef, so the component can change the caller's string.
@@ -122,14 +122,14 @@ Public Interface INachrichtenTyp
     <DispId(&H6002003B)> ReadOnly Property Updatable() As Integer
     <DispId(&H6002003C)> Function NummerZiehen() As Integer
     <DispId(&H6002003D)> Sub Edit()
-    <DispId(&H6002003E)> Sub AddNew(<[Optional]> ByVal nNummer As Object)
+    <DispId(&H6002003E)> Sub AddNew(Optional ByVal nNummer As Object = Nothing)
     <DispId(&H6002003F)> Sub Update()
     <DispId(&H60020040)> Sub Delete()
-    <DispId(&H60020041)> Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
-    <DispId(&H60020042)> Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
-    <DispId(&H60020043)> Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
-    <DispId(&H60020044)> Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
-    <DispId(&H60020045)> Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+    <DispId(&H60020041)> Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
+    <DispId(&H60020042)> Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
+    <DispId(&H60020043)> Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
+    <DispId(&H60020044)> Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
+    <DispId(&H60020045)> Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(&H60020046)> Sub Requery(ByVal nZeilen As Integer)
     <DispId(&H60020047)>
     Property StringRef() As String

@@ -10,9 +10,9 @@ Imports System.Runtime.InteropServices
 <InterfaceType(ComInterfaceType.InterfaceIsDual)>
 Public Interface INachrichtenZusatz300
 
-	Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+	Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
 
-	Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+	Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
 
 	Function ObjektLeseFelder() As Object
 
@@ -22,12 +22,12 @@ Public Interface INachrichtenZusatz300
 	''' All 23 arguments are positional ByRef slots that receive the current record's values. Order
 	''' and count must match the server's signature exactly.
 	''' </summary>
-	Sub NachrichtenZusatz300Lesen(<[Optional]> ByRef nNummer As Object, <[Optional]> ByRef lNachrichtNr As Object, <[Optional]> ByRef sLeistungserbringerIK As Object, <[Optional]> ByRef sKrankenkassenIK As Object, <[Optional]> ByRef sKartenIK As Object, <[Optional]> ByRef sAbrechnungsCode As Object, <[Optional]> ByRef sTarifKennzeichen As Object, <[Optional]> ByRef sRechnungsArt As Object, <[Optional]> ByRef sRechnungsNrIntern As Object, <[Optional]> ByRef sEinzelRechnungsNrIntern As Object, <[Optional]> ByRef sBelegNrIntern As Object, <[Optional]> ByRef sRechnungsNrExtern As Object, <[Optional]> ByRef sEinzelRechnungsNrExtern As Object, <[Optional]> ByRef sBelegNrExtern As Object, <[Optional]> ByRef dAbrechnungsDatum As Object, <[Optional]> ByRef lGesamtbetragBrutto As Object, <[Optional]> ByRef lGesamtbetragZuzahlung As Object, <[Optional]> ByRef sVerarbeitungskennzeichen As Object, <[Optional]> ByRef sWährung As Object, <[Optional]> ByRef sIKKHG As Object, <[Optional]> ByRef sIKKKG As Object, <[Optional]> ByRef bIstIrrläufer As Object, <[Optional]> ByRef sImagename As Object)
+	Sub NachrichtenZusatz300Lesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef lNachrichtNr As Object = Nothing, Optional ByRef sLeistungserbringerIK As Object = Nothing, Optional ByRef sKrankenkassenIK As Object = Nothing, Optional ByRef sKartenIK As Object = Nothing, Optional ByRef sAbrechnungsCode As Object = Nothing, Optional ByRef sTarifKennzeichen As Object = Nothing, Optional ByRef sRechnungsArt As Object = Nothing, Optional ByRef sRechnungsNrIntern As Object = Nothing, Optional ByRef sEinzelRechnungsNrIntern As Object = Nothing, Optional ByRef sBelegNrIntern As Object = Nothing, Optional ByRef sRechnungsNrExtern As Object = Nothing, Optional ByRef sEinzelRechnungsNrExtern As Object = Nothing, Optional ByRef sBelegNrExtern As Object = Nothing, Optional ByRef dAbrechnungsDatum As Object = Nothing, Optional ByRef lGesamtbetragBrutto As Object = Nothing, Optional ByRef lGesamtbetragZuzahlung As Object = Nothing, Optional ByRef sVerarbeitungskennzeichen As Object = Nothing, Optional ByRef sWährung As Object = Nothing, Optional ByRef sIKKHG As Object = Nothing, Optional ByRef sIKKKG As Object = Nothing, Optional ByRef bIstIrrläufer As Object = Nothing, Optional ByRef sImagename As Object = Nothing)
 
 	''' <summary>
 	''' Writing takes no Nummer argument, consistent with the read-only Nummer property below.
 	''' </summary>
-	Sub NachrichtenZusatz300Schreiben(<[Optional]> ByVal lNachrichtNr As Object, <[Optional]> ByVal sLeistungserbringerIK As Object, <[Optional]> ByVal sKrankenkassenIK As Object, <[Optional]> ByVal sKartenIK As Object, <[Optional]> ByVal sAbrechnungsCode As Object, <[Optional]> ByVal sTarifKennzeichen As Object, <[Optional]> ByVal sRechnungsArt As Object, <[Optional]> ByVal sRechnungsNrIntern As Object, <[Optional]> ByVal sEinzelRechnungsNrIntern As Object, <[Optional]> ByVal sBelegNrIntern As Object, <[Optional]> ByVal sRechnungsNrExtern As Object, <[Optional]> ByVal sEinzelRechnungsNrExtern As Object, <[Optional]> ByVal sBelegNrExtern As Object, <[Optional]> ByVal dAbrechnungsDatum As Object, <[Optional]> ByVal lGesamtbetragBrutto As Object, <[Optional]> ByVal lGesamtbetragZuzahlung As Object, <[Optional]> ByVal sVerarbeitungskennzeichen As Object, <[Optional]> ByVal sWährung As Object, <[Optional]> ByVal sIKKHG As Object, <[Optional]> ByVal sIKKKG As Object, <[Optional]> ByVal bIstIrrläufer As Object, <[Optional]> ByVal sImagename As Object)
+	Sub NachrichtenZusatz300Schreiben(Optional ByVal lNachrichtNr As Object = Nothing, Optional ByVal sLeistungserbringerIK As Object = Nothing, Optional ByVal sKrankenkassenIK As Object = Nothing, Optional ByVal sKartenIK As Object = Nothing, Optional ByVal sAbrechnungsCode As Object = Nothing, Optional ByVal sTarifKennzeichen As Object = Nothing, Optional ByVal sRechnungsArt As Object = Nothing, Optional ByVal sRechnungsNrIntern As Object = Nothing, Optional ByVal sEinzelRechnungsNrIntern As Object = Nothing, Optional ByVal sBelegNrIntern As Object = Nothing, Optional ByVal sRechnungsNrExtern As Object = Nothing, Optional ByVal sEinzelRechnungsNrExtern As Object = Nothing, Optional ByVal sBelegNrExtern As Object = Nothing, Optional ByVal dAbrechnungsDatum As Object = Nothing, Optional ByVal lGesamtbetragBrutto As Object = Nothing, Optional ByVal lGesamtbetragZuzahlung As Object = Nothing, Optional ByVal sVerarbeitungskennzeichen As Object = Nothing, Optional ByVal sWährung As Object = Nothing, Optional ByVal sIKKHG As Object = Nothing, Optional ByVal sIKKKG As Object = Nothing, Optional ByVal bIstIrrläufer As Object = Nothing, Optional ByVal sImagename As Object = Nothing)
 
 	ReadOnly Property Nummer As Integer
 
@@ -93,13 +93,13 @@ Public Interface INachrichtenZusatz300
 
 	ReadOnly Property ObjektKriterien As Object
 
-	Function RecordSetAusgabe(<[Optional]> ByVal sFelder As Object) As Object
+	Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object
 
 	Sub OpenObject(ByVal sSessionId As String)
 
 	Sub CloseObject()
 
-	Sub OpenRecordSet(<[Optional]> ByVal sWhere As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal bNoReadFirst As Object)
+	Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing)
 
 	Sub CloseRecordSet()
 
@@ -107,15 +107,9 @@ Public Interface INachrichtenZusatz300
 
 	Function ObjektSchreibFelderAnzahl() As Integer
 
-	''' <summary>
-	''' set_ and get_ are declared as plain methods, so each occupies its own vtable slot in this
-	''' order.
-	''' </summary>
-	Sub set_RecordSet(ByVal sFelder As Object, ByVal vWert As Object)
+	Property RecordSet(ByVal sFelder As Object) As Object
 
-	Function get_RecordSet(ByVal sFelder As Object) As Object
-
-	Function Objekt(<[Optional]> ByVal sFelder As Object) As Object
+	Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
 
 	ReadOnly Property Liste As Object
 
@@ -156,21 +150,21 @@ Public Interface INachrichtenZusatz300
 
 	Sub Edit()
 
-	Sub AddNew(<[Optional]> ByVal nNummer As Object)
+	Sub AddNew(Optional ByVal nNummer As Object = Nothing)
 
 	Sub Update()
 
 	Sub Delete()
 
-	Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
+	Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
 
-	Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
+	Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
 
-	Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
+	Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
 
-	Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
+	Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
 
-	Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+	Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
 
 	Sub Requery(ByVal nZeilen As Integer)
 

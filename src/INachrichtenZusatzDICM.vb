@@ -14,9 +14,9 @@ Public Interface INachrichtenZusatzDICM
 	''' values and must convert them themselves.
 	''' </summary>
 	<DispId(1610743808)>
-	Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743809)>
-	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> vDummy As Object)
+	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional vDummy As Object = Nothing)
 	<DispId(1610743810)>
 	Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743811)>
@@ -26,13 +26,13 @@ Public Interface INachrichtenZusatzDICM
 	''' them may be omitted.
 	''' </summary>
 	<DispId(1610743812)>
-	Sub NachrichtenZusatzDICMLesen(<[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef nNummer As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lNachrichtNr As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sLeistungserbringerIK As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sKrankenkassenIK As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sKKGIK As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sVKNR As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sKartenIK As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sLANR As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBSNR As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sFachbereich As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sQuartal As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sRechnungsNR As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sRechnungsbetrag As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef dRechnungsdatum As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sVersichertenNr As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sStatus As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sIKArzt As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef dErsterTag As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sIKKHG As Object)
+	Sub NachrichtenZusatzDICMLesen(<[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef lNachrichtNr As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sLeistungserbringerIK As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sKrankenkassenIK As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sKKGIK As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sVKNR As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sKartenIK As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sLANR As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sBSNR As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sFachbereich As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sQuartal As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sRechnungsNR As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sRechnungsbetrag As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef dRechnungsdatum As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sVersichertenNr As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sStatus As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sIKArzt As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef dErsterTag As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef sIKKHG As Object = Nothing)
 	''' <summary>
 	''' Only lNachrichtNr is ByRef here, so it is the one argument that can carry a value back to
 	''' the caller. There is no nNummer, which matches the read-only Nummer property.
 	''' </summary>
 	<DispId(1610743813)>
-	Sub NachrichtenZusatzDICMSchreiben(<[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lNachrichtNr As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sLeistungserbringerIK As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sKrankenkassenIK As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sKKGIK As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sVKNR As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sKartenIK As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sLANR As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sBSNR As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFachbereich As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sQuartal As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sRechnungsNR As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sRechnungsbetrag As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> dRechnungsdatum As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sVersichertenNr As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sStatus As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sIKArzt As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> dErsterTag As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sIKKHG As Object)
+	Sub NachrichtenZusatzDICMSchreiben(<[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef lNachrichtNr As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sLeistungserbringerIK As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sKrankenkassenIK As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sKKGIK As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sVKNR As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sKartenIK As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sLANR As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sBSNR As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sFachbereich As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sQuartal As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sRechnungsNR As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sRechnungsbetrag As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional dRechnungsdatum As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sVersichertenNr As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sStatus As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sIKArzt As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional dErsterTag As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sIKKHG As Object = Nothing)
 
 	''' <summary>
 	''' Nummer has no setter. AddNew accepts an optional nNummer instead.
@@ -101,7 +101,7 @@ Public Interface INachrichtenZusatzDICM
 	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743856)>
-	Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743857)>
 	Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> sSessionId As String)
 	<DispId(1610743858)>
@@ -111,7 +111,7 @@ Public Interface INachrichtenZusatzDICM
 	''' be left out.
 	''' </summary>
 	<DispId(1610743859)>
-	Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> bNoReadFirst As Object)
+	Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional bNoReadFirst As Object = Nothing)
 	<DispId(1610743860)>
 	Sub CloseRecordSet()
 
@@ -125,16 +125,14 @@ Public Interface INachrichtenZusatzDICM
 	Function ObjektSchreibFelderAnzahl() As Integer
 
 	''' <summary>
-	''' set_RecordSet and get_RecordSet are the two accessors of one indexed property and share
-	''' DispId 1610743863. Both must keep it, and the next member uses 1610743865.
+	''' RecordSet is one indexed read-write property with DispId 1610743863; the next member uses
+	''' 1610743865.
 	''' </summary>
 	<DispId(1610743863)>
-	Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> vWert As Object)
-	<DispId(1610743863)>
-	Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743865)>
-	Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743866)>
 	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
 
@@ -189,7 +187,7 @@ Public Interface INachrichtenZusatzDICM
 	<DispId(1610743885)>
 	Sub Edit()
 	<DispId(1610743886)>
-	Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> nNummer As Object)
+	Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional nNummer As Object = Nothing)
 	<DispId(1610743887)>
 	Sub Update()
 	<DispId(1610743888)>
@@ -199,15 +197,15 @@ Public Interface INachrichtenZusatzDICM
 	''' optional, as in the other Move methods.
 	''' </summary>
 	<DispId(1610743889)>
-	Sub Move(<[In]> nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+	Sub Move(<[In]> nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 	<DispId(1610743890)>
-	Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+	Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 	<DispId(1610743891)>
-	Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+	Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 	<DispId(1610743892)>
-	Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+	Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 	<DispId(1610743893)>
-	Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+	Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 	<DispId(1610743894)>
 	Sub Requery(<[In]> nZeilen As Integer)
 	<DispId(1610743895)>

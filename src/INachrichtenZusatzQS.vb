@@ -14,13 +14,13 @@ Public Interface INachrichtenZusatzQS
 	'ObjektLesen, ObjektSchreiben
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743808)> _
 	Function Export( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As [Object] = Nothing _
 	) As <MarshalAs(UnmanagedType.Struct)> [Object]
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743809)> _
 	Sub Import( _
 	 <[In](), MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As [Object], _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal vDummy As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As [Object] = Nothing _
 	)
 
 	'ObjektFelder
@@ -33,19 +33,19 @@ Public Interface INachrichtenZusatzQS
 	'ObjektSchluesel
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743812)> _
 	Sub NachrichtenZusatzQSLesen( _
-	 <[In](), Out(), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef Nummer As [Object], _
-	 <[In](), Out(), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef AbsenderIK As [Object], _
-	 <[In](), Out(), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef EmpfängerIK As [Object], _
-	 <[In](), Out(), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef ExterneID As [Object] _
+	 <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As [Object] = Nothing, _
+	 <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef AbsenderIK As [Object] = Nothing, _
+	 <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef EmpfängerIK As [Object] = Nothing, _
+	 <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef ExterneID As [Object] = Nothing _
 	)
 
 	'ObjektSchluesel
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743813)> _
 	Sub NachrichtenZusatzQSSchreiben( _
-	 <[In](), Out(), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef Nummer As [Object], _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal AbsenderIK As [Object], _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal EmpfängerIK As [Object], _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal ExterneID As [Object] _
+	 <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As [Object] = Nothing, _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal AbsenderIK As [Object] = Nothing, _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal EmpfängerIK As [Object] = Nothing, _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal ExterneID As [Object] = Nothing _
 	)
 
 	'Objekt
@@ -77,7 +77,7 @@ Public Interface INachrichtenZusatzQS
 	'Objekt
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743820)> _
 	Function RecordSetAusgabe( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As [Object] = Nothing _
 	) As <MarshalAs(UnmanagedType.Struct)> [Object]
 
 	'Objekt
@@ -93,9 +93,9 @@ Public Interface INachrichtenZusatzQS
 	'Objekt
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743823)> _
 	Sub OpenRecordSet( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal sWhere As [Object], _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As [Object], _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As [Object] = Nothing, _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As [Object] = Nothing, _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As [Object] = Nothing _
 	)
 
 	'Objekt
@@ -111,7 +111,7 @@ Public Interface INachrichtenZusatzQS
 	'Objekt
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743827)> _
 	Function Objekt( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As [Object] = Nothing _
 	) As <MarshalAs(UnmanagedType.Struct)> [Object]
 
 	'Objekt
@@ -171,7 +171,7 @@ Public Interface INachrichtenZusatzQS
 	''' </summary>
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743840)> _
 	Sub AddNew( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal nNummer As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As [Object] = Nothing _
 	)
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743841)> _
@@ -182,7 +182,7 @@ Public Interface INachrichtenZusatzQS
 	''' </summary>
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743842)> _
 	Sub Delete( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Nummer As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As [Object] = Nothing _
 	)
 
 	''' <summary>
@@ -192,27 +192,27 @@ Public Interface INachrichtenZusatzQS
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743843)> _
 	Sub Move( _
 	 <[In]()> ByVal nZeilen As Integer, _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing _
 	)
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743844)> _
 	Sub MoveFirst( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing _
 	)
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743845)> _
 	Sub MoveLast( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing _
 	)
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743846)> _
 	Sub MoveNext( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing _
 	)
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743847)> _
 	Sub MovePrevious( _
-	 <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As [Object] _
+	 <[In](), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As [Object] = Nothing _
 	)
 
 	<MethodImpl(MethodImplOptions.InternalCall), DispId(1610743848)> _

@@ -24,10 +24,10 @@ Public Interface INummernkreisTyp
     ''' and an omitted argument reaches the component as a missing value.
     ''' </summary>
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743808)>
-    Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743809)>
-    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> vDummy As Object)
+    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional vDummy As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743810)>
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -44,17 +44,17 @@ Public Interface INummernkreisTyp
     ''' values are lost.
     ''' </summary>
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743813)>
-    Sub NummernkreisLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef nNummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sKennung As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sTabellenName As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lZähler As Object)
+    Sub NummernkreisLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sKennung As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sTabellenName As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef lZähler As Object = Nothing)
 
     ''' <summary>
     ''' This has the same write-back contract as NummernkreisLesen: each supplied variable
     ''' receives the matching audit value.
     ''' </summary>
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZeitHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZeitModifiziert As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitModifiziert As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerModifiziert As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743815)>
-    Sub NummernkreisSchreiben(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sKennung As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sTabellenName As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> lZähler As Object)
+    Sub NummernkreisSchreiben(<[In], MarshalAs(UnmanagedType.Struct)> Optional sKennung As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sTabellenName As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional lZähler As Object = Nothing)
 
     <DispId(1610743816)>
     ReadOnly Property Nummer As Integer
@@ -105,7 +105,7 @@ Public Interface INummernkreisTyp
     ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743832)>
-    Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743833)>
     Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> sSessionId As String)
@@ -114,7 +114,7 @@ Public Interface INummernkreisTyp
     Sub CloseObject()
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743835)>
-    Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> bNoReadFirst As Object)
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional bNoReadFirst As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743836)>
     Sub CloseRecordSet()
@@ -133,7 +133,7 @@ Public Interface INummernkreisTyp
     Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743841)>
-    Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743842)>
     ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
@@ -201,7 +201,7 @@ Public Interface INummernkreisTyp
     Sub Edit()
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743862)>
-    Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> nNummer As Object)
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional nNummer As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743863)>
     Sub Update()
@@ -214,19 +214,19 @@ Public Interface INummernkreisTyp
     ''' the other Move methods.
     ''' </summary>
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743865)>
-    Sub Move(<[In]> nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub Move(<[In]> nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743866)>
-    Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743867)>
-    Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743868)>
-    Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743869)>
-    Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
 
     <MethodImpl(MethodImplOptions.InternalCall), DispId(1610743870)>
     Sub Requery(<[In]> nZeilen As Integer)

@@ -14,11 +14,11 @@ Public Interface IOP301Codes
     ''' Optional argument arrives at the server as a missing VARIANT.
     ''' </summary>
     <DispId(1610743808)>
-    Function [Export](<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> isStruktur As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Function [Export](<[In](), MarshalAs(UnmanagedType.Struct)> Optional isStruktur As [Object] = Nothing) As <MarshalAs(UnmanagedType.Struct)> [Object]
 
 
     <DispId(1610743809)>
-    Sub [Import](<[In](), MarshalAs(UnmanagedType.Struct)> vVorgabe As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> vDummy As [Object])
+    Sub [Import](<[In](), MarshalAs(UnmanagedType.Struct)> vVorgabe As [Object], <[In](), MarshalAs(UnmanagedType.Struct)> Optional vDummy As [Object] = Nothing)
 
 
     <DispId(1610743810)>
@@ -38,11 +38,11 @@ Public Interface IOP301Codes
     ''' the caller's variables. A caller that omits an argument gets no value for that field.
     ''' </summary>
     <DispId(1610743813)>
-    Sub OP301_CodesLesen(<[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef nNummer As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sKennung As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lKapitel As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lGruppe As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBezeichnung As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef bIsMarked As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef lCodeLänge As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef vHinweis As [Object])
+    Sub OP301_CodesLesen(<[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef sKennung As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef lKapitel As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef lGruppe As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef sBezeichnung As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef bIsMarked As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef lCodeLänge As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef vHinweis As [Object] = Nothing)
 
 
     <DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZeitHinzugefügt As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerHinzugefügt As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sZeitModifiziert As [Object], <[In](), Out(), [Optional], MarshalAs(UnmanagedType.Struct)> ByRef sBenutzerModifiziert As [Object])
+    Sub ModifikationsNachweisLesen(<[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitHinzugefügt As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerHinzugefügt As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitModifiziert As [Object] = Nothing, <[In](), Out(), MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerModifiziert As [Object] = Nothing)
 
 
     ''' <summary>
@@ -50,7 +50,7 @@ Public Interface IOP301Codes
     ''' number is set only through AddNew's optional argument.
     ''' </summary>
     <DispId(1610743815)>
-    Sub OP301_CodesSchreiben(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> sKennung As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> lKapitel As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> lGruppe As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> sBezeichnung As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> bIsMarked As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> lCodeLänge As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> vHinweis As [Object])
+    Sub OP301_CodesSchreiben(<[In](), MarshalAs(UnmanagedType.Struct)> Optional sKennung As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional lKapitel As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional lGruppe As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional sBezeichnung As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional bIsMarked As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional lCodeLänge As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional vHinweis As [Object] = Nothing)
 
 
     <DispId(1610743816)>
@@ -130,7 +130,7 @@ Public Interface IOP301Codes
 
 
     <DispId(1610743840)>
-    Function RecordSetAusgabe(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Function RecordSetAusgabe(<[In](), MarshalAs(UnmanagedType.Struct)> Optional sFelder As [Object] = Nothing) As <MarshalAs(UnmanagedType.Struct)> [Object]
 
 
     <DispId(1610743841)>
@@ -142,7 +142,7 @@ Public Interface IOP301Codes
 
 
     <DispId(1610743843)>
-    Sub OpenRecordSet(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> sWhere As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> sSortedBy As [Object], <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> bNoReadFirst As [Object])
+    Sub OpenRecordSet(<[In](), MarshalAs(UnmanagedType.Struct)> Optional sWhere As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional sSortedBy As [Object] = Nothing, <[In](), MarshalAs(UnmanagedType.Struct)> Optional bNoReadFirst As [Object] = Nothing)
 
 
     <DispId(1610743844)>
@@ -162,7 +162,7 @@ Public Interface IOP301Codes
 
 
     <DispId(1610743849)>
-    Function Objekt(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As [Object]) As <MarshalAs(UnmanagedType.Struct)> [Object]
+    Function Objekt(<[In](), MarshalAs(UnmanagedType.Struct)> Optional sFelder As [Object] = Nothing) As <MarshalAs(UnmanagedType.Struct)> [Object]
 
 
     <DispId(1610743850)>
@@ -241,7 +241,7 @@ Public Interface IOP301Codes
 
 
     <DispId(1610743870)>
-    Sub AddNew(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> nNummer As [Object])
+    Sub AddNew(<[In](), MarshalAs(UnmanagedType.Struct)> Optional nNummer As [Object] = Nothing)
 
 
     <DispId(1610743871)>
@@ -257,23 +257,23 @@ Public Interface IOP301Codes
     ''' backward.
     ''' </summary>
     <DispId(1610743873)>
-    Sub Move(<[In]> nZeilen As System.Int32, <[In](), [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As [Object])
+    Sub Move(<[In]> nZeilen As System.Int32, <[In](), MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As [Object] = Nothing)
 
 
     <DispId(1610743874)>
-    Sub MoveFirst(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As [Object])
+    Sub MoveFirst(<[In](), MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As [Object] = Nothing)
 
 
     <DispId(1610743875)>
-    Sub MoveLast(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As [Object])
+    Sub MoveLast(<[In](), MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As [Object] = Nothing)
 
 
     <DispId(1610743876)>
-    Sub MoveNext(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As [Object])
+    Sub MoveNext(<[In](), MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As [Object] = Nothing)
 
 
     <DispId(1610743877)>
-    Sub MovePrevious(<[In](), [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As [Object])
+    Sub MovePrevious(<[In](), MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As [Object] = Nothing)
 
 
     <DispId(1610743878)>

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' Every get and set is a separate round trip through ClntOrbHelper, and nothing is cached in
 	''' this class. Two reads can therefore differ if the remote position moves in between.
 	''' </summary>
-	Public Property AbsolutePosition() As Integer Implements ILeistungserbringer.AbsolutePosition
+	Public Property AbsolutePosition() As Integer
 		Get
 			' A Static local in an instance member is initialised once per instance and then
 			' reused. An empty array means the call carries no named arguments.
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Set
 	End Property
 
-	Public ReadOnly Property BOF() As Boolean Implements ILeistungserbringer.BOF
+	Public ReadOnly Property BOF() As Boolean
 		Get
 			Static args() As String = {}
 			Dim ret As Boolean
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property Count() As Integer Implements ILeistungserbringer.Count
+	Public ReadOnly Property Count() As Integer
 		Get
 			Static args() As String = {}
 			Dim nr As Integer
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property EOF() As Boolean Implements ILeistungserbringer.EOF
+	Public ReadOnly Property EOF() As Boolean
 		Get
 			Static args() As String = {}
 			Dim ret As Boolean
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property LockEdits() As Boolean Implements ILeistungserbringer.LockEdits
+	Public ReadOnly Property LockEdits() As Boolean
 		Get
 			Static args() As String = {}
 			Dim ret As Boolean
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property NameEnvironment() As String Implements ILeistungserbringer.NameEnvironment
+	Public ReadOnly Property NameEnvironment() As String
 		Get
 			Static args() As String = {}
 			Dim ret As String
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property NameConnection() As String Implements ILeistungserbringer.NameConnection
+	Public ReadOnly Property NameConnection() As String
 		Get
 			Static args() As String = {}
 			Dim ret As String
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property NameRecordSet() As String Implements ILeistungserbringer.NameRecordSet
+	Public ReadOnly Property NameRecordSet() As String
 		Get
 			Static args() As String = {}
 			Dim ret As String
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' This property is read and written as Single, so it goes through the float helpers rather
 	''' than the integer ones used by AbsolutePosition.
 	''' </summary>
-	Public Property PercentPosition() As Single Implements ILeistungserbringer.PercentPosition
+	Public Property PercentPosition() As Single
 		Get
 			Static args() As String = {}
 			Dim nr As Single
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Set
 	End Property
 
-	Public ReadOnly Property Restartable() As Boolean Implements ILeistungserbringer.Restartable
+	Public ReadOnly Property Restartable() As Boolean
 		Get
 			Static args() As String = {}
 			Dim ret As Boolean
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Get
 	End Property
 
-	Public ReadOnly Property RowCount() As Integer Implements ILeistungserbringer.RowCount
+	Public ReadOnly Property RowCount() As Integer
 		Get
 			Static args() As String = {}
 			Dim nr As Integer
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' <summary>
 	''' Unlike BOF, EOF and LockEdits, this value is read as an Integer rather than a Boolean.
 	''' </summary>
-	Public ReadOnly Property Updatable() As Integer Implements ILeistungserbringer.Updatable
+	Public ReadOnly Property Updatable() As Integer
 		Get
 			Static args() As String = {}
 			Dim nr As Integer
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' <summary>
 	''' The number comes from the remote object on each call and is returned as is.
 	''' </summary>
-	Public Function NummerZiehen() As Integer Implements ILeistungserbringer.NummerZiehen
+	Public Function NummerZiehen() As Integer
 		Static args() As String = {}
 		Dim nr As Integer
 		Try
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		Return nr
 	End Function
 
-	Public Sub Edit() Implements ILeistungserbringer.Edit
+	Public Sub Edit()
 		Static args() As String = {}
 		Try
 			ClntOrbHelper.prc_(CheckRef, "Edit", args)
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' When nNummer is omitted, Nothing is sent to the server as it stands. This class does not
 	''' pick a number itself.
 	''' </summary>
-	Public Sub AddNew(Optional ByVal nNummer As Object = Nothing) Implements ILeistungserbringer.AddNew
+	Public Sub AddNew(Optional ByVal nNummer As Object = Nothing)
 		Static args() As String = {"nNummer"}
 		Try
 			ClntOrbHelper.prc_vv(CheckRef, "AddNew", args, nNummer)
@@ -243,7 +243,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Try
 	End Sub
 
-	Public Sub Update() Implements ILeistungserbringer.Update
+	Public Sub Update()
 		Static args() As String = {}
 		Try
 			ClntOrbHelper.prc_(CheckRef, "Update", args)
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Try
 	End Sub
 
-	Public Sub Delete() Implements ILeistungserbringer.Delete
+	Public Sub Delete()
 		Static args() As String = {}
 		Try
 			ClntOrbHelper.prc_(CheckRef, "Delete", args)
@@ -265,7 +265,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' nZeilen is passed by value as an Integer, while KennungLesen stays an untyped Object and may
 	''' be Nothing.
 	''' </summary>
-	Public Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing) Implements ILeistungserbringer.Move
+	Public Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
 		' The two names are listed in the same order as nZeilen and KennungLesen in the call
 		' below.
 		Static args() As String = {"nZeilen", "KennungLesen"}
@@ -276,7 +276,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Try
 	End Sub
 
-	Public Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing) Implements ILeistungserbringer.MoveFirst
+	Public Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
 		Static args() As String = {"KennungLesen"}
 		Try
 			ClntOrbHelper.prc_vv(CheckRef, "MoveFirst", args, KennungLesen)
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Try
 	End Sub
 
-	Public Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing) Implements ILeistungserbringer.MoveLast
+	Public Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
 		Static args() As String = {"KennungLesen"}
 		Try
 			ClntOrbHelper.prc_vv(CheckRef, "MoveLast", args, KennungLesen)
@@ -294,7 +294,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Try
 	End Sub
 
-	Public Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing) Implements ILeistungserbringer.MoveNext
+	Public Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
 		Static args() As String = {"KennungLesen"}
 		Try
 			ClntOrbHelper.prc_vv(CheckRef, "MoveNext", args, KennungLesen)
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class Leistungserbringer
 		End Try
 	End Sub
 
-	Public Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing) Implements ILeistungserbringer.MovePrevious
+	Public Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
 		Static args() As String = {"KennungLesen"}
 		Try
 			ClntOrbHelper.prc_vv(CheckRef, "MovePrevious", args, KennungLesen)

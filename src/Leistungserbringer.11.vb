@@ -231,7 +231,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' Overridden only to attach the interface implementation. Reads and writes go straight to the
     ''' base class.
     ''' </summary>
-    Public Overrides Property StringRef() As String Implements ILeistungserbringer.StringRef
+    Public Overrides Property StringRef() As String
         Get
             Return MyBase.StringRef
         End Get
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' Same as StringRef: the override exists to implement the interface, and the base class keeps
     ''' the behaviour.
     ''' </summary>
-    Public Overrides Property NoDestroy() As Boolean Implements ILeistungserbringer.NoDestroy
+    Public Overrides Property NoDestroy() As Boolean
         Get
             Return MyBase.NoDestroy
         End Get

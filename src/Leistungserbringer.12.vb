@@ -489,10 +489,10 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
     ''' <summary>
-    ''' The interface's Item maps onto the class's default indexed property, so lookups by field
+    ''' The interface's Feld maps onto the class's default indexed property, so lookups by field
     ''' name resolve there. That includes whatever happens for an unknown or empty sFeldName.
     ''' </summary>
-    Private Property ILeistungserbringer_Item(sFeldName As String) As Object Implements ILeistungserbringer.Item
+    Private Property ILeistungserbringer_Item(sFeldName As String) As Object Implements ILeistungserbringer.Feld
         Get
             ' Me(sFeldName) only compiles while the class keeps a default property that takes a
             ' String. Removing that default breaks this line.

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class Leistungserbringer
 
 #Region "BenutzerModifiziert"
     ''' <summary>letzter benutzer der die extension modifiziert hat</summary>
-    Public ReadOnly Property BenutzerModifiziert() As String Implements ILeistungserbringer.BenutzerModifiziert
+    Public ReadOnly Property BenutzerModifiziert() As String
         Get
             ' A Static local in an instance member is created once per object and reused on every
             ' later call. The array is shared between calls and must never be modified. An empty
@@ -30,7 +30,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "IK"
     ''' <summary>ik der Netz</summary>
-    Public Property IK() As String Implements ILeistungserbringer.IK
+    Public Property IK() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "Name"
     ''' <summary>name des leistungserbringers z.b. für Netz</summary>
-    Public Property Name() As String Implements ILeistungserbringer.Name
+    Public Property Name() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "Straße"
     ''' <summary>straße des leistungserbringers</summary>
-    Public Property Straße() As String Implements ILeistungserbringer.Straße
+    Public Property Straße() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "PLZ"
     ''' <summary>postleitzahl des leistungserbringers</summary>
-    Public Property PLZ() As String Implements ILeistungserbringer.PLZ
+    Public Property PLZ() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "Ort"
     ''' <summary>ort des leistungserbringers</summary>
-    Public Property Ort() As String Implements ILeistungserbringer.Ort
+    Public Property Ort() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "Telefon"
     ''' <summary>telefon des leistungserbringers</summary>
-    Public Property Telefon() As String Implements ILeistungserbringer.Telefon
+    Public Property Telefon() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "Hinweis"
     ''' <summary>zusätzlicher Information zum leistungserbringer</summary>
-    Public Property Hinweis() As String Implements ILeistungserbringer.Hinweis
+    Public Property Hinweis() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -188,7 +188,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "AnsprechPartner"
     ''' <summary>name des Ansprechpartners im Netz vom leistungserbringer </summary>
-    Public Property AnsprechPartner() As String Implements ILeistungserbringer.AnsprechPartner
+    Public Property AnsprechPartner() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "AnsprechpartnerDirektruf"
     ''' <summary>Rufnummer des Ansprechpartners im Netz vom leistungserbringer</summary>
-    Public Property AnsprechpartnerDirektruf() As String Implements ILeistungserbringer.AnsprechpartnerDirektruf
+    Public Property AnsprechpartnerDirektruf() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "AnsprechpartnerTelefon"
     ''' <summary>Telefon des Ansprechpartners im Netz vom leistungserbringer</summary>
-    Public Property AnsprechpartnerTelefon() As String Implements ILeistungserbringer.AnsprechpartnerTelefon
+    Public Property AnsprechpartnerTelefon() As String
         Get
             Static asCVB As String() = New String() {}
             Try
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #End Region
 #Region "AnsprechpartnerFax"
     ''' <summary>Fax des Ansprechpartners im Netz vom leistungserbringer</summary>
-    Public Property AnsprechpartnerFax() As String Implements ILeistungserbringer.AnsprechpartnerFax
+    Public Property AnsprechpartnerFax() As String
         Get
             Static asCVB As String() = New String() {}
             Try

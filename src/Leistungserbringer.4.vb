@@ -15,7 +15,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' "put_X" must match the remote accessors exactly, and renaming a property here does not rename
   ''' them.
   ''' </summary>
-  Public Property AnsprechpartnerVertreter() As String Implements ILeistungserbringer.AnsprechpartnerVertreter
+  Public Property AnsprechpartnerVertreter() As String
   Get
     
     ' A Static local in an instance member is kept per object, so this empty name list is built
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' The number is a 32-bit Integer, so the getter and setter use the fnl_ and prc_vl helpers
   ''' instead of the string variants used elsewhere.
   ''' </summary>
-  Public Property KrankenhausNr() As Integer Implements ILeistungserbringer.KrankenhausNr
+  Public Property KrankenhausNr() As Integer
   Get
     
     Static m_parameters() As String = {}
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' Typed as Object, this property passes whatever the remote side returns or receives through
   ''' fnv_ and prc_vv without any conversion or validation here.
   ''' </summary>
-  Public Property NachrichtenFilter() As Object Implements ILeistungserbringer.NachrichtenFilter
+  Public Property NachrichtenFilter() As Object
   Get
     
     Static m_parameters() As String = {}
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property AbrechnungsCode"
                 
         
-  Public Property AbrechnungsCode() As String Implements ILeistungserbringer.AbrechnungsCode
+  Public Property AbrechnungsCode() As String
   Get
     
     Static m_parameters() As String = {}
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property Tarifkennzeichen"
                 
         
-  Public Property Tarifkennzeichen() As String Implements ILeistungserbringer.Tarifkennzeichen
+  Public Property Tarifkennzeichen() As String
   Get
     
     Static m_parameters() As String = {}
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property Rechnungsart"
                 
         
-  Public Property Rechnungsart() As String Implements ILeistungserbringer.Rechnungsart
+  Public Property Rechnungsart() As String
   Get
     
     Static m_parameters() As String = {}
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property AbrechnungsCode105"
                 
         
-  Public Property AbrechnungsCode105() As String Implements ILeistungserbringer.AbrechnungsCode105
+  Public Property AbrechnungsCode105() As String
   Get
     
     Static m_parameters() As String = {}
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property TarifKennzeichen105"
                 
         
-  Public Property TarifKennzeichen105() As String Implements ILeistungserbringer.TarifKennzeichen105
+  Public Property TarifKennzeichen105() As String
   Get
     
     Static m_parameters() As String = {}
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property RechnungsArt105"
                 
         
-  Public Property RechnungsArt105() As String Implements ILeistungserbringer.RechnungsArt105
+  Public Property RechnungsArt105() As String
   Get
     
     Static m_parameters() As String = {}
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' This property is read-only because only the get_Zertifikat accessor is forwarded and there is
   ''' no put counterpart.
   ''' </summary>
-  Public ReadOnly Property Zertifikat() As Object Implements ILeistungserbringer.Zertifikat
+  Public ReadOnly Property Zertifikat() As Object
   Get
     
     Static m_parameters() As String = {}
@@ -281,7 +281,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property AbrechnungsCode300"
                 
         
-  Public Property AbrechnungsCode300() As String Implements ILeistungserbringer.AbrechnungsCode300
+  Public Property AbrechnungsCode300() As String
   Get
     
     Static m_parameters() As String = {}
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class Leistungserbringer
 #Region "Property TarifKennzeichen300"
                 
         
-  Public Property TarifKennzeichen300() As String Implements ILeistungserbringer.TarifKennzeichen300
+  Public Property TarifKennzeichen300() As String
   Get
     
     Static m_parameters() As String = {}

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' Each accessor forwards to a broker member chosen by the string "get_" or "put_" plus a name.
     ''' Renaming the .NET property leaves that string, and so the remote call, unchanged.
     ''' </summary>
-    Public Property RechnungsArt300 As String Implements ILeistungserbringer.RechnungsArt300
+    Public Property RechnungsArt300 As String
         Get
             ' Static creates this names array once per accessor and reuses it on every later call.
             ' Empty means the getter passes no named arguments.
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Software302 As String Implements ILeistungserbringer.Software302
+    Public Property Software302 As String
         Get
             Static m_names() As String = {}
             Try
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Software105 As String Implements ILeistungserbringer.Software105
+    Public Property Software105 As String
         Get
             Static m_names() As String = {}
             Try
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Software300 As String Implements ILeistungserbringer.Software300
+    Public Property Software300 As String
         Get
             Static m_names() As String = {}
             Try
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Software295 As String Implements ILeistungserbringer.Software295
+    Public Property Software295 As String
         Get
             Static m_names() As String = {}
             Try
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Vertragsbereich295 As String Implements ILeistungserbringer.Vertragsbereich295
+    Public Property Vertragsbereich295 As String
         Get
             Static m_names() As String = {}
             Try
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' <summary>
     ''' There is no put_ call for Bindungen, so this proxy only reads it.
     ''' </summary>
-    Public ReadOnly Property Bindungen As Object Implements ILeistungserbringer.Bindungen
+    Public ReadOnly Property Bindungen As Object
         Get
             Static m_names() As String = {}
             Try
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Get
     End Property
 
-    Public Property Verschlüsselung As Object Implements ILeistungserbringer.Verschlüsselung
+    Public Property Verschlüsselung As Object
         Get
             Static m_names() As String = {}
             Try
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property LEAbrSchlüssel As Object Implements ILeistungserbringer.LEAbrSchlüssel
+    Public Property LEAbrSchlüssel As Object
         Get
             Static m_names() As String = {}
             Try
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property MonatErsteAbrechnung As Date Implements ILeistungserbringer.MonatErsteAbrechnung
+    Public Property MonatErsteAbrechnung As Date
         Get
             Static m_names() As String = {}
             Try
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property IsVerdichtung302 As Boolean Implements ILeistungserbringer.IsVerdichtung302
+    Public Property IsVerdichtung302 As Boolean
         Get
             Static m_names() As String = {}
             Try
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property AbrechnungsCodeÜberschreiben As Boolean Implements ILeistungserbringer.AbrechnungsCodeÜberschreiben
+    Public Property AbrechnungsCodeÜberschreiben As Boolean
         Get
             Static m_names() As String = {}
             Try

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' Every property here is a pass-through: nothing is cached, so each read and each write is a
     ''' separate call to the server and sees whatever the server holds at that moment.
     ''' </summary>
-    Public Property AbrechnungsCodeÜberschreiben105() As Boolean Implements ILeistungserbringer.AbrechnungsCodeÜberschreiben105
+    Public Property AbrechnungsCodeÜberschreiben105() As Boolean
         Get
             ' Static creates this array once per instance and reuses it on later calls. The getter
             ' sends no named arguments, so the array stays empty.
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property AbrechnungsCodeÜberschreiben300() As Boolean Implements ILeistungserbringer.AbrechnungsCodeÜberschreiben300
+    Public Property AbrechnungsCodeÜberschreiben300() As Boolean
         Get
             Static argNames As String() = New String() {}
             Try
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Umsatzsteuernummer() As String Implements ILeistungserbringer.Umsatzsteuernummer
+    Public Property Umsatzsteuernummer() As String
         Get
             Static argNames As String() = New String() {}
             Try
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property UmsatzsteuerBefreit() As Boolean Implements ILeistungserbringer.UmsatzsteuerBefreit
+    Public Property UmsatzsteuerBefreit() As Boolean
         Get
             Static argNames As String() = New String() {}
             Try
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' Object carries whatever the server returns for the table. Nothing here checks its shape or
     ''' type, and a set passes the value on as given.
     ''' </summary>
-    Public Property SkontoTabelle() As Object Implements ILeistungserbringer.SkontoTabelle
+    Public Property SkontoTabelle() As Object
         Get
             Static argNames As String() = New String() {}
             Try
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' remote names. Adding a setting means copying all three and changing just those names, Ü to
     ''' Ue included.
     ''' </summary>
-    Public Property Umsatzsteuernummer105() As String Implements ILeistungserbringer.Umsatzsteuernummer105
+    Public Property Umsatzsteuernummer105() As String
         Get
             Static argNames As String() = New String() {}
             Try
@@ -143,7 +143,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property UmsatzsteuerBefreit105() As Boolean Implements ILeistungserbringer.UmsatzsteuerBefreit105
+    Public Property UmsatzsteuerBefreit105() As Boolean
         Get
             Static argNames As String() = New String() {}
             Try
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' This is the same pass-through as SkontoTabelle, with no check of the table's contents before
     ''' it is sent.
     ''' </summary>
-    Public Property SkontoTabelle105() As Object Implements ILeistungserbringer.SkontoTabelle105
+    Public Property SkontoTabelle105() As Object
         Get
             Static argNames As String() = New String() {}
             Try
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property Umsatzsteuernummer300() As String Implements ILeistungserbringer.Umsatzsteuernummer300
+    Public Property Umsatzsteuernummer300() As String
         Get
             Static argNames As String() = New String() {}
             Try
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property UmsatzsteuerBefreit300() As Boolean Implements ILeistungserbringer.UmsatzsteuerBefreit300
+    Public Property UmsatzsteuerBefreit300() As Boolean
         Get
             Static argNames As String() = New String() {}
             Try
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class Leistungserbringer
         End Set
     End Property
 
-    Public Property SkontoTabelle300() As Object Implements ILeistungserbringer.SkontoTabelle300
+    Public Property SkontoTabelle300() As Object
         Get
             Static argNames As String() = New String() {}
             Try

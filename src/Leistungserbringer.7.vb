@@ -7,7 +7,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' after the property, so these strings must match the server's operation names exactly, and a
     ''' rename on either side alone breaks the call.
     ''' </summary>
-    Public Property Bundesland As String Implements ILeistungserbringer.Bundesland
+    Public Property Bundesland As String
         Get
             ' A Static local in an instance member is kept per object, so this array is built once
             ' per object rather than on every call. It is empty because the getter sends no
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property KVBezirk As String Implements ILeistungserbringer.KVBezirk
+    Public Property KVBezirk As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' fnv_ and prc_vv instead of fns_ and prc_vs. Changing its type means switching both helper
     ''' calls, the getter's and the setter's, together.
     ''' </summary>
-    Public Property HinweisText As Object Implements ILeistungserbringer.HinweisText
+    Public Property HinweisText As Object
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class Leistungserbringer
     ''' Fax295 are not the same: this class has no AnsprechpartnerFax295, and adding one requires
     ''' the interface, the server operation and this wrapper together.
     ''' </summary>
-    Public Property Ansprechpartner105 As String Implements ILeistungserbringer.Ansprechpartner105
+    Public Property Ansprechpartner105 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property AnsprechpartnerTelefon105 As String Implements ILeistungserbringer.AnsprechpartnerTelefon105
+    Public Property AnsprechpartnerTelefon105 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property AnsprechpartnerFax105 As String Implements ILeistungserbringer.AnsprechpartnerFax105
+    Public Property AnsprechpartnerFax105 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property Ansprechpartner300 As String Implements ILeistungserbringer.Ansprechpartner300
+    Public Property Ansprechpartner300 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property AnsprechpartnerTelefon300 As String Implements ILeistungserbringer.AnsprechpartnerTelefon300
+    Public Property AnsprechpartnerTelefon300 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property AnsprechpartnerFax300 As String Implements ILeistungserbringer.AnsprechpartnerFax300
+    Public Property AnsprechpartnerFax300 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property Ansprechpartner295 As String Implements ILeistungserbringer.Ansprechpartner295
+    Public Property Ansprechpartner295 As String
         Get
             Static paramNames As String() = New String() {}
             Try
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
 
-    Public Property AnsprechpartnerTelefon295 As String Implements ILeistungserbringer.AnsprechpartnerTelefon295
+    Public Property AnsprechpartnerTelefon295 As String
         Get
             Static paramNames As String() = New String() {}
             Try

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' Every property is a remote round trip with nothing cached locally, so each read and each
 	''' write reaches the server and can fail there.
 	''' </summary>
-	Public Property AnsprechpartnerFax295 As String Implements ILeistungserbringer.AnsprechpartnerFax295
+	Public Property AnsprechpartnerFax295 As String
 		Get
 			' Static locals are set up once per instance and reused on every later call. The
 			' array lists the argument names sent with the call, one per passed value: empty
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property Bank As String Implements ILeistungserbringer.Bank
+	Public Property Bank As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property Konto As String Implements ILeistungserbringer.Konto
+	Public Property Konto As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property BLZ As String Implements ILeistungserbringer.BLZ
+	Public Property BLZ As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property IBAN As String Implements ILeistungserbringer.IBAN
+	Public Property IBAN As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property BIC As String Implements ILeistungserbringer.BIC
+	Public Property BIC As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' This pair uses fnb_ and prc_vb to match Boolean. Copying a string property's body here
 	''' means changing both helpers, not just the declared type.
 	''' </summary>
-	Public Property Gekuendigt As Boolean Implements ILeistungserbringer.Gekuendigt
+	Public Property Gekuendigt As Boolean
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class Leistungserbringer
 	''' DateTime and Date are the same type in VB, so the getter and setter agree even though
 	''' they are spelled differently. This pair uses fnd_ and prc_vd.
 	''' </summary>
-	Public Property GekuendigtAb As DateTime Implements ILeistungserbringer.GekuendigtAb
+	Public Property GekuendigtAb As DateTime
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property AnsprechpartnerEmail As String Implements ILeistungserbringer.AnsprechpartnerEmail
+	Public Property AnsprechpartnerEmail As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property AnsprechpartnerEmail105 As String Implements ILeistungserbringer.AnsprechpartnerEmail105
+	Public Property AnsprechpartnerEmail105 As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property AnsprechpartnerEmail300 As String Implements ILeistungserbringer.AnsprechpartnerEmail300
+	Public Property AnsprechpartnerEmail300 As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class Leistungserbringer
 			End Try
 		End Set
 	End Property
-	Public Property AnsprechpartnerEmail295 As String Implements ILeistungserbringer.AnsprechpartnerEmail295
+	Public Property AnsprechpartnerEmail295 As String
 		Get
 			Static m_aryArgs() As String = { }
 			Try

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' sent as "get_" and "put_" calls. For example, reading obj("X") through this Default property
   ''' sends get_Feld with sFeldName set to "X".
   ''' </summary>
-  Default Public Property Feld(sFeldName As String) As Object Implements ILeistungserbringer.Feld
+  Default Public Property Feld(sFeldName As String) As Object
     Get
       ' Static, so the name array is built once per instance rather than on every call. The names
       ' must stay in the same order as the values handed to the helper after them.
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class Leistungserbringer
   End Property
 
 
-  Public ReadOnly Property ObjektKennung As Object Implements ILeistungserbringer.ObjektKennung
+  Public ReadOnly Property ObjektKennung As Object
     Get
       Static asParameter As String() = {}
        Try
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Get
   End Property
 
-  Public ReadOnly Property ObjektEintrag As String Implements ILeistungserbringer.ObjektEintrag
+  Public ReadOnly Property ObjektEintrag As String
     Get
       Static asParameter As String() = {}
        Try
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Get
   End Property
 
-  Public ReadOnly Property ObjektKriterien As Object Implements ILeistungserbringer.ObjektKriterien
+  Public ReadOnly Property ObjektKriterien As Object
     Get
       Static asParameter As String() = {}
        Try
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' An omitted argument is forwarded as Nothing rather than dropped, so the remote call always
   ''' gets one value per name in the list.
   ''' </summary>
-  Public Function RecordSetAusgabe(Optional sFelder As Object= Nothing) As Object Implements ILeistungserbringer.RecordSetAusgabe
+  Public Function RecordSetAusgabe(Optional sFelder As Object= Nothing) As Object
     Static asParameter As String() = {"sFelder"}
     Try
       Dim vTemp As Object
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Function
 
-  Public Sub SchlüsselAbholen() Implements ILeistungserbringer.SchlüsselAbholen
+  Public Sub SchlüsselAbholen()
     Static asParameter As String() = {}
     Try
       ' The remote name spells the umlaut as "ue". Renaming this member must leave the string
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Sub SchlüsselBeantragen() Implements ILeistungserbringer.SchlüsselBeantragen
+  Public Sub SchlüsselBeantragen()
     Static asParameter As String() = {}
     Try
       ClntOrbHelper.prc_(CheckRef(), "SchluesselBeantragen", asParameter)
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Sub CoCoNetSchlüsselÜbernehmen() Implements ILeistungserbringer.CoCoNetSchlüsselÜbernehmen
+  Public Sub CoCoNetSchlüsselÜbernehmen()
     Static asParameter As String() = {}
     Try
       ' Both umlauts become "ue"/"Ue" in the remote name, so this string cannot be derived from
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' ByRef is required here because the ILeistungserbringer signature this member implements
   ''' declares it that way.
   ''' </summary>
-  Public Sub ZertifikatSchlüsselAusDateiEinlesen(ByRef vDateiInhalt As Array) Implements ILeistungserbringer.ZertifikatSchlüsselAusDateiEinlesen
+  Public Sub ZertifikatSchlüsselAusDateiEinlesen(ByRef vDateiInhalt As Array)
     Static asParameter As String() = {"vDateiInhalt"}
     Try
       ClntOrbHelper.prc_ray(CheckRef(), "ZertifikatSchluesselAusDateiEinlesen", asParameter, vDateiInhalt)
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Sub OpenObject(sSessionId As String) Implements ILeistungserbringer.OpenObject
+  Public Sub OpenObject(sSessionId As String)
     Static asParameter As String() = {"sSessionId"}
     Try
       ClntOrbHelper.prc_vs(CheckRef(), "OpenObject", asParameter, sSessionId)
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Sub CloseObject() Implements ILeistungserbringer.CloseObject
+  Public Sub CloseObject()
     Static asParameter As String() = {}
     Try
       ClntOrbHelper.prc_(CheckRef(), "CloseObject", asParameter)
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Sub OpenRecordSet(Optional sWhere As Object= Nothing, Optional sSortedBy As Object= Nothing, Optional bNoReadFirst As Object= Nothing) Implements ILeistungserbringer.OpenRecordSet
+  Public Sub OpenRecordSet(Optional sWhere As Object= Nothing, Optional sSortedBy As Object= Nothing, Optional bNoReadFirst As Object= Nothing)
     ' All three optional values are always passed, even when omitted, in the order of this list.
     ' Adding or removing a parameter means changing the list, the values and the helper together.
     Static asParameter As String() = {"sWhere", "sSortedBy", "bNoReadFirst"}
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Sub CloseRecordSet() Implements ILeistungserbringer.CloseRecordSet
+  Public Sub CloseRecordSet()
     Static asParameter As String() = {}
     Try
       ClntOrbHelper.prc_(CheckRef(), "CloseRecordSet", asParameter)
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Sub
 
-  Public Function ObjektLeseFelderAnzahl() As Integer Implements ILeistungserbringer.ObjektLeseFelderAnzahl
+  Public Function ObjektLeseFelderAnzahl() As Integer
     Static asParameter As String() = {}
     Try
       Dim vTemp As Integer
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Function
 
-  Public Function ObjektSchreibFelderAnzahl() As Integer Implements ILeistungserbringer.ObjektSchreibFelderAnzahl
+  Public Function ObjektSchreibFelderAnzahl() As Integer
     Static asParameter As String() = {}
     Try
       Dim vTemp As Integer
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Function
 
-  Public Property RecordSet(sFelder As Object) As Object Implements ILeistungserbringer.RecordSet
+  Public Property RecordSet(sFelder As Object) As Object
     Set(ByVal value As Object)
       Static asParameter As String() = {"sFelder", "value"}
       Try
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Get
   End Property
 
-  Public Function Objekt(Optional sFelder As Object= Nothing) As Object Implements ILeistungserbringer.Objekt
+  Public Function Objekt(Optional sFelder As Object= Nothing) As Object
     Static asParameter As String() = {"sFelder"}
     Try
       Dim vTemp As Object
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Function
 
-  Public ReadOnly Property Liste As Object Implements ILeistungserbringer.Liste
+  Public ReadOnly Property Liste As Object
     Get
       Static asParameter As String() = {}
        Try
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class Leistungserbringer
   ''' ByRef on Feld is required here because the ILeistungserbringer signature this member
   ''' implements declares it that way.
   ''' </summary>
-  Public Function FeldLesen(ByRef Feld As String, Where As String) As Object Implements ILeistungserbringer.FeldLesen
+  Public Function FeldLesen(ByRef Feld As String, Where As String) As Object
     Static asParameter As String() = {"Feld", "Where"}
     Try
       Dim vTemp As Object
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Function
 
-  Public Function FelderLesen(Felder As Object, Where As String) As Object Implements ILeistungserbringer.FelderLesen
+  Public Function FelderLesen(Felder As Object, Where As String) As Object
     Static asParameter As String() = {"Felder", "Where"}
     Try
       Dim vTemp As Object
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Try
   End Function
 
-  Public Function RecordSetLesen(Felder As Object, Where As String) As Object Implements ILeistungserbringer.RecordSetLesen
+  Public Function RecordSetLesen(Felder As Object, Where As String) As Object
     Static asParameter As String() = {"Felder", "Where"}
     Try
       Dim vTemp As Object

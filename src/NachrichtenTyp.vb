@@ -148,7 +148,7 @@ Public NotInheritable Class NachrichtenTyp
 	Public Sub NachrichtenTypLesen(Optional ByRef nNummer As Object = Nothing,Optional ByRef sKennung As Object = Nothing, _
 			Optional ByRef sBezeichnung As Object = Nothing,Optional ByRef sVarianteArt As Object = Nothing, _
 			Optional ByRef nVarianteFeldNr As Object = Nothing,Optional ByRef nGesetzesVorlage As Object = Nothing, _
-			Optional ByRef nNachrichtenGruppenTyp As Object = Nothing,Optional ByRef lVersandEinheitsTypNr As Object = Nothing) 
+			Optional ByRef nNachrichtenGruppenTyp As Object = Nothing,Optional ByRef lVersandEinheitsTypNr As Object = Nothing) Implements INachrichtenTyp.NachrichtenTypLesen 
 		Const sFuncName As String = "NachrichtenTypLesen"
 		' The order must match both the parameter list and the argument order in the call below.
 		Static asParams() As String = {"nNummer", "sKennung", "sBezeichnung", "sVarianteArt", _
@@ -167,7 +167,7 @@ Public NotInheritable Class NachrichtenTyp
 	''' in their remote names instead.
 	''' </summary>
 	Public Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing,Optional ByRef sBenutzerHinzugefügt As Object = Nothing, _
-			Optional ByRef sZeitModifiziert As Object = Nothing,Optional ByRef sBenutzerModifiziert As Object = Nothing) 
+			Optional ByRef sZeitModifiziert As Object = Nothing,Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements INachrichtenTyp.ModifikationsNachweisLesen 
 		Const sFuncName As String = "ModifikationsNachweisLesen"
 		Static asParams() As String = {"sZeitHinzugefügt", "sBenutzerHinzugefügt", "sZeitModifiziert", "sBenutzerModifiziert"}
 		
@@ -187,7 +187,7 @@ Public NotInheritable Class NachrichtenTyp
 	Public Sub NachrichtenTypSchreiben(Optional ByVal sKennung As Object = Nothing,Optional ByVal sBezeichnung As Object = Nothing, _
 			Optional ByVal sVarianteArt As Object = Nothing,Optional ByVal nVarianteFeldNr As Object = Nothing, _
 			Optional ByVal nGesetzesVorlage As Object = Nothing,Optional ByVal nNachrichtenGruppenTyp As Object = Nothing, _
-			Optional ByVal lVersandEinheitsTypNr As Object = Nothing) 
+			Optional ByVal lVersandEinheitsTypNr As Object = Nothing) Implements INachrichtenTyp.NachrichtenTypSchreiben 
 		Const sFuncName As String = "NachrichtenTypSchreiben"
 		Static asParams() As String = {"sKennung", "sBezeichnung", "sVarianteArt", "nVarianteFeldNr", _
 			"nGesetzesVorlage", "nNachrichtenGruppenTyp", "lVersandEinheitsTypNr"}

@@ -97,14 +97,13 @@ Public NotInheritable Class NachrichtenTypVariante
 
     End Function
     ''' <summary>
-    ''' This member is not mapped to INachrichtenTypVariante. Its parameters are ByRef Object, so
-    ''' any value the helper writes into them reaches the caller's variables. An omitted argument is
-    ''' just a Nothing placeholder.
+    ''' Its parameters are ByRef Object, so any value the helper writes into them reaches the
+    ''' caller's variables. An omitted argument is just a Nothing placeholder.
     ''' </summary>
     Public Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing,
                                           Optional ByRef sBenutzerHinzugefügt As Object = Nothing,
                                           Optional ByRef sZeitModifiziert As Object = Nothing,
-                                          Optional ByRef sBenutzerModifiziert As Object = Nothing)
+                                          Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements INachrichtenTypVariante.ModifikationsNachweisLesen
 
         Const keySZEITHINZUGEFÜGT As String = "sZeitHinzugefügt"
         Const keySBENUTZERHINZUGEFÜGT As String = "sBenutzerHinzugefügt"
@@ -145,7 +144,7 @@ Public NotInheritable Class NachrichtenTypVariante
                                            Optional ByRef sAnwendungsCode As Object = Nothing,
                                            Optional ByRef lSegmentGruppenTyp As Object = Nothing,
                                            Optional ByRef sVorgabewertVariante As Object = Nothing,
-                                           Optional ByRef lFortschreibung As Object = Nothing)
+                                           Optional ByRef lFortschreibung As Object = Nothing) Implements INachrichtenTypVariante.NachrichtenTypVarianteLesen
 
         Const keyNNUMMER As String = "nNummer"
         Const keySKENNUNG As String = "sKennung"
@@ -211,7 +210,7 @@ Public NotInheritable Class NachrichtenTypVariante
                                                Optional sAnwendungsCode As Object = Nothing,
                                                Optional lSegmentGruppenTyp As Object = Nothing,
                                                Optional sVorgabewertVariante As Object = Nothing,
-                                               Optional lFortschreibung As Object = Nothing)
+                                               Optional lFortschreibung As Object = Nothing) Implements INachrichtenTypVariante.NachrichtenTypVarianteSchreiben
 
         Const keySKENNUNG As String = "sKennung"
         Const keyNNACHRICHTENTYP As String = "nNachrichtenTyp"

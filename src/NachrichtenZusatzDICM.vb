@@ -100,7 +100,7 @@ Public NotInheritable Class NachrichtenZusatzDICM
         Optional ByRef sVKNR As Object = Nothing, Optional ByRef sKartenIK As Object = Nothing, Optional ByRef sLANR As Object = Nothing, Optional ByRef sBSNR As Object = Nothing, _
         Optional ByRef sFachbereich As Object = Nothing, Optional ByRef sQuartal As Object = Nothing, Optional ByRef sRechnungsNR As Object = Nothing, _
         Optional ByRef sRechnungsbetrag As Object = Nothing, Optional ByRef dRechnungsdatum As Object = Nothing, Optional ByRef sVersichertenNr As Object = Nothing, _
-        Optional ByRef sStatus As Object = Nothing, Optional ByRef sIKArzt As Object = Nothing, Optional ByRef dErsterTag As Object = Nothing, Optional ByRef sIKKHG As Object = Nothing)
+        Optional ByRef sStatus As Object = Nothing, Optional ByRef sIKArzt As Object = Nothing, Optional ByRef dErsterTag As Object = Nothing, Optional ByRef sIKKHG As Object = Nothing) Implements INachrichtenZusatzDICM.NachrichtenZusatzDICMLesen
         Const sMethodMethod As String = "NachrichtenZusatzDICMLesen"
         ' These names travel with the values and must stay in the same order as the arguments on
         ' the call below. Reordering one list without the other pairs each name with the wrong
@@ -125,7 +125,7 @@ Public NotInheritable Class NachrichtenZusatzDICM
         Optional ByVal sKartenIK As Object = Nothing, Optional ByVal sLANR As Object = Nothing, Optional ByVal sBSNR As Object = Nothing, Optional ByVal sFachbereich As Object = Nothing, _
         Optional ByVal sQuartal As Object = Nothing, Optional ByVal sRechnungsNR As Object = Nothing, Optional ByVal sRechnungsbetrag As Object = Nothing, Optional ByVal dRechnungsdatum As Object = Nothing, _
         Optional ByVal sVersichertenNr As Object = Nothing, Optional ByVal sStatus As Object = Nothing, Optional ByVal sIKArzt As Object = Nothing, _
-        Optional ByVal dErsterTag As Object = Nothing, Optional ByVal sIKKHG As Object = Nothing)
+        Optional ByVal dErsterTag As Object = Nothing, Optional ByVal sIKKHG As Object = Nothing) Implements INachrichtenZusatzDICM.NachrichtenZusatzDICMSchreiben
         Const sMethodMethod As String = "NachrichtenZusatzDICMSchreiben"
         ' The name list has 18 entries because this call has no nNummer. It must keep the same
         ' order as the arguments passed below.

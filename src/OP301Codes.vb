@@ -1260,17 +1260,13 @@ Public NotInheritable Class OP301Codes
     Private Function IOP301Codes_ObjektIdentifikationsFelder() As Object Implements IOP301Codes.ObjektIdentifikationsFelder
         Return ObjektIdentifikationsFelder()
     End Function
-    ''' <summary>
-    ''' This is not marked Implements, unlike the members around it. It forwards to
-    ''' OP301_CodesLesen, so the ByRef values still reach its own caller.
-    ''' </summary>
-    Private Sub IOP301Codes_OP301_CodesLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef lKapitel As Object = Nothing, Optional ByRef lGruppe As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef bIsMarked As Object = Nothing, Optional ByRef lCodeLänge As Object = Nothing, Optional ByRef vHinweis As Object = Nothing)
+    Private Sub IOP301Codes_OP301_CodesLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef lKapitel As Object = Nothing, Optional ByRef lGruppe As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef bIsMarked As Object = Nothing, Optional ByRef lCodeLänge As Object = Nothing, Optional ByRef vHinweis As Object = Nothing) Implements IOP301Codes.OP301_CodesLesen
         OP301_CodesLesen(nNummer, sKennung, lKapitel, lGruppe, sBezeichnung, bIsMarked, lCodeLänge, vHinweis)
     End Sub
-    Private Sub IOP301Codes_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
+    Private Sub IOP301Codes_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements IOP301Codes.ModifikationsNachweisLesen
         ModifikationsNachweisLesen(sZeitHinzugefügt, sBenutzerHinzugefügt, sZeitModifiziert, sBenutzerModifiziert)
     End Sub
-    Private Sub IOP301Codes_OP301_CodesSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal lKapitel As Object = Nothing, Optional ByVal lGruppe As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal bIsMarked As Object = Nothing, Optional ByVal lCodeLänge As Object = Nothing, Optional ByVal vHinweis As Object = Nothing)
+    Private Sub IOP301Codes_OP301_CodesSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal lKapitel As Object = Nothing, Optional ByVal lGruppe As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal bIsMarked As Object = Nothing, Optional ByVal lCodeLänge As Object = Nothing, Optional ByVal vHinweis As Object = Nothing) Implements IOP301Codes.OP301_CodesSchreiben
         OP301_CodesSchreiben(sKennung, lKapitel, lGruppe, sBezeichnung, bIsMarked, lCodeLänge, vHinweis)
     End Sub
     Private ReadOnly Property IOP301Codes_Nummer() As Integer Implements IOP301Codes.Nummer
