@@ -154,7 +154,7 @@ Public NotInheritable Class DAV
          <[Optional], DefaultParameterValue(Nothing)> ByRef ExternerVerteiler As Object,
          <[Optional], DefaultParameterValue(Nothing)> ByRef HinweisText As Object,
          <[Optional], DefaultParameterValue(Nothing)> ByRef DefaultRZIK As Object,
-         <[Optional], DefaultParameterValue(Nothing)> ByRef Kommunikation As Object)
+         <[Optional], DefaultParameterValue(Nothing)> ByRef Kommunikation As Object) Implements IDAV.DAVLesen
         ' Static, so the array is built once and shared by every call and instance. Entries
         ' follow the argument order of the call below one for one, including the spellings
         ' with ß and ä.
@@ -215,7 +215,7 @@ Public NotInheritable Class DAV
         (<[Optional], DefaultParameterValue(Nothing)> ByRef sZeitHinzugefügt As Object,
          <[Optional], DefaultParameterValue(Nothing)> ByRef sBenutzerHinzugefügt As Object,
          <[Optional], DefaultParameterValue(Nothing)> ByRef sZeitModifiziert As Object,
-         <[Optional], DefaultParameterValue(Nothing)> ByRef sBenutzerModifiziert As Object)
+         <[Optional], DefaultParameterValue(Nothing)> ByRef sBenutzerModifiziert As Object) Implements IDAV.ModifikationsNachweisLesen
         Static sNames As String() = {
             "sZeitHinzugefügt",
             "sBenutzerHinzugefügt",
@@ -263,7 +263,7 @@ Public NotInheritable Class DAV
          Optional ExternerVerteiler As Object = Nothing,
          Optional HinweisText As Object = Nothing,
          Optional DefaultRZIK As Object = Nothing,
-         Optional Kommunikation As Object = Nothing)
+         Optional Kommunikation As Object = Nothing) Implements IDAV.DAVSchreiben
         ' This is the DAVLesen list without Zertifikat and Bindungen. Names must stay in
         ' exactly the order of the arguments passed below.
         Static sNames As String() = {

@@ -110,7 +110,7 @@ Public NotInheritable Class DateiAnKP
         Optional ByRef ElektronischeUnterschrift As Object = Nothing, _
         Optional ByRef FehlerNummer As Object = Nothing, _
         Optional ByRef FehlerText As Object = Nothing, _
-        Optional ByRef AnzahlVersuche As Object = Nothing)
+        Optional ByRef AnzahlVersuche As Object = Nothing) Implements IDateiAnKP.DateiAnKommunikationsPartnerLesen
 		Const cPROCEDURE_NAME As String = "DateiAnKommunikationsPartnerLesen"
 		' These 25 names must stay in the same order as the 25 arguments in the call below. Adding
 		' or moving a field means changing this list, the parameter list and the call together.
@@ -151,7 +151,7 @@ Public NotInheritable Class DateiAnKP
         Optional ByVal ElektronischeUnterschrift As Object = Nothing, _
         Optional ByVal FehlerNummer As Object = Nothing, _
         Optional ByVal FehlerText As Object = Nothing, _
-        Optional ByVal AnzahlVersuche As Object = Nothing)
+        Optional ByVal AnzahlVersuche As Object = Nothing) Implements IDateiAnKP.DateiAnKommunikationsPartnerSchreiben
         Const cPROCEDURE_NAME As String = "DateiAnKommunikationsPartnerSchreiben"
         ' The same 25 names in the same order as in DateiAnKommunikationsPartnerLesen. The Record
         ' structure and both Record methods depend on that order.

@@ -144,7 +144,7 @@ Public NotInheritable Class Drucker
                             , Optional ByRef NachrichtenTyp As Object = Nothing _
                             , Optional ByRef AbweichungAusschliessen As Object = Nothing _
                             , Optional ByRef Passwort As Object = Nothing _
-                            )
+                            ) Implements IDrucker.DruckerLesen
         ' Sixteen names in parameter order. RecordLesen depends on this same order through its
         ' array indexes 0 to 15.
         Static aParameter As String() = {"Nummer", "Kennung", "Bezeichnung", "SperrKennzeichen", "DeviceNameServer", "DeviceNameClient", "Hinweis", "Fachabteilung", "IKKH", "GesetzesVorlage", "NTV", "Vorsystem", "Dauerauftrag", "NachrichtenTyp", "AbweichungAusschliessen", "Passwort"}
@@ -231,7 +231,7 @@ Public NotInheritable Class Drucker
                                 , Optional ByVal NachrichtenTyp As Object = Nothing _
                                 , Optional ByVal AbweichungAusschliessen As Object = Nothing _
                                 , Optional ByVal Passwort As Object = Nothing _
-                                )
+                                ) Implements IDrucker.DruckerSchreiben
         ' The same sixteen names in the same order as DruckerLesen. RecordSchreiben passes the
         ' Record fields in this order.
         Static aParameter As String() = {"Nummer", "Kennung", "Bezeichnung", "SperrKennzeichen", "DeviceNameServer", "DeviceNameClient", "Hinweis", "Fachabteilung", "IKKH", "GesetzesVorlage", "NTV", "Vorsystem", "Dauerauftrag", "NachrichtenTyp", "AbweichungAusschliessen", "Passwort"}
@@ -278,14 +278,14 @@ Public NotInheritable Class Drucker
 
     ''' <summary>Drucker_G: Block zu vbbox.Drucker_G</summary>
     ''' <param name="sFeldName">Feldname</param>
-    Default Public Property Feld(ByVal sFeldName As String) As Object Implements IDrucker.Item
+    Default Public Property Feld(ByVal sFeldName As String) As Object Implements IDrucker.Feld
         Get
             ' The field name is sent as text and checked by the server, not here. An unknown name
             ' surfaces as the translated COM error.
             Static aParameter As String() = {"sFeldName"}
             Try
                 ' Default property with a parameter: drucker("Kennung") reads and
-                ' drucker("Kennung") = x writes. For COM callers it is exposed as IDrucker.Item.
+                ' drucker("Kennung") = x writes. For COM callers it is exposed as IDrucker.Feld.
                 Return ClntOrbHelper.fnv_vs(Me.CheckRef, "get_Feld", aParameter, sFeldName)
             Catch ex As PCSVBException
                 Throw New COMException(ex.p_description, &H800A0000 + ex.number)

@@ -25,8 +25,7 @@ Public Interface IDAV
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743808)>  _
     Function Export(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal isStruktur As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Object
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Object
     
     ''' <summary>
     ''' vVorgabe is required. vDummy is optional and arrives as a missing VARIANT when left out.
@@ -35,8 +34,7 @@ Public Interface IDAV
     Sub Import(<System.Runtime.InteropServices.InAttribute(),  _
      System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal vVorgabe As Object,  _
                 <System.Runtime.InteropServices.InAttribute(),  _
-                System.Runtime.InteropServices.OptionalAttribute(),  _
-                System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal vDummy As Object)
+                System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
     
     ''' <summary>
     ''' The result is a VARIANT whose type is set by the component at run time. Check it with TypeOf
@@ -227,89 +225,61 @@ Public Interface IDAV
      System.Runtime.InteropServices.OptionalAttribute(),  _
      System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByRef Nummer As Object,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Kennung As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Kennung As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Name As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Name As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Straße As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Straße As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal PLZ As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal PLZ As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Ort As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Ort As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Telefon As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Telefon As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Hinweis As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Hinweis As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AnsprechPartner As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AnsprechPartner As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AnsprechpartnerDirektruf As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AnsprechpartnerDirektruf As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AnsprechpartnerTelefon As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AnsprechpartnerTelefon As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AnsprechpartnerFax As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AnsprechpartnerFax As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AnsprechpartnerVertreter As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AnsprechpartnerVertreter As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AnzahlKontakte As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AnzahlKontakte As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal ZeitberechnungFehler As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal ZeitberechnungFehler As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal FehlerService As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal FehlerService As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal SecurityTyp As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal SecurityTyp As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal AktivesAbholen As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal AktivesAbholen As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal NachrichtenFilter As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal NachrichtenFilter As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Daueraufträge As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Daueraufträge As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal ResponderLogin As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal ResponderLogin As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal IsAOKDAV As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal IsAOKDAV As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal ZertifikatZeichencode As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal ZertifikatZeichencode As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal ZertifikatSatzendeKennung As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal ZertifikatSatzendeKennung As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal IsAnzeige As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal IsAnzeige As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal ExternerVerteiler As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal ExternerVerteiler As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal HinweisText As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal HinweisText As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal DefaultRZIK As Object,  _
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal DefaultRZIK As Object = Nothing,  _
                      <System.Runtime.InteropServices.InAttribute(),  _
-                     System.Runtime.InteropServices.OptionalAttribute(),  _
-                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Kommunikation As Object)
+                     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Kommunikation As Object = Nothing)
     
     ''' <summary>
     ''' Integer is 32-bit here and crosses as a COM long, so values above 2147483647 cannot be
@@ -349,8 +319,7 @@ Public Interface IDAV
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743822)>  _
     Function RecordSetAusgabe(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sFelder As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Object
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Object
     
     ''' <summary>
     ''' All three arguments are ByRef In/Out, so a variable passed in may hold a different value
@@ -414,14 +383,11 @@ Public Interface IDAV
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743828)>  _
     Sub OpenRecordSet(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sWhere As Object,  _
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing,  _
                       <System.Runtime.InteropServices.InAttribute(),  _
-                      System.Runtime.InteropServices.OptionalAttribute(),  _
-                      System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sSortedBy As Object,  _
+                      System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing,  _
                       <System.Runtime.InteropServices.InAttribute(),  _
-                      System.Runtime.InteropServices.OptionalAttribute(),  _
-                      System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+                      System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
     
     <System.Runtime.InteropServices.DispIdAttribute(1610743829)>  _
     Sub CloseRecordSet()
@@ -440,8 +406,7 @@ Public Interface IDAV
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743832)>  _
     Function Objekt(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sFelder As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Object
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Object
     
     ''' <summary>
     ''' A read-only VARIANT. Check its type before enumerating or indexing.
@@ -511,8 +476,7 @@ Public Interface IDAV
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743843)>  _
     Sub AddNew(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Nummer As Object)
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
     
     <System.Runtime.InteropServices.DispIdAttribute(1610743844)>  _
     Sub Update()
@@ -522,8 +486,7 @@ Public Interface IDAV
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743845)>  _
     Sub Delete(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal Nummer As Object)
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
     
     ''' <summary>
     ''' nZeilen is a required 32-bit Integer. KennungLesen is optional and arrives as a missing
@@ -532,31 +495,26 @@ Public Interface IDAV
     <System.Runtime.InteropServices.DispIdAttribute(1610743846)>  _
     Sub Move(<System.Runtime.InteropServices.InAttribute()> ByVal nZeilen As Integer,  _
              <System.Runtime.InteropServices.InAttribute(),  _
-             System.Runtime.InteropServices.OptionalAttribute(),  _
-             System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal KennungLesen As Object)
+             System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     ''' <summary>
     ''' KennungLesen is optional, as in Move.
     ''' </summary>
     <System.Runtime.InteropServices.DispIdAttribute(1610743847)>  _
     Sub MoveFirst(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal KennungLesen As Object)
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <System.Runtime.InteropServices.DispIdAttribute(1610743848)>  _
     Sub MoveLast(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal KennungLesen As Object)
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <System.Runtime.InteropServices.DispIdAttribute(1610743849)>  _
     Sub MoveNext(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal KennungLesen As Object)
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     <System.Runtime.InteropServices.DispIdAttribute(1610743850)>  _
     Sub MovePrevious(<System.Runtime.InteropServices.InAttribute(),  _
-     System.Runtime.InteropServices.OptionalAttribute(),  _
-     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal KennungLesen As Object)
+     System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     
     ''' <summary>
     ''' nZeilen is a required 32-bit Integer.

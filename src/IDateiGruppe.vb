@@ -16,9 +16,9 @@ Public Interface IDateiGruppe
     ''' member.
     ''' </summary>
     <DispId(1610743808)>
-    Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+    Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
     <DispId(1610743809)>
-    Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+    Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
     <DispId(1610743810)>
     Function ObjektLeseFelder() As Object
     <DispId(1610743811)>
@@ -30,15 +30,15 @@ Public Interface IDateiGruppe
     ''' only the fields it wants, and an omitted Object argument arrives as Missing.
     ''' </summary>
     <DispId(1610743813)>
-    Sub DateiGruppeLesen(<[Optional]> ByRef Nummer As Object, <[Optional]> ByRef Eigentümer As Object, <[Optional]> ByRef Typ As Object, <[Optional]> ByRef GesetzesVorlageNr As Object, <[Optional]> ByRef Verzeichnis As Object, <[Optional]> ByRef Muster As Object, <[Optional]> ByRef SatzEnde As Object, <[Optional]> ByRef Zeichencode As Object, <[Optional]> ByRef VerfahrenNr As Object, <[Optional]> ByRef DateiEinleseService As Object, <[Optional]> ByRef NachrichtenInEigeneDateien As Object, <[Optional]> ByRef Vorsystem As Object, <[Optional]> ByRef DateiKHproKKG As Object, <[Optional]> ByRef DateiKHfürIK As Object, <[Optional]> ByRef Transfernummer As Object)
+    Sub DateiGruppeLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Eigentümer As Object = Nothing, Optional ByRef Typ As Object = Nothing, Optional ByRef GesetzesVorlageNr As Object = Nothing, Optional ByRef Verzeichnis As Object = Nothing, Optional ByRef Muster As Object = Nothing, Optional ByRef SatzEnde As Object = Nothing, Optional ByRef Zeichencode As Object = Nothing, Optional ByRef VerfahrenNr As Object = Nothing, Optional ByRef DateiEinleseService As Object = Nothing, Optional ByRef NachrichtenInEigeneDateien As Object = Nothing, Optional ByRef Vorsystem As Object = Nothing, Optional ByRef DateiKHproKKG As Object = Nothing, Optional ByRef DateiKHfürIK As Object = Nothing, Optional ByRef Transfernummer As Object = Nothing)
     <DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[Optional]> ByRef ZeitHinzugefügt As Object, <[Optional]> ByRef BenutzerHinzugefügt As Object, <[Optional]> ByRef ZeitModifiziert As Object, <[Optional]> ByRef BenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(Optional ByRef ZeitHinzugefügt As Object = Nothing, Optional ByRef BenutzerHinzugefügt As Object = Nothing, Optional ByRef ZeitModifiziert As Object = Nothing, Optional ByRef BenutzerModifiziert As Object = Nothing)
     ''' <summary>
     ''' Only Nummer is ByRef, so the number the call leaves in it reaches the caller. The other
     ''' fields are input only.
     ''' </summary>
     <DispId(1610743815)>
-    Sub DateiGruppeSchreiben(<[Optional]> ByRef Nummer As Object, <[Optional]> ByVal Eigentümer As Object, <[Optional]> ByVal Typ As Object, <[Optional]> ByVal GesetzesVorlageNr As Object, <[Optional]> ByVal Verzeichnis As Object, <[Optional]> ByVal Muster As Object, <[Optional]> ByVal SatzEnde As Object, <[Optional]> ByVal Zeichencode As Object, <[Optional]> ByVal VerfahrenNr As Object, <[Optional]> ByVal DateiEinleseService As Object, <[Optional]> ByVal NachrichtenInEigeneDateien As Object, <[Optional]> ByVal Vorsystem As Object, <[Optional]> ByVal DateiKHproKKG As Object, <[Optional]> ByVal DateiKHfürIK As Object, <[Optional]> ByVal Transfernummer As Object)
+    Sub DateiGruppeSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Eigentümer As Object = Nothing, Optional ByVal Typ As Object = Nothing, Optional ByVal GesetzesVorlageNr As Object = Nothing, Optional ByVal Verzeichnis As Object = Nothing, Optional ByVal Muster As Object = Nothing, Optional ByVal SatzEnde As Object = Nothing, Optional ByVal Zeichencode As Object = Nothing, Optional ByVal VerfahrenNr As Object = Nothing, Optional ByVal DateiEinleseService As Object = Nothing, Optional ByVal NachrichtenInEigeneDateien As Object = Nothing, Optional ByVal Vorsystem As Object = Nothing, Optional ByVal DateiKHproKKG As Object = Nothing, Optional ByVal DateiKHfürIK As Object = Nothing, Optional ByVal Transfernummer As Object = Nothing)
     <DispId(1610743816)>
     ReadOnly Property Nummer() As Integer
     <DispId(1610743817)>
@@ -50,25 +50,22 @@ Public Interface IDateiGruppe
     <DispId(1610743821)>
     ReadOnly Property ObjektKriterien() As Object
     <DispId(1610743822)>
-    Function [RecordSetAusgabe](<[Optional]> ByVal sFelder As Object) As Object
+    Function [RecordSetAusgabe](Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(1610743823)>
     Sub [OpenObject](ByVal [sSessionId] As String)
     <DispId(1610743824)>
     Sub [CloseObject]()
     <DispId(1610743825)>
-    Sub [OpenRecordSet](<[Optional]> ByVal [sWhere] As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal [bNoReadFirst] As Object)
+    Sub [OpenRecordSet](Optional ByVal [sWhere] As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal [bNoReadFirst] As Object = Nothing)
     <DispId(1610743826)>
     Sub [CloseRecordSet]()
     ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId as the put and get halves of a single
-    ''' indexed RecordSet member, so both must keep it.
+    ''' RecordSet is one indexed read-write property: its get and put share this DispId.
     ''' </summary>
     <DispId(1610743827)>
-    Sub set_RecordSet(ByVal [sFelder] As Object, ByVal Wert As Object)
-    <DispId(1610743827)>
-    Function get_RecordSet(ByVal [sFelder] As Object) As Object
+    Property RecordSet(ByVal [sFelder] As Object) As Object
     <DispId(1610743829)>
-    Function [Objekt](<[Optional]> ByVal sFelder As Object) As Object
+    Function [Objekt](Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(1610743830)>
     ReadOnly Property Liste() As Object
     <DispId(1610743831)>
@@ -88,21 +85,21 @@ Public Interface IDateiGruppe
     <DispId(1610743839)>
     Sub Edit()
     <DispId(1610743840)>
-    Sub AddNew(<[Optional]> ByVal Nummer As Object)
+    Sub AddNew(Optional ByVal Nummer As Object = Nothing)
     <DispId(1610743841)>
     Sub Update()
     <DispId(1610743842)>
-    Sub Delete(<[Optional]> ByVal Nummer As Object)
+    Sub Delete(Optional ByVal Nummer As Object = Nothing)
     <DispId(1610743843)>
-    Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
+    Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743844)>
-    Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743845)>
-    Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743846)>
-    Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743847)>
-    Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+    Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743848)>
     Sub Requery(ByVal nZeilen As Integer)
     <DispId(1610743849)>

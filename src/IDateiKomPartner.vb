@@ -63,11 +63,9 @@ Public Interface IDateiKomPartner
     <DispId(1610743829)> Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
     <DispId(1610743830)> Sub CloseRecordSet()
     ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId. Late-bound callers therefore see a single
-    ''' member, and the put or get invoke flag tells them apart. Both IDs must be kept equal.
+    ''' RecordSet is one indexed read-write property: its get and put share this DispId.
     ''' </summary>
-    <DispId(1610743831)> Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> ByVal vWert As Object)
-    <DispId(1610743831)> Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    <DispId(1610743831)> Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743833)> Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743834)> ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
     ''' <summary>

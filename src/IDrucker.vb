@@ -15,10 +15,10 @@ Public Interface IDrucker
     ''' DispId, not by name. Object marked UnmanagedType.Struct travels as a VARIANT.
     ''' </summary>
     <DispId(1610743808)>
-    Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743809)>
-    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
 
     <DispId(1610743810)>
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -37,17 +37,17 @@ Public Interface IDrucker
     ''' into the variables the caller passes.
     ''' </summary>
     <DispId(1610743813)>
-    Sub DruckerLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Kennung As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Bezeichnung As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef SperrKennzeichen As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef DeviceNameServer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef DeviceNameClient As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Hinweis As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Fachabteilung As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef IKKH As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef GesetzesVorlage As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef NTV As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Vorsystem As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Dauerauftrag As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef NachrichtenTyp As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef AbweichungAusschliessen As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Passwort As Object)
+    Sub DruckerLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Kennung As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Bezeichnung As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef SperrKennzeichen As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef DeviceNameServer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef DeviceNameClient As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Hinweis As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Fachabteilung As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef IKKH As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef GesetzesVorlage As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef NTV As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Vorsystem As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Dauerauftrag As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef NachrichtenTyp As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef AbweichungAusschliessen As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Passwort As Object = Nothing)
 
     <DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitModifiziert As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitModifiziert As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerModifiziert As Object = Nothing)
 
     ''' <summary>
     ''' Only Nummer is ByRef here, so it is the only argument whose change by the callee reaches the
     ''' caller. All other fields are passed by value.
     ''' </summary>
     <DispId(1610743815)>
-    Sub DruckerSchreiben(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Kennung As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Bezeichnung As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal SperrKennzeichen As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal DeviceNameServer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal DeviceNameClient As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Hinweis As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Fachabteilung As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal IKKH As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal GesetzesVorlage As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal NTV As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Vorsystem As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Dauerauftrag As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal NachrichtenTyp As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal AbweichungAusschliessen As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Passwort As Object)
+    Sub DruckerSchreiben(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Kennung As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Bezeichnung As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal SperrKennzeichen As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal DeviceNameServer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal DeviceNameClient As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Hinweis As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Fachabteilung As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal IKKH As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal GesetzesVorlage As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal NTV As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Vorsystem As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Dauerauftrag As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal NachrichtenTyp As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal AbweichungAusschliessen As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Passwort As Object = Nothing)
 
     <DispId(1610743816)>
     ReadOnly Property Nummer() As Integer
@@ -71,7 +71,7 @@ Public Interface IDrucker
     ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743822)>
-    Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743823)>
     Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
@@ -80,24 +80,19 @@ Public Interface IDrucker
     Sub CloseObject()
 
     <DispId(1610743825)>
-    Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 
     <DispId(1610743826)>
     Sub CloseRecordSet()
 
     ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId because they are the put and get accessors
-    ''' of one indexed COM property. Late binding tells them apart by invoke kind. Their order fixes
-    ''' their two vtable slots.
+    ''' RecordSet is one indexed read-write property: its get and put share this DispId.
     ''' </summary>
     <DispId(1610743827)>
-    Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> ByVal oValue As Object)
-
-    <DispId(1610743827)>
-    Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743829)>
-    Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743830)>
     ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -132,13 +127,13 @@ Public Interface IDrucker
     Sub Edit()
 
     <DispId(1610743840)>
-    Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal nNummer As Object)
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
 
     <DispId(1610743841)>
     Sub Update()
 
     <DispId(1610743842)>
-    Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+    Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 
 #End Region
 
@@ -148,19 +143,19 @@ Public Interface IDrucker
     ''' nZeilen is a plain 32-bit Integer rather than a VARIANT, so it cannot be omitted.
     ''' </summary>
     <DispId(1610743843)>
-    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743844)>
-    Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743845)>
-    Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743846)>
-    Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743847)>
-    Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     ''' <summary>
     ''' Unlike the Move methods, Requery takes no optional argument.
