@@ -11,10 +11,10 @@ Imports System.Runtime.InteropServices
 Public Interface IZertifikat
 
     <Runtime.InteropServices.DispId(1610743808)>
-    Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+    Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
 
     <Runtime.InteropServices.DispId(1610743809)>
-    Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+    Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743810)>
     Function ObjektLeseFelder() As Object
@@ -31,40 +31,40 @@ Public Interface IZertifikat
     ''' must match the server's order.
     ''' </summary>
     <Runtime.InteropServices.DispId(1610743813)>
-    Sub ZertifikatLesen(<[Optional]> ByRef nNummer As Object, <[Optional]> ByRef sKennung As Object,
-                        <[Optional]> ByRef sName As Object, <[Optional]> ByRef sDateiKennung As Object,
-                        <[Optional]> ByRef sAnsprechpartner As Object, <[Optional]> ByRef dGültigAb As Object,
-                        <[Optional]> ByRef dGültigBis As Object, <[Optional]> ByRef sSerienNummer As Object,
-                        <[Optional]> ByRef lTrustCenter As Object, <[Optional]> ByRef lZertifiziererZertifikat As Object,
-                        <[Optional]> ByRef vZertifikatsRequest As Object, <[Optional]> ByRef vZertifikat As Object,
-                        <[Optional]> ByRef vPrivateKey As Object, <[Optional]> ByRef vPublicKey As Object,
-                        <[Optional]> ByRef dSchlüsselGenerierung As Object, <[Optional]> ByRef dDruckZertifikatsRequest As Object,
-                        <[Optional]> ByRef dÜbermittlungZertifikatsRequest As Object, <[Optional]> ByRef dAbholungZertifikat As Object,
-                        <[Optional]> ByRef dAufgehobenZum As Object, <[Optional]> ByRef sPrüfsumme As Object,
-                        <[Optional]> ByRef SecurityTyp As Object)
+    Sub ZertifikatLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing,
+                        Optional ByRef sName As Object = Nothing, Optional ByRef sDateiKennung As Object = Nothing,
+                        Optional ByRef sAnsprechpartner As Object = Nothing, Optional ByRef dGültigAb As Object = Nothing,
+                        Optional ByRef dGültigBis As Object = Nothing, Optional ByRef sSerienNummer As Object = Nothing,
+                        Optional ByRef lTrustCenter As Object = Nothing, Optional ByRef lZertifiziererZertifikat As Object = Nothing,
+                        Optional ByRef vZertifikatsRequest As Object = Nothing, Optional ByRef vZertifikat As Object = Nothing,
+                        Optional ByRef vPrivateKey As Object = Nothing, Optional ByRef vPublicKey As Object = Nothing,
+                        Optional ByRef dSchlüsselGenerierung As Object = Nothing, Optional ByRef dDruckZertifikatsRequest As Object = Nothing,
+                        Optional ByRef dÜbermittlungZertifikatsRequest As Object = Nothing, Optional ByRef dAbholungZertifikat As Object = Nothing,
+                        Optional ByRef dAufgehobenZum As Object = Nothing, Optional ByRef sPrüfsumme As Object = Nothing,
+                        Optional ByRef SecurityTyp As Object = Nothing)
 
     ''' <summary>
     ''' These are output-only audit fields. The matching properties are read-only, and nothing on
     ''' this interface writes them.
     ''' </summary>
     <Runtime.InteropServices.DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[Optional]> ByRef sZeitHinzugefügt As Object, <[Optional]> ByRef sBenutzerHinzugefügt As Object,
-                                   <[Optional]> ByRef sZeitModifiziert As Object, <[Optional]> ByRef sBenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing,
+                                   Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
 
     ''' <summary>
     ''' This takes the same fields as ZertifikatLesen without nNummer, because Nummer is read-only
     ''' here. The positional order must match the server's order.
     ''' </summary>
     <Runtime.InteropServices.DispId(1610743815)>
-    Sub ZertifikatSchreiben(<[Optional]> ByVal sKennung As Object, <[Optional]> ByVal sName As Object,
-                            <[Optional]> ByVal sDateiKennung As Object, <[Optional]> ByVal sAnsprechpartner As Object,
-                            <[Optional]> ByVal dGültigAb As Object, <[Optional]> ByVal dGültigBis As Object,
-                            <[Optional]> ByVal sSerienNummer As Object, <[Optional]> ByVal lTrustCenter As Object,
-                            <[Optional]> ByVal lZertifiziererZertifikat As Object, <[Optional]> ByVal vZertifikatsRequest As Object,
-                            <[Optional]> ByVal vZertifikat As Object, <[Optional]> ByVal vPrivateKey As Object, <[Optional]> ByVal vPublicKey As Object,
-                            <[Optional]> ByVal dSchlüsselGenerierung As Object, <[Optional]> ByVal dDruckZertifikatsRequest As Object,
-                            <[Optional]> ByVal dÜbermittlungZertifikatsRequest As Object, <[Optional]> ByVal dAbholungZertifikat As Object,
-                            <[Optional]> ByVal dAufgehobenZum As Object, <[Optional]> ByVal sPrüfsumme As Object, <[Optional]> ByVal SecurityTyp As Object)
+    Sub ZertifikatSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal sName As Object = Nothing,
+                            Optional ByVal sDateiKennung As Object = Nothing, Optional ByVal sAnsprechpartner As Object = Nothing,
+                            Optional ByVal dGültigAb As Object = Nothing, Optional ByVal dGültigBis As Object = Nothing,
+                            Optional ByVal sSerienNummer As Object = Nothing, Optional ByVal lTrustCenter As Object = Nothing,
+                            Optional ByVal lZertifiziererZertifikat As Object = Nothing, Optional ByVal vZertifikatsRequest As Object = Nothing,
+                            Optional ByVal vZertifikat As Object = Nothing, Optional ByVal vPrivateKey As Object = Nothing, Optional ByVal vPublicKey As Object = Nothing,
+                            Optional ByVal dSchlüsselGenerierung As Object = Nothing, Optional ByVal dDruckZertifikatsRequest As Object = Nothing,
+                            Optional ByVal dÜbermittlungZertifikatsRequest As Object = Nothing, Optional ByVal dAbholungZertifikat As Object = Nothing,
+                            Optional ByVal dAufgehobenZum As Object = Nothing, Optional ByVal sPrüfsumme As Object = Nothing, Optional ByVal SecurityTyp As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743816)>
     ReadOnly Property Nummer As Integer
@@ -160,7 +160,7 @@ Public Interface IZertifikat
     ReadOnly Property ObjektKriterien As Object
 
     <Runtime.InteropServices.DispId(1610743864)>
-    Function RecordSetAusgabe(<[Optional]> ByVal sFelder As Object) As Object
+    Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object
 
     <Runtime.InteropServices.DispId(1610743865)>
     Sub ZertifikatAufheben(ByVal dAufhebenZum As Date)
@@ -169,7 +169,7 @@ Public Interface IZertifikat
     ''' The result is returned as Object, so callers must check its runtime type themselves.
     ''' </summary>
     <Runtime.InteropServices.DispId(1610743866)>
-    Function KeyExportieren(ByVal Format As String, <[Optional]> ByVal Password As Object) As Object
+    Function KeyExportieren(ByVal Format As String, Optional ByVal Password As Object = Nothing) As Object
 
     <Runtime.InteropServices.DispId(1610743867)>
     Sub OpenObject(ByVal sSessionId As String)
@@ -181,7 +181,7 @@ Public Interface IZertifikat
     ''' bNoReadFirst is an optional flag passed as Object.
     ''' </summary>
     <Runtime.InteropServices.DispId(1610743869)>
-    Sub OpenRecordSet(<[Optional]> ByVal sWhere As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743870)>
     Function RecordSetLesen(ByVal Felder As Object, ByVal Where As String) As Object
@@ -198,21 +198,11 @@ Public Interface IZertifikat
     <Runtime.InteropServices.DispId(1610743874)>
     Function ObjektSchreibFelderAnzahl() As Integer
 
-    ''' <summary>
-    ''' This ID is the same one that get_RecordSet uses.
-    ''' </summary>
     <Runtime.InteropServices.DispId(1610743875)>
-    Sub set_RecordSet(ByVal sFelder As Object, ByVal vRecordSet As Object)
-
-    ''' <summary>
-    ''' get_RecordSet and set_RecordSet share this dispatch ID, so the COM server treats them as the
-    ''' read and write halves of one member. Keep the two IDs equal.
-    ''' </summary>
-    <Runtime.InteropServices.DispId(1610743875)>
-    Function get_RecordSet(ByVal sFelder As Object) As Object
+    Property RecordSet(ByVal sFelder As Object) As Object
 
     <Runtime.InteropServices.DispId(1610743877)>
-    Function Objekt(<[Optional]> ByVal sFelder As Object) As Object
+    Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
 
     <Runtime.InteropServices.DispId(1610743878)>
     ReadOnly Property Liste As Object
@@ -266,7 +256,7 @@ Public Interface IZertifikat
     Sub Edit()
 
     <Runtime.InteropServices.DispId(1610743895)>
-    Sub AddNew(<[Optional]> ByVal nNummer As Object)
+    Sub AddNew(Optional ByVal nNummer As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743896)>
     Sub Update()
@@ -278,19 +268,19 @@ Public Interface IZertifikat
     ''' nZeilen is a signed row offset. KennungLesen is optional.
     ''' </summary>
     <Runtime.InteropServices.DispId(1610743898)>
-    Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
+    Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743899)>
-    Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743900)>
-    Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743901)>
-    Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743902)>
-    Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+    Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
 
     <Runtime.InteropServices.DispId(1610743903)>
     Sub Requery(ByVal nZeilen As Integer)

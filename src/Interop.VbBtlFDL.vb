@@ -14,13 +14,13 @@ Public Interface IVersandEinheitsTyp
    ''' UnmanagedType.Struct marshals each Object as a VARIANT in both directions.
    ''' </summary>
    <DispId(1610743808)> _
-    Function Export(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Export(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
    ''' <summary>
    ''' An omitted optional Object argument goes across as a missing VARIANT, not as Nothing. The
    ''' server can therefore tell an omitted argument from an empty value.
    ''' </summary>
    <DispId(1610743809)> _
-    Sub Import(<InAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+    Sub Import(<InAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
    <DispId(1610743810)> _
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
    <DispId(1610743811)> _
@@ -32,15 +32,15 @@ Public Interface IVersandEinheitsTyp
    ''' An omitted argument receives nothing.
    ''' </summary>
    <DispId(1610743813)> _
-    Sub GesetzesVorlageLesen(<OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef nNummer As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sKennung As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef SART As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sTabellenNameDB As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sTabellenNameAnzeige As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef nGesetzesVorlage As Object)
+    Sub GesetzesVorlageLesen(<MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef nNummer As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sKennung As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef SART As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sTabellenNameDB As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sTabellenNameAnzeige As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef nGesetzesVorlage As Object = Nothing)
    <DispId(1610743814)> _
-    Sub ModifikationsNachweisLesen(<OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sZeitHinzugefügt As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sBenutzerHinzugefügt As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sZeitModifiziert As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> ByRef sBenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(<MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sZeitHinzugefügt As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sBenutzerHinzugefügt As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sZeitModifiziert As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute(), OutAttribute()> Optional ByRef sBenutzerModifiziert As Object = Nothing)
    ''' <summary>
    ''' Unlike GesetzesVorlageLesen, this method takes no number, and Nummer is read-only here, so
    ''' the number cannot be set through this interface.
    ''' </summary>
    <DispId(1610743815)> _
-    Sub GesetzesVorlageSchreiben(<OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute()> ByVal sKennung As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute()> ByVal SART As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute()> ByVal sTabellenNameDB As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute()> ByVal sTabellenNameAnzeige As Object, <OptionalAttribute(), MarshalAs(UnmanagedType.Struct), InAttribute()> ByVal nGesetzesVorlage As Object)
+    Sub GesetzesVorlageSchreiben(<MarshalAs(UnmanagedType.Struct), InAttribute()> Optional ByVal sKennung As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute()> Optional ByVal SART As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute()> Optional ByVal sTabellenNameDB As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute()> Optional ByVal sTabellenNameAnzeige As Object = Nothing, <MarshalAs(UnmanagedType.Struct), InAttribute()> Optional ByVal nGesetzesVorlage As Object = Nothing)
    <DispId(1610743816)> _
    ReadOnly Property Nummer() As Integer
    <DispId(1610743817)> _
@@ -78,13 +78,13 @@ Public Interface IVersandEinheitsTyp
    <DispId(1610743835)> _
    ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
    <DispId(1610743836)> _
-    Function RecordSetAusgabe(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
    <DispId(1610743837)> _
     Sub OpenObject(<InAttribute(), MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
    <DispId(1610743838)> _
     Sub CloseObject()
    <DispId(1610743839)> _
-    Sub OpenRecordSet(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
    <DispId(1610743840)> _
     Sub CloseRecordSet()
    <DispId(1610743841)> _
@@ -92,9 +92,11 @@ Public Interface IVersandEinheitsTyp
    <DispId(1610743842)> _
     Function ObjektSchreibFelderAnzahl() As Integer
    <DispId(1610743843)> _
-   Property RecordSet(<InAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Sub set_RecordSet(<InAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <InAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal Value As Object)
+   <DispId(1610743843)> _
+    Function get_RecordSet(<InAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
    <DispId(1610743845)> _
-    Function Objekt(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
    <DispId(1610743846)> _
    ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
    ''' <summary>
@@ -147,7 +149,7 @@ Public Interface IVersandEinheitsTyp
     ''' nNummer is optional, and an omitted value reaches the server as a missing VARIANT.
     ''' </summary>
     <DispId(1610743866)> _
-    Sub AddNew(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal nNummer As Object)
+    Sub AddNew(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
 
     <DispId(1610743867)> _
     Sub Update()
@@ -156,19 +158,19 @@ Public Interface IVersandEinheitsTyp
     Sub Delete()
 
     <DispId(1610743869)> _
-    Sub Move(<InAttribute()> ByVal nZeilen As Integer, <InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub Move(<InAttribute()> ByVal nZeilen As Integer, <InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743870)> _
-    Sub MoveFirst(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveFirst(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743871)> _
-    Sub MoveLast(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveLast(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743872)> _
-    Sub MoveNext(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveNext(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743873)> _
-    Sub MovePrevious(<InAttribute(), OptionalAttribute(), MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MovePrevious(<InAttribute(), MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743874)> _
     Sub Requery(<InAttribute()> ByVal nZeilen As Integer)

@@ -130,7 +130,7 @@ Public NotInheritable Class Wartungseintrag
     End Try
   End Function
   
-  Public Sub WartungseintragLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef vHinweis As Object = Nothing, Optional ByRef sTyp As Object = Nothing, Optional ByRef sTypAnfrage As Object = Nothing, Optional ByRef lPriorität As Object = Nothing, Optional ByRef sTicketIntern As Object = Nothing, Optional ByRef sTicketIXRORIO As Object = Nothing, Optional ByRef sStatus As Object = Nothing, Optional ByRef dDatum As Object = Nothing, Optional ByRef sMandant As Object = Nothing, Optional ByRef sBenutzer As Object = Nothing, Optional ByRef sRückmeldung As Object = Nothing, Optional ByRef sMitarbeiterIXRORIO As Object = Nothing)
+  Public Sub WartungseintragLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef vHinweis As Object = Nothing, Optional ByRef sTyp As Object = Nothing, Optional ByRef sTypAnfrage As Object = Nothing, Optional ByRef lPriorität As Object = Nothing, Optional ByRef sTicketIntern As Object = Nothing, Optional ByRef sTicketIXRORIO As Object = Nothing, Optional ByRef sStatus As Object = Nothing, Optional ByRef dDatum As Object = Nothing, Optional ByRef sMandant As Object = Nothing, Optional ByRef sBenutzer As Object = Nothing, Optional ByRef sRückmeldung As Object = Nothing, Optional ByRef sMitarbeiterIXRORIO As Object = Nothing) Implements IWartungseintrag.WartungseintragLesen
     Const sFktName As String = "WartungseintragLesen"
     Static asParameterName() As String = New String() {"nNummer", "sKennung", "sBezeichnung", "vHinweis", "sTyp", "sTypAnfrage", "lPriorität", "sTicketIntern", "sTicketIXRORIO", "sStatus", "dDatum", "sMandant", "sBenutzer", "sRückmeldung", "sMitarbeiterIXRORIO"}
     Try
@@ -143,7 +143,7 @@ Public NotInheritable Class Wartungseintrag
     End Try
   End Sub
   
-  Public Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
+  Public Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements IWartungseintrag.ModifikationsNachweisLesen
     Const sFktName As String = "ModifikationsNachweisLesen"
     Static asParameterName() As String = New String() {"sZeitHinzugefügt", "sBenutzerHinzugefügt", "sZeitModifiziert", "sBenutzerModifiziert"}
     Try
@@ -153,7 +153,7 @@ Public NotInheritable Class Wartungseintrag
     End Try
   End Sub
   
-  Public Sub WartungseintragSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal vHinweis As Object = Nothing, Optional ByVal sTyp As Object = Nothing, Optional ByVal sTypAnfrage As Object = Nothing, Optional ByVal lPriorität As Object = Nothing, Optional ByVal sTicketIntern As Object = Nothing, Optional ByVal sTicketIXRORIO As Object = Nothing, Optional ByVal sStatus As Object = Nothing, Optional ByVal dDatum As Object = Nothing, Optional ByVal sMandant As Object = Nothing, Optional ByVal sBenutzer As Object = Nothing, Optional ByVal sRückmeldung As Object = Nothing, Optional ByVal sMitarbeiterIXRORIO As Object = Nothing)
+  Public Sub WartungseintragSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal vHinweis As Object = Nothing, Optional ByVal sTyp As Object = Nothing, Optional ByVal sTypAnfrage As Object = Nothing, Optional ByVal lPriorität As Object = Nothing, Optional ByVal sTicketIntern As Object = Nothing, Optional ByVal sTicketIXRORIO As Object = Nothing, Optional ByVal sStatus As Object = Nothing, Optional ByVal dDatum As Object = Nothing, Optional ByVal sMandant As Object = Nothing, Optional ByVal sBenutzer As Object = Nothing, Optional ByVal sRückmeldung As Object = Nothing, Optional ByVal sMitarbeiterIXRORIO As Object = Nothing) Implements IWartungseintrag.WartungseintragSchreiben
     Const sFktName As String = "WartungseintragSchreiben"
     Static asParameterName() As String = New String() {"sKennung", "sBezeichnung", "vHinweis", "sTyp", "sTypAnfrage", "lPriorität", "sTicketIntern", "sTicketIXRORIO", "sStatus", "dDatum", "sMandant", "sBenutzer", "sRückmeldung", "sMitarbeiterIXRORIO"}
     Try
