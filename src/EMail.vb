@@ -88,7 +88,7 @@ Public Function ObjektIdentifikationsFelder() As System.Object
         Throw New COMException(ex.p_description, &H800A0000 + ex.number)
     End Try
 End Function 
-Public Sub EMailLesen(Optional ByRef Nummer As System.Object = Nothing, Optional ByRef Status As System.Object = Nothing, Optional ByRef Absender As System.Object = Nothing, Optional ByRef Empfänger As System.Object = Nothing, Optional ByRef Kopie As System.Object = Nothing, Optional ByRef BlindKopie As System.Object = Nothing, Optional ByRef Thema As System.Object = Nothing, Optional ByRef Inhalt As System.Object = Nothing, Optional ByRef Eigentümer As System.Object = Nothing, Optional ByRef Bereitstellung As System.Object = Nothing)
+Public Sub EMailLesen(Optional ByRef Nummer As System.Object = Nothing, Optional ByRef Status As System.Object = Nothing, Optional ByRef Absender As System.Object = Nothing, Optional ByRef Empfänger As System.Object = Nothing, Optional ByRef Kopie As System.Object = Nothing, Optional ByRef BlindKopie As System.Object = Nothing, Optional ByRef Thema As System.Object = Nothing, Optional ByRef Inhalt As System.Object = Nothing, Optional ByRef Eigentümer As System.Object = Nothing, Optional ByRef Bereitstellung As System.Object = Nothing) Implements IEMail.EMailLesen
     ' Ten names for the ten ByRef parameters. The server writes each field back into the caller's
     ' variable, and a field the caller leaves out is simply not returned.
     Static aryParam As String() = {"Nummer", "Status", "Absender", "Empfänger", "Kopie", "BlindKopie", "Thema", "Inhalt", "Eigentümer", "Bereitstellung"}
@@ -100,7 +100,7 @@ Public Sub EMailLesen(Optional ByRef Nummer As System.Object = Nothing, Optional
         Throw New COMException(ex.p_description, &H800A0000 + ex.number)
     End Try
 End Sub 
-Public Sub EMailSchreiben(Optional ByRef Nummer As System.Object = Nothing, Optional ByVal Status As System.Object = Nothing, Optional ByVal Absender As System.Object = Nothing, Optional ByVal Empfänger As System.Object = Nothing, Optional ByVal Kopie As System.Object = Nothing, Optional ByVal BlindKopie As System.Object = Nothing, Optional ByVal Thema As System.Object = Nothing, Optional ByVal Inhalt As System.Object = Nothing, Optional ByVal Eigentümer As System.Object = Nothing, Optional ByVal Bereitstellung As System.Object = Nothing)
+Public Sub EMailSchreiben(Optional ByRef Nummer As System.Object = Nothing, Optional ByVal Status As System.Object = Nothing, Optional ByVal Absender As System.Object = Nothing, Optional ByVal Empfänger As System.Object = Nothing, Optional ByVal Kopie As System.Object = Nothing, Optional ByVal BlindKopie As System.Object = Nothing, Optional ByVal Thema As System.Object = Nothing, Optional ByVal Inhalt As System.Object = Nothing, Optional ByVal Eigentümer As System.Object = Nothing, Optional ByVal Bereitstellung As System.Object = Nothing) Implements IEMail.EMailSchreiben
     Static aryParam As String() = {"Nummer", "Status", "Absender", "Empfänger", "Kopie", "BlindKopie", "Thema", "Inhalt", "Eigentümer", "Bereitstellung"}
     Try
         ' Only Nummer goes ByRef ("rv"); the other nine go ByVal. Whatever the server returns in

@@ -152,9 +152,9 @@ Public NotInheritable Class EntgeltCodes
 
     ''' <summary>
     ''' The outputs come back through the ByRef parameters, and the list must match sNames in the
-    ''' same order. This method has no Implements clause, so COM clients cannot call it.
+    ''' same order.
     ''' </summary>
-    Public Sub EntgeltCodesLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Kapitel As Object = Nothing, Optional ByRef Gruppe As Object = Nothing, Optional ByRef Bezeichnung As Object = Nothing, Optional ByRef Anzahl As Object = Nothing, Optional ByRef Betrag As Object = Nothing, Optional ByRef Hinweis As Object = Nothing)
+    Public Sub EntgeltCodesLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Kapitel As Object = Nothing, Optional ByRef Gruppe As Object = Nothing, Optional ByRef Bezeichnung As Object = Nothing, Optional ByRef Anzahl As Object = Nothing, Optional ByRef Betrag As Object = Nothing, Optional ByRef Hinweis As Object = Nothing) Implements IEntgeltCodes.EntgeltCodesLesen
         Static sNames() As String = {"Nummer", "Kennung", "Kapitel", "Gruppe", "Bezeichnung", "Anzahl", "Betrag", "Hinweis"}
         
         Try
@@ -177,10 +177,9 @@ Public NotInheritable Class EntgeltCodes
 
 
     ''' <summary>
-    ''' The seven values line up with sNames. Nummer is absent, and like EntgeltCodesLesen this
-    ''' method is not on IEntgeltCodes.
+    ''' The seven values line up with sNames. Nummer is absent.
     ''' </summary>
-    Public Sub EntgeltCodesSchreiben(Optional ByVal Kennung As Object = Nothing, Optional ByVal Kapitel As Object = Nothing, Optional ByVal Gruppe As Object = Nothing, Optional ByVal Bezeichnung As Object = Nothing, Optional ByVal Anzahl As Object = Nothing, Optional ByVal Betrag As Object = Nothing, Optional ByVal Hinweis As Object = Nothing)
+    Public Sub EntgeltCodesSchreiben(Optional ByVal Kennung As Object = Nothing, Optional ByVal Kapitel As Object = Nothing, Optional ByVal Gruppe As Object = Nothing, Optional ByVal Bezeichnung As Object = Nothing, Optional ByVal Anzahl As Object = Nothing, Optional ByVal Betrag As Object = Nothing, Optional ByVal Hinweis As Object = Nothing) Implements IEntgeltCodes.EntgeltCodesSchreiben
         Static sNames() As String = {"Kennung", "Kapitel", "Gruppe", "Bezeichnung", "Anzahl", "Betrag", "Hinweis"}
         
         Try

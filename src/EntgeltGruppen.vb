@@ -123,7 +123,7 @@ Public NotInheritable Class EntgeltGruppen
     ''' All five parameters are ByRef, so values written back by the call reach the caller's
     ''' variables. Arguments that are left out start as Nothing.
     ''' </summary>
-    Public Overloads Sub EntgeltGruppenLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Kapitel As Object = Nothing, Optional ByRef Bezeichnung As Object = Nothing, Optional ByRef Hinweis As Object = Nothing)
+    Public Overloads Sub EntgeltGruppenLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Kapitel As Object = Nothing, Optional ByRef Bezeichnung As Object = Nothing, Optional ByRef Hinweis As Object = Nothing) Implements IEntgeltGruppen.EntgeltGruppenLesen
 
         Const PROCNAME As String = "EntgeltGruppenLesen"
         Static asParamNames() As String = New String() {"Nummer", "Kennung", "Kapitel", "Bezeichnung", "Hinweis"}
@@ -157,7 +157,7 @@ Public NotInheritable Class EntgeltGruppen
     ''' Only Nummer is ByRef, so a number changed by the call reaches the caller. The other fields
     ''' are sent one way only. RecordSchreiben reads Nummer back after this call.
     ''' </summary>
-    Public Sub EntgeltGruppenSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Kennung As Object = Nothing, Optional ByVal Kapitel As Object = Nothing, Optional ByVal Bezeichnung As Object = Nothing, Optional ByVal Hinweis As Object = Nothing)
+    Public Sub EntgeltGruppenSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Kennung As Object = Nothing, Optional ByVal Kapitel As Object = Nothing, Optional ByVal Bezeichnung As Object = Nothing, Optional ByVal Hinweis As Object = Nothing) Implements IEntgeltGruppen.EntgeltGruppenSchreiben
 
         Const PROCNAME As String = "EntgeltGruppenSchreiben"
         Static asParamNames() As String = New String() {"Nummer", "Kennung", "Kapitel", "Bezeichnung", "Hinweis"}

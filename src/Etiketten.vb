@@ -88,10 +88,9 @@ Public NotInheritable Class Etiketten
 
     ''' <summary>
     ''' All eleven arguments are ByRef, so the server's values are written back into the caller's
-    ''' variables. This Sub has no Implements clause, so it is not on the COM interface; only .NET
-    ''' callers such as RecordLesen can use it.
+    ''' variables.
     ''' </summary>
-    Public Sub EtikettenLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Bezeichnung As Object = Nothing, Optional ByRef TopX As Object = Nothing, Optional ByRef TopY As Object = Nothing, Optional ByRef Width As Object = Nothing, Optional ByRef Height As Object = Nothing, Optional ByRef CountX As Object = Nothing, Optional ByRef CountY As Object = Nothing, Optional ByRef SkipX As Object = Nothing, Optional ByRef SkipY As Object = Nothing)
+    Public Sub EtikettenLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Bezeichnung As Object = Nothing, Optional ByRef TopX As Object = Nothing, Optional ByRef TopY As Object = Nothing, Optional ByRef Width As Object = Nothing, Optional ByRef Height As Object = Nothing, Optional ByRef CountX As Object = Nothing, Optional ByRef CountY As Object = Nothing, Optional ByRef SkipX As Object = Nothing, Optional ByRef SkipY As Object = Nothing) Implements IEtiketten.EtikettenLesen
         Static sProcParamListStatic As String() = {"Nummer", "Kennung", "Bezeichnung", "TopX", "TopY", "Width", "Height", "CountX", "CountY", "SkipX", "SkipY"}
         Try
             ClntOrbHelper.prc_rvrvrvrvrvrvrvrvrvrvrv(Me.CheckRef(), "EtikettenLesen", sProcParamListStatic, Nummer, Kennung, Bezeichnung, TopX, TopY, Width, Height, CountX, CountY, SkipX, SkipY)
@@ -111,9 +110,9 @@ Public NotInheritable Class Etiketten
 
     ''' <summary>
     ''' Only Nummer is ByRef: the other ten values are only sent, and only the number can come back
-    ''' to the caller. Like EtikettenLesen, this Sub is not part of IEtiketten.
+    ''' to the caller.
     ''' </summary>
-    Public Sub EtikettenSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Kennung As Object = Nothing, Optional ByVal Bezeichnung As Object = Nothing, Optional ByVal TopX As Object = Nothing, Optional ByVal TopY As Object = Nothing, Optional ByVal Width As Object = Nothing, Optional ByVal Height As Object = Nothing, Optional ByVal CountX As Object = Nothing, Optional ByVal CountY As Object = Nothing, Optional ByVal SkipX As Object = Nothing, Optional ByVal SkipY As Object = Nothing)
+    Public Sub EtikettenSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Kennung As Object = Nothing, Optional ByVal Bezeichnung As Object = Nothing, Optional ByVal TopX As Object = Nothing, Optional ByVal TopY As Object = Nothing, Optional ByVal Width As Object = Nothing, Optional ByVal Height As Object = Nothing, Optional ByVal CountX As Object = Nothing, Optional ByVal CountY As Object = Nothing, Optional ByVal SkipX As Object = Nothing, Optional ByVal SkipY As Object = Nothing) Implements IEtiketten.EtikettenSchreiben
         Static sProcParamListStatic As String() = {"Nummer", "Kennung", "Bezeichnung", "TopX", "TopY", "Width", "Height", "CountX", "CountY", "SkipX", "SkipY"}
         Try
             ClntOrbHelper.prc_rvvvvvvvvvvvvvvvvvvvvv(Me.CheckRef(), "EtikettenSchreiben", sProcParamListStatic, Nummer, Kennung, Bezeichnung, TopX, TopY, Width, Height, CountX, CountY, SkipX, SkipY)

@@ -94,11 +94,9 @@ Public NotInheritable Class Fehler
 
 
     ''' <summary>
-    ''' Not listed in IFehler, and with ClassInterfaceType.None COM clients cannot call it; only
-    ''' .NET code such as RecordLesen can. All five arguments are ByRef so the call can hand the
-    ''' fields back in them.
+    ''' All five arguments are ByRef so the call can hand the fields back in them.
     ''' </summary>
-    Public Sub FehlerLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Typ As Object = Nothing, Optional ByRef FehlerText As Object = Nothing, Optional ByRef Service As Object = Nothing)
+    Public Sub FehlerLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef Kennung As Object = Nothing, Optional ByRef Typ As Object = Nothing, Optional ByRef FehlerText As Object = Nothing, Optional ByRef Service As Object = Nothing) Implements IFehler.FehlerLesen
         Const sFuncName As String = "FehlerLesen"
         Static sFields() As String = {"Nummer", "Kennung", "Typ", "FehlerText", "Service"}
         Try
@@ -119,11 +117,10 @@ Public NotInheritable Class Fehler
     End Sub
 
     ''' <summary>
-    ''' Not in IFehler either, so only .NET callers reach it. Nummer alone is ByRef, and the
-    ''' value left in it after the call is what RecordSchreiben returns. The other four fields
-    ''' are only sent.
+    ''' Nummer alone is ByRef, and the value left in it after the call is what RecordSchreiben
+    ''' returns. The other four fields are only sent.
     ''' </summary>
-    Public Sub FehlerSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Kennung As Object = Nothing, Optional ByVal Typ As Object = Nothing, Optional ByVal FehlerText As Object = Nothing, Optional ByVal Service As Object = Nothing)
+    Public Sub FehlerSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal Kennung As Object = Nothing, Optional ByVal Typ As Object = Nothing, Optional ByVal FehlerText As Object = Nothing, Optional ByVal Service As Object = Nothing) Implements IFehler.FehlerSchreiben
         Const sFuncName As String = "FehlerSchreiben"
         Static sFields() As String = {"Nummer", "Kennung", "Typ", "FehlerText", "Service"}
         Try
@@ -146,10 +143,10 @@ Public NotInheritable Class Fehler
     End Property
 
     ''' <summary>
-    ''' A default property mapped to IFehler.Item, so callers can write obj("Name") to read or
+    ''' A default property mapped to IFehler.Feld, so callers can write obj("Name") to read or
     ''' set a single field by name.
     ''' </summary>
-    Default Public Property Feld(ByVal sFeldName As String) As Object Implements IFehler.Item
+    Default Public Property Feld(ByVal sFeldName As String) As Object Implements IFehler.Feld
         Get
             Const sFuncName As String = "get_Feld"
             Static sFields() As String = {"sFeldName"}

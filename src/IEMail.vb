@@ -14,7 +14,7 @@ Public Interface IEMail
     ''' <param name="isStruktur">Struktur, welche alle Daten des Objektes enthält [Optional]</param>
     ''' <remarks>Wird verwendet um ein Objekt direkt mit Daten zu füllen</remarks>
     <DispId(1610743808)>
-    Function Export(<[Optional], [In]> ByVal isStruktur) As Object
+    Function Export(<[In]> Optional ByVal isStruktur = Nothing) As Object
 
     ''' <summary>
     ''' Mit Hilfe dieser Funktion können Daten direkt in die Variablen geladen werden
@@ -22,7 +22,7 @@ Public Interface IEMail
     ''' <param name="vVorgabe">Daten welche ans Objekt übergeben werden</param>
     ''' <param name="vDummy">Nicht weiter Implementiert</param>
     <DispId(1610743809)>
-    Sub Import(<[In]> ByVal vVorgabe As Object, <[Optional], [In]> ByVal vDummy As Object)
+    Sub Import(<[In]> ByVal vVorgabe As Object, <[In]> Optional ByVal vDummy As Object = Nothing)
 
     ''' <summary>
     ''' Liefert die Felder, welche aus das Objekt gelesen werden dürfen (alle Felder aus den SQL-Statements)
@@ -59,7 +59,7 @@ Public Interface IEMail
     ''' <param name="Eigentümer">Eigentümer der EMail</param>
     ''' <param name="Bereitstellung">Bereitstellung der EMail</param>
     <DispId(1610743813)>
-    Sub EMailLesen(<[In], Out, [Optional]> ByRef Nummer, <[In], Out, [Optional]> ByRef Status, <[In], Out, [Optional]> ByRef Absender, <[In], Out, [Optional]> ByRef Empfänger, <[In], Out, [Optional]> ByRef Kopie, <[In], Out, [Optional]> ByRef BlindKopie, <[In], Out, [Optional]> ByRef Thema, <[In], Out, [Optional]> ByRef Inhalt, <[In], Out, [Optional]> ByRef Eigentümer, <[In], Out, [Optional]> ByRef Bereitstellung)
+    Sub EMailLesen(<[In], Out> Optional ByRef Nummer = Nothing, <[In], Out> Optional ByRef Status = Nothing, <[In], Out> Optional ByRef Absender = Nothing, <[In], Out> Optional ByRef Empfänger = Nothing, <[In], Out> Optional ByRef Kopie = Nothing, <[In], Out> Optional ByRef BlindKopie = Nothing, <[In], Out> Optional ByRef Thema = Nothing, <[In], Out> Optional ByRef Inhalt = Nothing, <[In], Out> Optional ByRef Eigentümer = Nothing, <[In], Out> Optional ByRef Bereitstellung = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann ein Emails einem Eigentümer zugewiesen werden
@@ -75,7 +75,7 @@ Public Interface IEMail
     ''' <param name="Eigentümer">Eigentümer der EMail</param>
     ''' <param name="Bereitstellung">Bereitstellung der EMail</param>
     <DispId(1610743814)>
-    Sub EMailSchreiben(<[In], Out, [Optional]> ByRef Nummer, <[In], [Optional]> ByVal Status, <[In], [Optional]> ByVal Absender, <[In], [Optional]> ByVal Empfänger, <[In], [Optional]> ByVal Kopie, <[In], [Optional]> ByVal BlindKopie, <[In], [Optional]> ByVal Thema, <[In], [Optional]> ByVal Inhalt, <[In], [Optional]> ByVal Eigentümer, <[In], [Optional]> ByVal Bereitstellung)
+    Sub EMailSchreiben(<[In], Out> Optional ByRef Nummer = Nothing, <[In]> Optional ByVal Status = Nothing, <[In]> Optional ByVal Absender = Nothing, <[In]> Optional ByVal Empfänger = Nothing, <[In]> Optional ByVal Kopie = Nothing, <[In]> Optional ByVal BlindKopie = Nothing, <[In]> Optional ByVal Thema = Nothing, <[In]> Optional ByVal Inhalt = Nothing, <[In]> Optional ByVal Eigentümer = Nothing, <[In]> Optional ByVal Bereitstellung = Nothing)
 
     ''' <summary>
     ''' Nummer des EMail-Objektes
@@ -114,7 +114,7 @@ Public Interface IEMail
     ''' <param name="sFelder">Felder, welche in der Ausgabe erscheinen sollen</param>
     ''' <returns>Struktur mit allen Daten</returns>
     <DispId(1610743821)>
-    Function RecordSetAusgabe(<[Optional], [In]> ByVal sFelder) As Object
+    Function RecordSetAusgabe(<[In]> Optional ByVal sFelder = Nothing) As Object
 
     ''' <summary>
     ''' Diese Funktion öffnet das Objekt.
@@ -136,7 +136,7 @@ Public Interface IEMail
     ''' <param name="sWhere">Filter, welche Daten geladen werden sollen</param>
     ''' <param name="sSortedBy">Sortierung in welcher Anzuzeigen sind</param>
     <DispId(1610743824)>
-    Sub OpenRecordSet(<[In], [Optional]> ByVal sWhere, <[In], [Optional]> ByVal sSortedBy, <[In], [Optional]> ByVal bNoReadFirst)
+    Sub OpenRecordSet(<[In]> Optional ByVal sWhere = Nothing, <[In]> Optional ByVal sSortedBy = Nothing, <[In]> Optional ByVal bNoReadFirst = Nothing)
 
     ''' <summary>
     ''' Schliesst den Recordset
@@ -157,7 +157,7 @@ Public Interface IEMail
     ''' <param name="sFelder">Felder, welche gefüllt sein sollen</param>
     ''' <returns>Struktur mit allen angeforderten Daten</returns>
     <DispId(1610743828)>
-    Function Objekt(<[Optional], [In]> ByVal sFelder) As [Object]
+    Function Objekt(<[In]> Optional ByVal sFelder = Nothing) As [Object]
 
     ''' <summary>
     ''' Liefert eine Liste aller offenen bereitgestellten Emails
@@ -232,7 +232,7 @@ Public Interface IEMail
     ''' </summary>
     ''' <param name="nNummer">Nummer des Eintrages welche vorgegeben werden kann [Optional]</param>
     <DispId(1610743839)>
-    Sub AddNew(<[In], [Optional]> ByVal nNummer)
+    Sub AddNew(<[In]> Optional ByVal nNummer = Nothing)
 
     ''' <summary>
     ''' Speichert die editierten oder erfassten Datensätze
@@ -244,7 +244,7 @@ Public Interface IEMail
     ''' Löscht den aktuellen Satz in der Tabelle
     ''' </summary>
     <DispId(1610743841)>
-    Sub Delete(<[In], [Optional]> ByVal Nummer)
+    Sub Delete(<[In]> Optional ByVal Nummer = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann durch einen Recordset gefahren werden
@@ -252,35 +252,35 @@ Public Interface IEMail
     ''' <param name="nZeilen">Anzahl Zeilen, welche verschoben werden sollen</param>
     ''' <param name="KennungLesen">Bestimmt, ob das Objekt nach den Movement wieder gelesen werden soll [Optional]</param>
     <DispId(1610743842)>
-    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], [Optional]> ByVal KennungLesen As Object)
+    Sub Move(<[In]> ByVal nZeilen As Integer, <[In]> Optional ByVal KennungLesen As Object = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann der Cursor auf den ersten Datensatz eines Recordsets verschoben werden
     ''' </summary>
     ''' <param name="KennungLesen">Bestimmt, ob das Objekt nach den Movement wieder gelesen werden soll [Optional]</param>
     <DispId(1610743843)>
-    Sub MoveFirst(<[In], [Optional]> ByVal KennungLesen)
+    Sub MoveFirst(<[In]> Optional ByVal KennungLesen = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann der Cursor auf den letzten Datensatz eines Recordsets verschoben werden.
     ''' </summary>
     ''' <param name="KennungLesen">Bestimmt, ob das Objekt nach den Movement wieder gelesen werden soll [Optional]</param>
     <DispId(1610743844)>
-    Sub MoveLast(<[In], [Optional]> ByVal KennungLesen)
+    Sub MoveLast(<[In]> Optional ByVal KennungLesen = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann der Cursor einen Datensatz vorwärts verschoben werden.
     ''' </summary>
     ''' <param name="KennungLesen">Bestimmt, ob das Objekt nach den Movement wieder gelesen werden soll [Optional]</param>
     <DispId(1610743845)>
-    Sub MoveNext(<[In], [Optional]> ByVal KennungLesen)
+    Sub MoveNext(<[In]> Optional ByVal KennungLesen = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann der Cursor um einen Satz rückwärts verschoben werden.
     ''' </summary>
     ''' <param name="KennungLesen">Bestimmt, ob das Objekt nach den Movement wieder gelesen werden soll [Optional]</param>
     <DispId(1610743846)>
-    Sub MovePrevious(<[In], [Optional]> ByVal KennungLesen)
+    Sub MovePrevious(<[In]> Optional ByVal KennungLesen = Nothing)
 
     ''' <summary>
     ''' Mit dieser Funktion kann der aktuelle Datensatz wieder aufgelesen werden.

@@ -14,10 +14,10 @@ Public Interface IEntgeltCodes
     ''' Struct cross as VARIANT.
     ''' </summary>
     <DispId(1610743808)> _
-    Function [Export](<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function [Export](<MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743809)> _
-    Sub [Import](<MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+    Sub [Import](<MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
 
     <DispId(1610743810)> _
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -33,17 +33,17 @@ Public Interface IEntgeltCodes
     ''' constants or expressions, or the returned values are lost.
     ''' </summary>
     <DispId(1610743813)> _
-    Sub EntgeltCodesLesen(<[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Kennung As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Kapitel As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Gruppe As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Bezeichnung As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Anzahl As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Betrag As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef Hinweis As Object)
+    Sub EntgeltCodesLesen(<MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Kennung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Kapitel As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Gruppe As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Bezeichnung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Anzahl As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Betrag As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef Hinweis As Object = Nothing)
 
     <DispId(1610743814)> _
-    Sub ModifikationsNachweisLesen(<[Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitHinzugefügt As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerHinzugefügt As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitModifiziert As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(<MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitHinzugefügt As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerHinzugefügt As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitModifiziert As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerModifiziert As Object = Nothing)
 
     ''' <summary>
     ''' There is no Nummer parameter, so the number is not written here. On this interface Nummer is
     ''' read-only; AddNew takes a number and NummerZiehen returns one.
     ''' </summary>
     <DispId(1610743815)> _
-    Sub EntgeltCodesSchreiben(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Kennung As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Kapitel As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Gruppe As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Bezeichnung As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Anzahl As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Betrag As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Hinweis As Object)
+    Sub EntgeltCodesSchreiben(<MarshalAs(UnmanagedType.Struct)> Optional ByVal Kennung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal Kapitel As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal Gruppe As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal Bezeichnung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal Anzahl As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal Betrag As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal Hinweis As Object = Nothing)
 
     <DispId(1610743816)> _
     ReadOnly Property Nummer() As Integer
@@ -64,7 +64,7 @@ Public Interface IEntgeltCodes
     ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743822)> _
-    Function RecordSetAusgabe(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743823)> _
     Sub OpenObject(<MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
@@ -73,23 +73,16 @@ Public Interface IEntgeltCodes
     Sub CloseObject()
 
     <DispId(1610743825)> _
-    Sub OpenRecordSet(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 
     <DispId(1610743826)> _
     Sub CloseRecordSet()
 
-    ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId because they are the put and get of a
-    ''' single parameterised RecordSet property. Keep both, and keep them in this order.
-    ''' </summary>
     <DispId(1610743827)> _
-    Sub set_RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <MarshalAs(UnmanagedType.Struct)> ByVal RHS As Object)
-
-    <DispId(1610743827)> _
-    Function get_RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Property RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743829)> _
-    Function Objekt(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743830)> _
     ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -122,28 +115,28 @@ Public Interface IEntgeltCodes
     Sub Edit()
 
     <DispId(1610743840)> _
-    Sub AddNew(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal nNummer As Object)
+    Sub AddNew(<MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
 
     <DispId(1610743841)> _
     Sub Update()
 
     <DispId(1610743842)> _
-    Sub Delete(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+    Sub Delete(<MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 
     <DispId(1610743843)> _
-    Sub Move(ByVal nZeilen As Integer, <[Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub Move(ByVal nZeilen As Integer, <MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743844)> _
-    Sub MoveFirst(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveFirst(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743845)> _
-    Sub MoveLast(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveLast(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743846)> _
-    Sub MoveNext(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveNext(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743847)> _
-    Sub MovePrevious(<[Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MovePrevious(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
     <DispId(1610743848)> _
     Sub Requery(ByVal nZeilen As Integer)

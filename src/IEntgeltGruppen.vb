@@ -54,12 +54,7 @@ Imports System.Runtime.InteropServices
 
     <DispId(1610743826)> Sub CloseRecordSet()
 
-    ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId as the write and read halves of one indexed
-    ''' property. Newparam4 is the value being written.
-    ''' </summary>
-    <DispId(1610743827)> Sub set_RecordSet(ByVal sFelder As Object, ByVal Newparam4 As Object)
-    <DispId(1610743827)> Function get_RecordSet(ByVal sFelder As Object) As Object
+    <DispId(1610743827)> Property RecordSet(ByVal sFelder As Object) As Object
     <DispId(1610743829)> Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(1610743830)> ReadOnly Property Liste() As Object
     <DispId(1610743831)> Function FeldLesen(ByRef Feld As String, ByVal Where As String) As Object

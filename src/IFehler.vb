@@ -16,7 +16,7 @@ Public Interface IFehler
     ''' </summary>
     <DispId(1610743808)>
     Function Export( _
-              <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+              <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     ''' <summary>
     ''' Optional Object parameters travel as VARIANTs. An omitted argument arrives as a missing
     ''' VARIANT, not as Nothing, so the service can tell it apart from an empty value.
@@ -24,7 +24,7 @@ Public Interface IFehler
     <DispId(1610743809)>
     Sub Import( _
               <[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, _
-              <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+              <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
     <DispId(1610743810)>
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743811)>
@@ -38,28 +38,28 @@ Public Interface IFehler
     ''' </summary>
     <DispId(1610743813)>
     Sub FehlerLesen( _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Kennung As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Typ As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef FehlerText As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Service As Object)
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Kennung As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Typ As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef FehlerText As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Service As Object = Nothing)
     <DispId(1610743814)>
     Sub ModifikationsNachweisLesen( _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitHinzugefügt As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerHinzugefügt As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitModifiziert As Object, _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerModifiziert As Object)
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitHinzugefügt As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerHinzugefügt As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitModifiziert As Object = Nothing, _
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerModifiziert As Object = Nothing)
     ''' <summary>
     ''' Only Nummer is in/out here, so the caller's variable can come back changed after the
     ''' write. The other fields are input only.
     ''' </summary>
     <DispId(1610743815)>
     Sub FehlerSchreiben( _
-              <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, _
-              <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Kennung As Object, _
-              <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Typ As Object, _
-              <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal FehlerText As Object, _
-              <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Service As Object)
+              <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, _
+              <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Kennung As Object = Nothing, _
+              <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Typ As Object = Nothing, _
+              <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal FehlerText As Object = Nothing, _
+              <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Service As Object = Nothing)
 
     <DispId(1610743816)>
     ReadOnly Property Nummer() As Integer
@@ -77,19 +77,19 @@ Public Interface IFehler
     ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743822)>
-    Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743823)>
     Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
     <DispId(1610743824)>
     Sub CloseObject()
     <DispId(1610743825)>
-    Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
     <DispId(1610743826)>
     Sub CloseRecordSet()
     <DispId(1610743827)>
     Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743829)>
-    Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743830)>
     ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
 
@@ -113,22 +113,22 @@ Public Interface IFehler
     <DispId(1610743839)>
     Sub Edit()
     <DispId(1610743840)>
-    Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal nNummer As Object)
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
     <DispId(1610743841)>
     Sub Update()
     <DispId(1610743842)>
-    Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+    Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 
     <DispId(1610743843)>
-    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub Move(<[In]> ByVal nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743844)>
-    Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743845)>
-    Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743846)>
-    Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743847)>
-    Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743848)>
     Sub Requery(<[In]> ByVal nZeilen As Integer)
 

@@ -14,10 +14,10 @@ Public Interface IICD10Gruppen
 	''' these numbers. InternalCall members have no managed body; every call goes to the COM object.
 	''' </summary>
 	<DispId(&H60020000), MethodImpl(MethodImplOptions.InternalCall)> _
-	Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(&H60020001), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
 
 	<DispId(&H60020002), MethodImpl(MethodImplOptions.InternalCall)> _
 	Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -33,14 +33,14 @@ Public Interface IICD10Gruppen
 	''' references the caller passes in.
 	''' </summary>
 	<DispId(&H60020005), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub ICD10_GruppenLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef GrVon As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef GrTi As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef KapitelNr As Object)
+	Sub ICD10_GruppenLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef GrVon As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef GrTi As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef KapitelNr As Object = Nothing)
 
 	''' <summary>
 	''' Only Nummer is passed by reference here, so it is the one argument through which the server
 	''' can hand a value back.
 	''' </summary>
 	<DispId(&H60020006), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub ICD10_GruppenSchreiben(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal GrVon As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal GrTi As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KapitelNr As Object)
+	Sub ICD10_GruppenSchreiben(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal GrVon As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal GrTi As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KapitelNr As Object = Nothing)
 
 	<DispId(&H60020007)> _
 	ReadOnly Property Nummer As Int32
@@ -62,7 +62,7 @@ Public Interface IICD10Gruppen
 	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(&H6002000D), MethodImpl(MethodImplOptions.InternalCall)> _
-	Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(&H6002000E), MethodImpl(MethodImplOptions.InternalCall)> _
 	Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
@@ -71,27 +71,16 @@ Public Interface IICD10Gruppen
 	Sub CloseObject()
 
 	<DispId(&H60020010), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+	Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 
 	<DispId(&H60020011), MethodImpl(MethodImplOptions.InternalCall)> _
 	Sub CloseRecordSet()
 
-	''' <summary>
-	''' This and get_RecordSet share one DispId because they are the write and read halves of a
-	''' single indexed property. RHS carries the assigned value and sFelder the index.
-	''' </summary>
-	<DispId(&H60020012), MethodImpl(MethodImplOptions.InternalCall), SpecialName> _
-	Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> ByVal RHS As Object)
-
-	''' <summary>
-	''' This DispId must stay identical to the one on set_RecordSet, or the two halves stop forming
-	''' one property.
-	''' </summary>
-	<DispId(&H60020012), MethodImpl(MethodImplOptions.InternalCall), SpecialName> _
-	Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	<DispId(&H60020012)> _
+	Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(&H60020014), MethodImpl(MethodImplOptions.InternalCall)> _
-	Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(&H60020015)> _
 	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
@@ -125,28 +114,28 @@ Public Interface IICD10Gruppen
 	Sub Edit()
 
 	<DispId(&H6002001F), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal nNummer As Object)
+	Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
 
 	<DispId(&H60020020), MethodImpl(MethodImplOptions.InternalCall)> _
 	Sub Update()
 
 	<DispId(&H60020021), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+	Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 
 	<DispId(&H60020022), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub Move(<[In]> ByVal nZeilen As Int32, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub Move(<[In]> ByVal nZeilen As Int32, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(&H60020023), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(&H60020024), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(&H60020025), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(&H60020026), MethodImpl(MethodImplOptions.InternalCall)> _
-	Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(&H60020027), MethodImpl(MethodImplOptions.InternalCall)> _
 	Sub Requery(<[In]> ByVal nZeilen As Int32)

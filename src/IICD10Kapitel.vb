@@ -15,10 +15,10 @@ Public Interface IICD10Kapitel
 	''' the numbering as they are and never renumber.
 	''' </summary>
 	<DispId(1610743808)>
-	Function Export(<[Optional]> isStruktur As Object) As Object
+	Function Export(Optional isStruktur As Object = Nothing) As Object
 
 	<DispId(1610743809)>
-	Sub Import(vVorgabe As Object, <[Optional]> vDummy As Object)
+	Sub Import(vVorgabe As Object, Optional vDummy As Object = Nothing)
 
 	<DispId(1610743810)>
 	Function ObjektLeseFelder() As Object
@@ -34,10 +34,10 @@ Public Interface IICD10Kapitel
 	''' variables.
 	''' </summary>
 	<DispId(1610743813)>
-	Sub ICD10_KapitelLesen(<[Optional]> ByRef Nummer As Object, <[Optional]> ByRef KapNr As Object, <[Optional]> ByRef KapTi As Object)
+	Sub ICD10_KapitelLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef KapNr As Object = Nothing, Optional ByRef KapTi As Object = Nothing)
 
 	<DispId(1610743814)>
-	Sub ICD10_KapitelSchreiben(<[Optional]> ByRef Nummer As Object, <[Optional]> KapNr As Object, <[Optional]> KapTi As Object)
+	Sub ICD10_KapitelSchreiben(Optional ByRef Nummer As Object = Nothing, Optional KapNr As Object = Nothing, Optional KapTi As Object = Nothing)
 
 	<DispId(1610743815)>
 	ReadOnly Property Nummer As Integer
@@ -58,7 +58,7 @@ Public Interface IICD10Kapitel
 	ReadOnly Property ObjektKriterien As Object
 
 	<DispId(1610743821)>
-	Function RecordSetAusgabe(<[Optional]> sFelder As Object) As Object
+	Function RecordSetAusgabe(Optional sFelder As Object = Nothing) As Object
 
 	<DispId(1610743822)>
 	Sub OpenObject(ByVal sSessionId As String)
@@ -67,7 +67,7 @@ Public Interface IICD10Kapitel
 	Sub CloseObject()
 
 	<DispId(1610743824)>
-	Sub OpenRecordSet(<[Optional]> sWhere As Object, <[Optional]> sSortedBy As Object, <[Optional]> bNoReadFirst As Object)
+	Sub OpenRecordSet(Optional sWhere As Object = Nothing, Optional sSortedBy As Object = Nothing, Optional bNoReadFirst As Object = Nothing)
 
 	<DispId(1610743825)>
 	Sub CloseRecordSet()
@@ -76,7 +76,7 @@ Public Interface IICD10Kapitel
 	Property RecordSet(ByVal sFelder As Object) As Object
 
 	<DispId(1610743828)>
-	Function Objekt(<[Optional]> sFelder As Object) As Object
+	Function Objekt(Optional sFelder As Object = Nothing) As Object
 
 	<DispId(1610743829)>
 	ReadOnly Property Liste As Object
@@ -106,28 +106,28 @@ Public Interface IICD10Kapitel
 	Sub Edit()
 
 	<DispId(1610743839)>
-	Sub AddNew(<[Optional]> nNummer As Object)
+	Sub AddNew(Optional nNummer As Object = Nothing)
 
 	<DispId(1610743840)>
 	Sub Update()
 
 	<DispId(1610743841)>
-	Sub Delete(<[Optional]> Nummer As Object)
+	Sub Delete(Optional Nummer As Object = Nothing)
 
 	<DispId(1610743842)>
-	Sub Move(ByVal nZeilen As Integer, <[Optional]> KennungLesen As Object)
+	Sub Move(ByVal nZeilen As Integer, Optional KennungLesen As Object = Nothing)
 
 	<DispId(1610743843)>
-	Sub MoveFirst(<[Optional]> KennungLesen As Object)
+	Sub MoveFirst(Optional KennungLesen As Object = Nothing)
 
 	<DispId(1610743844)>
-	Sub MoveLast(<[Optional]> KennungLesen As Object)
+	Sub MoveLast(Optional KennungLesen As Object = Nothing)
 
 	<DispId(1610743845)>
-	Sub MoveNext(<[Optional]> KennungLesen As Object)
+	Sub MoveNext(Optional KennungLesen As Object = Nothing)
 
 	<DispId(1610743846)>
-	Sub MovePrevious(<[Optional]> KennungLesen As Object)
+	Sub MovePrevious(Optional KennungLesen As Object = Nothing)
 
 	<DispId(1610743847)>
 	Sub Requery(ByVal nZeilen As Integer)

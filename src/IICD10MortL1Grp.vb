@@ -13,9 +13,9 @@ Public Interface IICD10MortL1Grp
     ''' even if the name stays the same.
     ''' </summary>
     <DispId(1610743808)>
-    Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743809)>
-    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> vDummy As Object)
+    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional vDummy As Object = Nothing)
     <DispId(1610743810)>
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743811)>
@@ -27,13 +27,13 @@ Public Interface IICD10MortL1Grp
     ''' variables.
     ''' </summary>
     <DispId(1610743813)>
-    Sub ICD10_MortalitätsListe_1_GruppenLesen(<[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL1GrpCode As Object, <[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL1GrpTi As Object)
+    Sub ICD10_MortalitätsListe_1_GruppenLesen(<[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL1GrpCode As Object = Nothing, <[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL1GrpTi As Object = Nothing)
     ''' <summary>
     ''' Only Nummer is ByRef here. Code and title are sent one way, so only the number can come back
     ''' changed.
     ''' </summary>
     <DispId(1610743814)>
-    Sub ICD10_MortalitätsListe_1_GruppenSchreiben(<[In], [Out], [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> MortL1GrpCode As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> MortL1GrpTi As Object)
+    Sub ICD10_MortalitätsListe_1_GruppenSchreiben(<[In], [Out], MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional MortL1GrpCode As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional MortL1GrpTi As Object = Nothing)
     <DispId(1610743815)>
     ReadOnly Property Nummer() As Integer
     ''' <summary>
@@ -48,19 +48,19 @@ Public Interface IICD10MortL1Grp
     <DispId(1610743820)>
     ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743821)>
-    Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743822)>
     Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> sSessionId As String)
     <DispId(1610743823)>
     Sub CloseObject()
     <DispId(1610743824)>
-    Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> bNoReadFirst As Object)
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional bNoReadFirst As Object = Nothing)
     <DispId(1610743825)>
     Sub CloseRecordSet()
     <DispId(1610743826)>
     Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743828)>
-    Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743829)>
     ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
     ''' <summary>
@@ -83,25 +83,25 @@ Public Interface IICD10MortL1Grp
     <DispId(1610743838)>
     Sub Edit()
     <DispId(1610743839)>
-    Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> Nummer As Object)
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional Nummer As Object = Nothing)
     <DispId(1610743840)>
     Sub Update()
     <DispId(1610743841)>
-    Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> Nummer As Object)
+    Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional Nummer As Object = Nothing)
     ''' <summary>
     ''' Unlike the other Move methods, nZeilen is required and is a 32-bit Integer rather than a
     ''' VARIANT.
     ''' </summary>
     <DispId(1610743842)>
-    Sub Move(<[In]> nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub Move(<[In]> nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743843)>
-    Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743844)>
-    Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743845)>
-    Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743846)>
-    Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743847)>
     Sub Requery(<[In]> nZeilen As Integer)
     <DispId(1610743848)>

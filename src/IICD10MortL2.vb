@@ -84,7 +84,9 @@ Public Interface IICD10MortL2
     Sub CloseRecordSet()
 
     <DispId(1610743826)>
-    Property RecordSet(ByVal sFelder As Object) As Object
+    Sub set_RecordSet(ByVal sFelder As Object, ByVal value As Object)
+    <DispId(1610743826)>
+    Function get_RecordSet(ByVal sFelder As Object) As Object
 
     <DispId(1610743828)>
     Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object

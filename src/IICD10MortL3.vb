@@ -20,9 +20,9 @@ Public Interface IICD10MortL3
 	''' UnmanagedType.Struct marshals an Object as a VARIANT.
 	''' </summary>
 	<DispId(1610743808)>
-	Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743809)>
-	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
 	<DispId(1610743810)>
 	Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743811)>
@@ -34,13 +34,13 @@ Public Interface IICD10MortL3
 	''' into the caller's variables.
 	''' </summary>
 	<DispId(1610743813)>
-	Sub ICD10_MortalitätsListe_3Lesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL3Code As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL3GrpCode As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL3Ti As Object)
+	Sub ICD10_MortalitätsListe_3Lesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL3Code As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL3GrpCode As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL3Ti As Object = Nothing)
 	''' <summary>
 	''' Only Nummer is ByRef here, so it is the only argument through which the component can hand a
 	''' value back to the caller. The other three arguments are input only.
 	''' </summary>
 	<DispId(1610743814)>
-	Sub ICD10_MortalitätsListe_3Schreiben(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal MortL3Code As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal MortL3GrpCode As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal MortL3Ti As Object)
+	Sub ICD10_MortalitätsListe_3Schreiben(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal MortL3Code As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal MortL3GrpCode As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal MortL3Ti As Object = Nothing)
 
 #Region "Properties"
 	<DispId(1610743815)>
@@ -60,26 +60,19 @@ Public Interface IICD10MortL3
 
 	' Methoden
 	<DispId(1610743821)>
-	Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743822)>
 	Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
 	<DispId(1610743823)>
 	Sub CloseObject()
 	<DispId(1610743824)>
-	Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+	Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 	<DispId(1610743825)>
 	Sub CloseRecordSet()
-	''' <summary>
-	''' set_RecordSet and get_RecordSet share one DispId because they are the put and get accessors
-	''' of a single parameterized property, declared here as plain methods. The set must stay ahead
-	''' of the get to keep the vtable order.
-	''' </summary>
 	<DispId(1610743826)>
-	Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> ByVal __MIDL__IICD10MortL30012 As Object)
-	<DispId(1610743826)>
-	Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743828)>
-	Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743829)>
 	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743830)>
@@ -104,24 +97,24 @@ Public Interface IICD10MortL3
 	<DispId(1610743838)>
 	Sub Edit()
 	<DispId(1610743839)>
-	Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+	Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 	<DispId(1610743840)>
 	Sub Update()
 	<DispId(1610743841)>
-	Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+	Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 	''' <summary>
 	''' nZeilen is required and is a plain Integer, not a VARIANT. KennungLesen is optional.
 	''' </summary>
 	<DispId(1610743842)>
-	Sub Move(<[In]> ByVal nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub Move(<[In]> ByVal nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743843)>
-	Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743844)>
-	Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743845)>
-	Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743846)>
-	Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743847)>
 	Sub Requery(<[In]> ByVal nZeilen As Integer)
 	<DispId(1610743848)>

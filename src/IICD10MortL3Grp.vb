@@ -17,10 +17,10 @@ Imports System.Runtime.InteropServices
 	''' neatness.
 	''' </summary>
 	<DispId(1610743808)>
-	Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743809)>
-	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal vDummy As Object)
+	Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> ByVal vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal vDummy As Object = Nothing)
 
 	<DispId(1610743810)>
 	Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -34,11 +34,11 @@ Imports System.Runtime.InteropServices
 	''' All three arguments are ByRef in/out, so the component writes the values it reads back into
 	''' the caller's variables.
 	''' </summary>
-	<DispId(1610743813)> Sub ICD10_MortalitätsListe_3_GruppenLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL3GrpCode As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef MortL3GrpTi As Object)
+	<DispId(1610743813)> Sub ICD10_MortalitätsListe_3_GruppenLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL3GrpCode As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef MortL3GrpTi As Object = Nothing)
 	''' <summary>
 	''' Only Nummer is passed back to the caller. Code and title are input only.
 	''' </summary>
-	<DispId(1610743814)> Sub ICD10_MortalitätsListe_3_GruppenSchreiben(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal MortL3GrpCode As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal MortL3GrpTi As Object)
+	<DispId(1610743814)> Sub ICD10_MortalitätsListe_3_GruppenSchreiben(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal MortL3GrpCode As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal MortL3GrpTi As Object = Nothing)
 
 #End Region
 
@@ -63,7 +63,7 @@ Imports System.Runtime.InteropServices
 	ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743821)>
-	Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743822)>
 	Sub OpenObject(<[In], MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
@@ -72,24 +72,16 @@ Imports System.Runtime.InteropServices
 	Sub CloseObject()
 
 	<DispId(1610743824)>
-	Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal bNoReadFirst As Object)
+	Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 
 	<DispId(1610743825)>
 	Sub CloseRecordSet()
 
-	''' <summary>
-	''' set_RecordSet and get_RecordSet share one DispId. They are the put and get halves of a
-	''' single RecordSet property keyed by sFelder, so changing the id on either one breaks the
-	''' pairing.
-	''' </summary>
-	<SpecialName(), DispId(1610743826)>
-	Sub set_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object, <[In], MarshalAs(UnmanagedType.Struct)> ByVal vWert As Object)
-
-	<SpecialName(), DispId(1610743826)>
-	Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	<DispId(1610743826)>
+	Property RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743828)>
-	Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743829)>
 	ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743830)>
@@ -117,32 +109,32 @@ Imports System.Runtime.InteropServices
 	Sub Edit()
 
 	<DispId(1610743839)>
-	Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+	Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 
 	<DispId(1610743840)>
 	Sub Update()
 
 	<DispId(1610743841)>
-	Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Nummer As Object)
+	Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal Nummer As Object = Nothing)
 
 	''' <summary>
 	''' nZeilen is a row offset relative to the current record, not an absolute position, which
 	''' AbsolutePosition holds.
 	''' </summary>
 	<DispId(1610743842)>
-	Sub Move(<[In]> ByVal nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub Move(<[In]> ByVal nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(1610743843)>
-	Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(1610743844)>
-	Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(1610743845)>
-	Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(1610743846)>
-	Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal KennungLesen As Object)
+	Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 
 	<DispId(1610743847)>
 	Sub Requery(<[In]> ByVal nZeilen As Integer)

@@ -41,37 +41,37 @@ Public Interface IKHGesellschaft
     <Global.System.Runtime.InteropServices.DispIdAttribute(1610743813)>  _
     Sub KrankenhausgesellschaftLesen(<Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef nNummer As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef nNummer As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sIK As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sIK As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sName As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sName As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sStraße As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sStraße As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sPLZ As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sPLZ As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sOrt As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sOrt As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sTelefon As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sTelefon As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sHinweis As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sHinweis As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sAnsprechpartner As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sAnsprechpartner As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sAnsprechpartnerDirektruf As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sAnsprechpartnerDirektruf As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sAnsprechpartnerTelefon As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sAnsprechpartnerTelefon As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sAnsprechpartnerFax As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sAnsprechpartnerFax As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sAnsprechpartnerVertreter As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sAnsprechpartnerVertreter As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef vBindungen As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef vBindungen As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef lInhausPartner As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef lInhausPartner As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef lKommunikationsPartner As Object)
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef lKommunikationsPartner As Object = Nothing)
     
     ''' <summary>
     ''' Same in/out pattern for the four audit stamps. The names and order match the read-only stamp
@@ -80,13 +80,13 @@ Public Interface IKHGesellschaft
     <Global.System.Runtime.InteropServices.DispIdAttribute(1610743814)>  _
     Sub ModifikationsNachweisLesen(<Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sZeitHinzugefügt As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sZeitHinzugefügt As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sBenutzerHinzugefügt As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sBenutzerHinzugefügt As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sZeitModifiziert As Object, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sZeitModifiziert As Object = Nothing, <Global.System.Runtime.InteropServices.OptionalAttribute(),  _
      Global.System.Runtime.InteropServices.InAttribute(),  _
-     Global.System.Runtime.InteropServices.OutAttribute()> ByRef sBenutzerModifiziert As Object)
+     Global.System.Runtime.InteropServices.OutAttribute()> Optional ByRef sBenutzerModifiziert As Object = Nothing)
     
     ''' <summary>
     ''' Write counterpart of KrankenhausgesellschaftLesen. It takes only the twelve text fields from
@@ -255,19 +255,12 @@ Public Interface IKHGesellschaft
     Function ObjektSchreibFelderAnzahl() As Integer
     
     ''' <summary>
-    ''' set_RecordSet and get_RecordSet share one DispId, so together they are the setter and getter
-    ''' of a single indexed property, split into two methods. In the setter the first argument is
-    ''' the index and the second is the value assigned. Both travel as VARIANTs. The next DispId
-    ''' skips one, as for the other read-write properties.
+    ''' Indexed read-write property: sFelder is the index, and both it and the value travel as
+    ''' VARIANTs. The next DispId skips one, as for the other read-write properties.
     ''' </summary>
     <Global.System.Runtime.InteropServices.DispIdAttribute(1610743864)>  _
-    Sub set_RecordSet(<Global.System.Runtime.InteropServices.InAttribute(),  _
-                      Global.System.Runtime.InteropServices.MarshalAsAttribute(Global.System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sFelder As Object, <Global.System.Runtime.InteropServices.InAttribute(),  _
-                                                                                                                                                                      Global.System.Runtime.InteropServices.MarshalAsAttribute(Global.System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal __MIDL__IKHGesellschaft0045 As Object)
-    
-    <Global.System.Runtime.InteropServices.DispIdAttribute(1610743864)>  _
-    Function get_RecordSet(<Global.System.Runtime.InteropServices.InAttribute(),  _
-                           Global.System.Runtime.InteropServices.MarshalAsAttribute(Global.System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sFelder As Object) As <Global.System.Runtime.InteropServices.MarshalAsAttribute(Global.System.Runtime.InteropServices.UnmanagedType.Struct)> Object
+    Property RecordSet(<Global.System.Runtime.InteropServices.InAttribute(),  _
+                       Global.System.Runtime.InteropServices.MarshalAsAttribute(Global.System.Runtime.InteropServices.UnmanagedType.Struct)> ByVal sFelder As Object) As <Global.System.Runtime.InteropServices.MarshalAsAttribute(Global.System.Runtime.InteropServices.UnmanagedType.Struct)> Object
     
     <Global.System.Runtime.InteropServices.DispIdAttribute(1610743866)>  _
     Function Objekt(<Global.System.Runtime.InteropServices.OptionalAttribute(),  _

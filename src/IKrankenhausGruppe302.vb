@@ -15,11 +15,11 @@ Public Interface IKrankenhausGruppe302
 	''' one can be left out from .NET by passing Type.Missing.
 	''' </summary>
 	<DispId(1610743808)>
-	Function [Export](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [isStruktur] As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function [Export](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [isStruktur] As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 
 	<DispId(1610743809)>
-	Sub [Import](<[In], MarshalAs(UnmanagedType.Struct)> ByVal [vVorgabe] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [vDummy] As Object)
+	Sub [Import](<[In], MarshalAs(UnmanagedType.Struct)> ByVal [vVorgabe] As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [vDummy] As Object = Nothing)
 
 
 	<DispId(1610743810)>
@@ -39,7 +39,7 @@ Public Interface IKrankenhausGruppe302
 	''' variable. Every argument is optional, so a caller can ask for just the fields it needs.
 	''' </summary>
 	<DispId(1610743813)>
-	Sub [KrankenhausGruppe302Lesen](<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [nNummer] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sIK] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sName] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sStraße] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sPLZ] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sOrt] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sTelefon] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sHinweis] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sAnsprechpartner] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sAnsprechpartnerDirektruf] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sAnsprechpartnerTelefon] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sAnsprechpartnerFax] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sAnsprechpartnerVertreter] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [vNachrichten] As Object)
+	Sub [KrankenhausGruppe302Lesen](<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [nNummer] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sIK] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sName] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sStraße] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sPLZ] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sOrt] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sTelefon] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sHinweis] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sAnsprechpartner] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sAnsprechpartnerDirektruf] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sAnsprechpartnerTelefon] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sAnsprechpartnerFax] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sAnsprechpartnerVertreter] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [vNachrichten] As Object = Nothing)
 
 
 	''' <summary>
@@ -47,7 +47,7 @@ Public Interface IKrankenhausGruppe302
 	''' read-only below.
 	''' </summary>
 	<DispId(1610743814)>
-	Sub [ModifikationsNachweisLesen](<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sZeitHinzugefügt] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sBenutzerHinzugefügt] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sZeitModifiziert] As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef [sBenutzerModifiziert] As Object)
+	Sub [ModifikationsNachweisLesen](<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sZeitHinzugefügt] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sBenutzerHinzugefügt] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sZeitModifiziert] As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef [sBenutzerModifiziert] As Object = Nothing)
 
 
 	''' <summary>
@@ -55,7 +55,7 @@ Public Interface IKrankenhausGruppe302
 	''' number cannot be set through this call, and the caller's variables are never changed.
 	''' </summary>
 	<DispId(1610743815)>
-	Sub [KrankenhausGruppe302Schreiben](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sIK] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sName] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sStraße] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sPLZ] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sOrt] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sTelefon] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sHinweis] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sAnsprechpartner] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sAnsprechpartnerDirektruf] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sAnsprechpartnerTelefon] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sAnsprechpartnerFax] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sAnsprechpartnerVertreter] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [vNachrichten] As Object)
+	Sub [KrankenhausGruppe302Schreiben](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sIK] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sName] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sStraße] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sPLZ] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sOrt] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sTelefon] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sHinweis] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sAnsprechpartner] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sAnsprechpartnerDirektruf] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sAnsprechpartnerTelefon] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sAnsprechpartnerFax] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sAnsprechpartnerVertreter] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [vNachrichten] As Object = Nothing)
 
 
 	<DispId(1610743816)>
@@ -132,7 +132,7 @@ Public Interface IKrankenhausGruppe302
 	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743852)>
-	Function [RecordSetAusgabe](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sFelder] As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function [RecordSetAusgabe](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sFelder] As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 
 	<DispId(1610743853)>
@@ -144,7 +144,7 @@ Public Interface IKrankenhausGruppe302
 
 
 	<DispId(1610743855)>
-	Sub [OpenRecordSet](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sWhere] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sSortedBy] As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [bNoReadFirst] As Object)
+	Sub [OpenRecordSet](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sWhere] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sSortedBy] As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [bNoReadFirst] As Object = Nothing)
 
 
 	<DispId(1610743856)>
@@ -166,7 +166,7 @@ Public Interface IKrankenhausGruppe302
 	Property [RecordSet](<[In], MarshalAs(UnmanagedType.Struct)> ByVal [sFelder] As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 
 	<DispId(1610743861)>
-	Function [Objekt](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [sFelder] As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function [Objekt](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [sFelder] As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 
 	<DispId(1610743862)>
@@ -236,7 +236,7 @@ Public Interface IKrankenhausGruppe302
 
 
 	<DispId(1610743882)>
-	Sub [AddNew](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [nNummer] As Object)
+	Sub [AddNew](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [nNummer] As Object = Nothing)
 
 
 	<DispId(1610743883)>
@@ -252,23 +252,23 @@ Public Interface IKrankenhausGruppe302
 	''' in all the Move calls below.
 	''' </summary>
 	<DispId(1610743885)>
-	Sub [Move](<[In]> ByVal [nZeilen] As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [KennungLesen] As Object)
+	Sub [Move](<[In]> ByVal [nZeilen] As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [KennungLesen] As Object = Nothing)
 
 
 	<DispId(1610743886)>
-	Sub [MoveFirst](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [KennungLesen] As Object)
+	Sub [MoveFirst](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [KennungLesen] As Object = Nothing)
 
 
 	<DispId(1610743887)>
-	Sub [MoveLast](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [KennungLesen] As Object)
+	Sub [MoveLast](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [KennungLesen] As Object = Nothing)
 
 
 	<DispId(1610743888)>
-	Sub [MoveNext](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [KennungLesen] As Object)
+	Sub [MoveNext](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [KennungLesen] As Object = Nothing)
 
 
 	<DispId(1610743889)>
-	Sub [MovePrevious](<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal [KennungLesen] As Object)
+	Sub [MovePrevious](<[In], MarshalAs(UnmanagedType.Struct)> Optional ByVal [KennungLesen] As Object = Nothing)
 
 
 	<DispId(1610743890)>

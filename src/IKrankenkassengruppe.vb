@@ -7,7 +7,7 @@ Public Interface IKrankenkassengruppe
 
    ''' Ergebnis als Struktur anfordern
    <DispId(1610743808)> _
-   Function Export(<[Optional]()> ByVal isStruktur)
+   Function Export(Optional ByVal isStruktur = Nothing)
 
    ''' <summary>
    ''' The declaration order of the members must match the component's interface layout. Early-bound
@@ -17,7 +17,7 @@ Public Interface IKrankenkassengruppe
    ''' </summary>
    <DispId(1610743809)> _
    Sub Import(ByVal vVorgabe, _
-     <[Optional]()> ByVal vDummy)
+     Optional ByVal vDummy = Nothing)
 
    ''' nur im Kontext eines ModulRecordSets definiert
    <DispId(1610743810)> _
@@ -34,85 +34,85 @@ Public Interface IKrankenkassengruppe
    ''' Lesen aller Felder des Objektes
    <DispId(1610743813)> _
    Sub KrankenkassenGruppeLesen(             _
-                                  <[Optional]()> ByRef Nummer, _
-                                  <[Optional]()> ByRef IK, _
-                                  <[Optional]()> ByRef Name, _
-                                  <[Optional]()> ByRef Straße, _
-                                  <[Optional]()> ByRef PLZ, _
-                                  <[Optional]()> ByRef Ort, _
-                                  <[Optional]()> ByRef Telefon, _
-                                  <[Optional]()> ByRef Hinweis, _
-                                  <[Optional]()> ByRef AnsprechPartner, _
-                                  <[Optional]()> ByRef AnsprechpartnerDirektruf, _
-                                  <[Optional]()> ByRef AnsprechpartnerTelefon, _
-                                  <[Optional]()> ByRef AnsprechpartnerFax, _
-                                  <[Optional]()> ByRef AnsprechpartnerVertreter, _
-                                  <[Optional]()> ByRef Bindungen, _
-                                  <[Optional]()> ByRef InhausPartner, _
-                                  <[Optional]()> ByRef KommunikationsPartner, _
-                                  <[Optional]()> ByRef Typ, _
-                                  <[Optional]()> ByRef IsExternerIP, _
-                                  <[Optional]()> ByRef KostenträgerArt, _
-                                  <[Optional]()> ByRef KostenträgerTyp, _
-                                  <[Optional]()> ByRef Bundesland, _
-                                  <[Optional]()> ByRef IsAnzeige, _
-                                  <[Optional]()> ByRef IsKTIKersetzen, _
-                                  <[Optional]()> ByRef ProduktionsAufnahme, _
-                                  <[Optional]()> ByRef IsKOUBAbwarten301, _
-                                  <[Optional]()> ByRef IsLEinUNB302, _
-                                  <[Optional]()> ByRef KostenträgerRückmeldung, _
-                                  <[Optional]()> ByRef IsKTIKersetzen302, _
-                                  <[Optional]()> ByRef IsKTIKersetzen105, _
-                                  <[Optional]()> ByRef IsKTIKersetzen295, _
-                                  <[Optional]()> ByRef KeinePrüfungAufKVDaten, _
-                                  <[Optional]()> ByRef Nur1OPS301, _
-                                  <[Optional]()> ByRef HinweisText _
+                                  Optional ByRef Nummer = Nothing, _
+                                  Optional ByRef IK = Nothing, _
+                                  Optional ByRef Name = Nothing, _
+                                  Optional ByRef Straße = Nothing, _
+                                  Optional ByRef PLZ = Nothing, _
+                                  Optional ByRef Ort = Nothing, _
+                                  Optional ByRef Telefon = Nothing, _
+                                  Optional ByRef Hinweis = Nothing, _
+                                  Optional ByRef AnsprechPartner = Nothing, _
+                                  Optional ByRef AnsprechpartnerDirektruf = Nothing, _
+                                  Optional ByRef AnsprechpartnerTelefon = Nothing, _
+                                  Optional ByRef AnsprechpartnerFax = Nothing, _
+                                  Optional ByRef AnsprechpartnerVertreter = Nothing, _
+                                  Optional ByRef Bindungen = Nothing, _
+                                  Optional ByRef InhausPartner = Nothing, _
+                                  Optional ByRef KommunikationsPartner = Nothing, _
+                                  Optional ByRef Typ = Nothing, _
+                                  Optional ByRef IsExternerIP = Nothing, _
+                                  Optional ByRef KostenträgerArt = Nothing, _
+                                  Optional ByRef KostenträgerTyp = Nothing, _
+                                  Optional ByRef Bundesland = Nothing, _
+                                  Optional ByRef IsAnzeige = Nothing, _
+                                  Optional ByRef IsKTIKersetzen = Nothing, _
+                                  Optional ByRef ProduktionsAufnahme = Nothing, _
+                                  Optional ByRef IsKOUBAbwarten301 = Nothing, _
+                                  Optional ByRef IsLEinUNB302 = Nothing, _
+                                  Optional ByRef KostenträgerRückmeldung = Nothing, _
+                                  Optional ByRef IsKTIKersetzen302 = Nothing, _
+                                  Optional ByRef IsKTIKersetzen105 = Nothing, _
+                                  Optional ByRef IsKTIKersetzen295 = Nothing, _
+                                  Optional ByRef KeinePrüfungAufKVDaten = Nothing, _
+                                  Optional ByRef Nur1OPS301 = Nothing, _
+                                  Optional ByRef HinweisText = Nothing _
                                )
 
 
    ''' Datensatzinformationen lesen.
    <DispId(1610743814)> _
    Sub ModifikationsNachweisLesen(          _
-                                 <[Optional]()> ByRef ZeitHinzugefügt, _
-                                 <[Optional]()> ByRef BenutzerHinzugefügt, _
-                                 <[Optional]()> ByRef ZeitModifiziert, _
-                                 <[Optional]()> ByRef BenutzerModifiziert _
+                                 Optional ByRef ZeitHinzugefügt = Nothing, _
+                                 Optional ByRef BenutzerHinzugefügt = Nothing, _
+                                 Optional ByRef ZeitModifiziert = Nothing, _
+                                 Optional ByRef BenutzerModifiziert = Nothing _
                             )
 
 
    ''' Schreiben aller Felder des Objektes
    <DispId(1610743815)> _
    Sub KrankenkassenGruppeSchreiben( _
-                                <[Optional]()> ByRef Nummer, _
-                                <[Optional]()> ByVal IK, _
-                                <[Optional]()> ByVal Name, _
-                                <[Optional]()> ByVal Straße, _
-                                <[Optional]()> ByVal PLZ, _
-                                <[Optional]()> ByVal Ort, _
-                                <[Optional]()> ByVal Telefon, _
-                                <[Optional]()> ByVal Hinweis, _
-                                <[Optional]()> ByVal AnsprechPartner, _
-                                <[Optional]()> ByVal AnsprechpartnerDirektruf, _
-                                <[Optional]()> ByVal AnsprechpartnerTelefon, _
-                                <[Optional]()> ByVal AnsprechpartnerFax, _
-                                <[Optional]()> ByVal AnsprechpartnerVertreter, _
-                                <[Optional]()> ByVal Typ, _
-                                <[Optional]()> ByVal IsExternerIP, _
-                                <[Optional]()> ByVal KostenträgerArt, _
-                                <[Optional]()> ByVal KostenträgerTyp, _
-                                <[Optional]()> ByVal Bundesland, _
-                                <[Optional]()> ByVal IsAnzeige, _
-                                <[Optional]()> ByVal IsKTIKersetzen, _
-                                <[Optional]()> ByVal ProduktionsAufnahme, _
-                                <[Optional]()> ByVal IsKOUBAbwarten301, _
-                                <[Optional]()> ByVal IsLEinUNB302, _
-                                <[Optional]()> ByVal KostenträgerRückmeldung, _
-                                <[Optional]()> ByVal IsKTIKersetzen302, _
-                                <[Optional]()> ByVal IsKTIKersetzen105, _
-                                <[Optional]()> ByVal IsKTIKersetzen295, _
-                                <[Optional]()> ByVal KeinePrüfungAufKVDaten, _
-                                <[Optional]()> ByVal Nur1OPS301, _
-                                <[Optional]()> ByVal HinweisText _
+                                Optional ByRef Nummer = Nothing, _
+                                Optional ByVal IK = Nothing, _
+                                Optional ByVal Name = Nothing, _
+                                Optional ByVal Straße = Nothing, _
+                                Optional ByVal PLZ = Nothing, _
+                                Optional ByVal Ort = Nothing, _
+                                Optional ByVal Telefon = Nothing, _
+                                Optional ByVal Hinweis = Nothing, _
+                                Optional ByVal AnsprechPartner = Nothing, _
+                                Optional ByVal AnsprechpartnerDirektruf = Nothing, _
+                                Optional ByVal AnsprechpartnerTelefon = Nothing, _
+                                Optional ByVal AnsprechpartnerFax = Nothing, _
+                                Optional ByVal AnsprechpartnerVertreter = Nothing, _
+                                Optional ByVal Typ = Nothing, _
+                                Optional ByVal IsExternerIP = Nothing, _
+                                Optional ByVal KostenträgerArt = Nothing, _
+                                Optional ByVal KostenträgerTyp = Nothing, _
+                                Optional ByVal Bundesland = Nothing, _
+                                Optional ByVal IsAnzeige = Nothing, _
+                                Optional ByVal IsKTIKersetzen = Nothing, _
+                                Optional ByVal ProduktionsAufnahme = Nothing, _
+                                Optional ByVal IsKOUBAbwarten301 = Nothing, _
+                                Optional ByVal IsLEinUNB302 = Nothing, _
+                                Optional ByVal KostenträgerRückmeldung = Nothing, _
+                                Optional ByVal IsKTIKersetzen302 = Nothing, _
+                                Optional ByVal IsKTIKersetzen105 = Nothing, _
+                                Optional ByVal IsKTIKersetzen295 = Nothing, _
+                                Optional ByVal KeinePrüfungAufKVDaten = Nothing, _
+                                Optional ByVal Nur1OPS301 = Nothing, _
+                                Optional ByVal HinweisText = Nothing _
                                 )
 
 
@@ -138,7 +138,7 @@ Public Interface IKrankenkassengruppe
 
    ''' holt eine Liste zurück
    <DispId(1610743822)> _
-   Function RecordSetAusgabe(<[Optional]()> ByVal sFelder)
+   Function RecordSetAusgabe(Optional ByVal sFelder = Nothing)
 
    ''' <summary>
    ''' This takes no arguments and returns nothing. A failing HRESULT from the component reaches the
@@ -180,7 +180,7 @@ Public Interface IKrankenkassengruppe
 
    ''' neue Liste öffnen
    <DispId(1610743829)> _
-   Sub OpenRecordSet(<[Optional]()> ByVal sWhere, <[Optional]()> ByVal sSortedBy, <[Optional]()> ByVal bNoReadFirst)
+   Sub OpenRecordSet(Optional ByVal sWhere = Nothing, Optional ByVal sSortedBy = Nothing, Optional ByVal bNoReadFirst = Nothing)
 
    ''' aktuelle Liste schließen
    <DispId(1610743830)> _
@@ -192,7 +192,7 @@ Public Interface IKrankenkassengruppe
 
    ''' Datenobjekt ausgeben
    <DispId(1610743833)> _
-   Function Objekt(<[Optional]()> ByVal sFelder)
+   Function Objekt(Optional ByVal sFelder = Nothing)
 
    ''' holt die Liste zurück
    <DispId(1610743834)> _
@@ -232,7 +232,7 @@ Public Interface IKrankenkassengruppe
 
    ''' AddNew
    <DispId(1610743844)> _
-   Sub AddNew(<[Optional]()> ByVal nNummer)
+   Sub AddNew(Optional ByVal nNummer = Nothing)
 
    ''' Update
    <DispId(1610743845)> _
@@ -240,26 +240,26 @@ Public Interface IKrankenkassengruppe
 
    ''' Delete
    <DispId(1610743846)> _
-   Sub Delete(<[Optional]()> ByVal Nummer)
+   Sub Delete(Optional ByVal Nummer = Nothing)
 
    ''' Move
    <DispId(1610743847)> _
-   Sub Move(ByVal nZeilen As Integer, <[Optional]()> ByVal KennungLesen As Object)
+   Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
    ''' MoveFirst
    <DispId(1610743848)> _
-   Sub MoveFirst(<[Optional]()> ByVal KennungLesen)
+   Sub MoveFirst(Optional ByVal KennungLesen = Nothing)
 
    ''' MoveLast
    <DispId(1610743849)> _
-   Sub MoveLast(<[Optional]()> ByVal KennungLesen)
+   Sub MoveLast(Optional ByVal KennungLesen = Nothing)
 
    ''' MoveNext
    <DispId(1610743850)> _
-   Sub MoveNext(<[Optional]()> ByVal KennungLesen)
+   Sub MoveNext(Optional ByVal KennungLesen = Nothing)
 
    ''' MovePrevious
    <DispId(1610743851)> _
-   Sub MovePrevious(<[Optional]()> ByVal KennungLesen)
+   Sub MovePrevious(Optional ByVal KennungLesen = Nothing)
 
    ''' <summary>
    ''' Unlike the Optional Variant arguments used elsewhere, nZeilen is required and typed Integer.

@@ -8,12 +8,12 @@ Guid("51BF8A67-0FE3-5069-AD05-148CAE220A9D"),
 TypeIdentifier()>
 Public Interface IProduktionsAufnahme
 '---------------------------------------------------------------
-	Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+	Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
 	''' <summary>
 	''' With ComImport, the order of these members is the COM vtable order, so members must not be
 	''' reordered, inserted or removed here.
 	''' </summary>
-	Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+	Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
 	Function ObjektLeseFelder() As Object
 	Function ObjektSchreibFelder() As Object
 	Function ObjektIdentifikationsFelder() As Object
@@ -21,12 +21,12 @@ Public Interface IProduktionsAufnahme
 	''' The arguments are ByRef so values can be returned through the caller's variables. All of
 	''' them are Object, so convert them to the types of the matching properties.
 	''' </summary>
-	Sub ProduktionsAufnahmeLesen(<[Optional]> ByRef nNummer As Object, <[Optional]> ByRef sKennung As Object, <[Optional]> ByRef lGesetzesVorlage As Object, <[Optional]> ByRef sIKKrankenkassenGruppe As Object, <[Optional]> ByRef sIKKH As Object, <[Optional]> ByRef bIsDrucken As Object, <[Optional]> ByRef bIsAktiv As Object, <[Optional]> ByRef dAktivAb As Object, <[Optional]> ByRef lTestVerfahren As Object)
-	Sub ModifikationsNachweisLesen(<[Optional]> ByRef sZeitHinzugefügt As Object, <[Optional]> ByRef sBenutzerHinzugefügt As Object, <[Optional]> ByRef sZeitModifiziert As Object, <[Optional]> ByRef sBenutzerModifiziert As Object)
+	Sub ProduktionsAufnahmeLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef lGesetzesVorlage As Object = Nothing, Optional ByRef sIKKrankenkassenGruppe As Object = Nothing, Optional ByRef sIKKH As Object = Nothing, Optional ByRef bIsDrucken As Object = Nothing, Optional ByRef bIsAktiv As Object = Nothing, Optional ByRef dAktivAb As Object = Nothing, Optional ByRef lTestVerfahren As Object = Nothing)
+	Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
 	''' <summary>
 	''' There is no Nummer parameter, which matches the read-only Nummer property.
 	''' </summary>
-	Sub ProduktionsAufnahmeSchreiben(<[Optional]> ByVal sKennung As Object, <[Optional]> ByVal lGesetzesVorlage As Object, <[Optional]> ByVal sIKKrankenkassenGruppe As Object, <[Optional]> ByVal sIKKH As Object, <[Optional]> ByVal bIsDrucken As Object, <[Optional]> ByVal bIsAktiv As Object, <[Optional]> ByVal dAktivAb As Object, <[Optional]> ByVal lTestVerfahren As Object)
+	Sub ProduktionsAufnahmeSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal lGesetzesVorlage As Object = Nothing, Optional ByVal sIKKrankenkassenGruppe As Object = Nothing, Optional ByVal sIKKH As Object = Nothing, Optional ByVal bIsDrucken As Object = Nothing, Optional ByVal bIsAktiv As Object = Nothing, Optional ByVal dAktivAb As Object = Nothing, Optional ByVal lTestVerfahren As Object = Nothing)
 	ReadOnly Property Nummer As Integer
 	ReadOnly Property ZeitHinzugefügt As String
 	ReadOnly Property BenutzerHinzugefügt As String
@@ -48,10 +48,10 @@ Public Interface IProduktionsAufnahme
 	ReadOnly Property ObjektKennung As Object
 	ReadOnly Property ObjektEintrag As String
 	ReadOnly Property ObjektKriterien As Object
-	Function RecordSetAusgabe(<[Optional]> ByVal sFelder As Object) As Object
+	Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object
 	Sub OpenObject(ByVal sSessionId As String)
 	Sub CloseObject()
-	Sub OpenRecordSet(<[Optional]> ByVal sWhere As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal bNoReadFirst As Object)
+	Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing)
 	Sub CloseRecordSet()
 	Function ObjektLeseFelderAnzahl() As Integer
 	Function ObjektSchreibFelderAnzahl() As Integer
@@ -61,7 +61,7 @@ Public Interface IProduktionsAufnahme
 	''' </summary>
 	Sub set_RecordSet(ByVal sFelder As Object, ByVal __MIDL__IProduktionsAufnahme0034 As Object)
 	Function get_RecordSet(ByVal sFelder As Object) As Object
-	Function Objekt(<[Optional]> ByVal sFelder As Object) As Object
+	Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
 	ReadOnly Property Liste As Object
 	Function FeldLesen(ByRef Feld As String, ByVal Where As String) As Object
 	Function FelderLesen(ByVal Felder As Object, ByVal Where As String) As Object
@@ -80,14 +80,14 @@ Public Interface IProduktionsAufnahme
 	ReadOnly Property Updatable As Integer
 	Function NummerZiehen() As Integer
 	Sub Edit()
-	Sub AddNew(<[Optional]> ByVal nNummer As Object)
+	Sub AddNew(Optional ByVal nNummer As Object = Nothing)
 	Sub Update()
 	Sub Delete()
-	Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
-	Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
-	Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
-	Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
-	Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+	Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
+	Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
+	Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
+	Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
+	Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
 	Sub Requery(ByVal nZeilen As Integer)
 	Property StringRef As String 
 	Property NoDestroy As Boolean 

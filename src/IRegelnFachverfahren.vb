@@ -13,9 +13,9 @@ Public Interface IRegelnFachverfahren
     ''' them unchanged, or late-bound callers reach the wrong member.
     ''' </summary>
     <DispId(1610743808)>
-    Function Export(<[Optional]> ByVal isStruktur As Object) As Object
+    Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
     <DispId(1610743809)>
-    Sub Import(ByVal vVorgabe As Object, <[Optional]> ByVal vDummy As Object)
+    Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
     <DispId(1610743810)>
     Function ObjektLeseFelder() As Object
     <DispId(1610743811)>
@@ -27,20 +27,20 @@ Public Interface IRegelnFachverfahren
     ''' are all Optional, so a caller passes only the fields it wants.
     ''' </summary>
     <DispId(1610743813)>
-    Sub RegelnFachverfahrenLesen(<[Optional]> ByRef nNummer As Object, <[Optional]> ByRef sKennung As Object, <[Optional]> ByRef lGesetzesVorlage As Object,
-        <[Optional]> ByRef lZuordnung As Object, <[Optional]> ByRef vErläuterung As Object, <[Optional]> ByRef sBezeichnung As Object,
-        <[Optional]> ByRef bInaktiv As Object, <[Optional]> ByRef sInhausPartner As Object, <[Optional]> ByRef lVorsystem As Object)
+    Sub RegelnFachverfahrenLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef lGesetzesVorlage As Object = Nothing,
+        Optional ByRef lZuordnung As Object = Nothing, Optional ByRef vErläuterung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing,
+        Optional ByRef bInaktiv As Object = Nothing, Optional ByRef sInhausPartner As Object = Nothing, Optional ByRef lVorsystem As Object = Nothing)
     <DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[Optional]> ByRef sZeitHinzugefügt As Object, <[Optional]> ByRef sBenutzerHinzugefügt As Object,
-        <[Optional]> ByRef sZeitModifiziert As Object, <[Optional]> ByRef sBenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing,
+        Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
     ''' <summary>
     ''' This method takes no nNummer, and Nummer is read-only. In this interface a number is passed
     ''' in only through AddNew.
     ''' </summary>
     <DispId(1610743815)>
-    Sub RegelnFachverfahrenSchreiben(<[Optional]> ByVal sKennung As Object, <[Optional]> ByVal lGesetzesVorlage As Object,
-        <[Optional]> ByVal lZuordnung As Object, <[Optional]> ByVal vErläuterung As Object, <[Optional]> ByVal sBezeichnung As Object,
-        <[Optional]> ByVal bInaktiv As Object, <[Optional]> ByVal sInhausPartner As Object, <[Optional]> ByVal lVorsystem As Object)
+    Sub RegelnFachverfahrenSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal lGesetzesVorlage As Object = Nothing,
+        Optional ByVal lZuordnung As Object = Nothing, Optional ByVal vErläuterung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing,
+        Optional ByVal bInaktiv As Object = Nothing, Optional ByVal sInhausPartner As Object = Nothing, Optional ByVal lVorsystem As Object = Nothing)
     <DispId(1610743816)>
     ReadOnly Property Nummer As Integer
     <DispId(1610743817)>
@@ -83,13 +83,13 @@ Public Interface IRegelnFachverfahren
     <DispId(1610743841)>
     ReadOnly Property ObjektKriterien As Object
     <DispId(1610743842)>
-    Function RecordSetAusgabe(<[Optional]> ByVal sFelder As Object) As Object
+    Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(1610743843)>
     Sub OpenObject(ByVal sSessionId As String)
     <DispId(1610743844)>
     Sub CloseObject()
     <DispId(1610743845)>
-    Sub OpenRecordSet(<[Optional]> ByVal sWhere As Object, <[Optional]> ByVal sSortedBy As Object, <[Optional]> ByVal bNoReadFirst As Object)
+    Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing)
     <DispId(1610743846)>
     Sub CloseRecordSet()
     <DispId(1610743847)>
@@ -105,7 +105,7 @@ Public Interface IRegelnFachverfahren
     <DispId(1610743849)>
     Function get_RecordSet(ByVal sFelder As Object) As Object
     <DispId(1610743851)>
-    Function Objekt(<[Optional]> ByVal sFelder As Object) As Object
+    Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
     <DispId(1610743852)>
     ReadOnly Property Liste As Object
     <DispId(1610743853)>
@@ -143,21 +143,21 @@ Public Interface IRegelnFachverfahren
     <DispId(1610743871)>
     Sub Edit()
     <DispId(1610743872)>
-    Sub AddNew(<[Optional]> ByVal nNummer As Object)
+    Sub AddNew(Optional ByVal nNummer As Object = Nothing)
     <DispId(1610743873)>
     Sub Update()
     <DispId(1610743874)>
     Sub Delete()
     <DispId(1610743875)>
-    Sub Move(ByVal nZeilen As Integer, <[Optional]> ByVal KennungLesen As Object)
+    Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743876)>
-    Sub MoveFirst(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743877)>
-    Sub MoveLast(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743878)>
-    Sub MoveNext(<[Optional]> ByVal KennungLesen As Object)
+    Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743879)>
-    Sub MovePrevious(<[Optional]> ByVal KennungLesen As Object)
+    Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
     <DispId(1610743880)>
     Sub Requery(ByVal nZeilen As Integer)
     <DispId(1610743881)>

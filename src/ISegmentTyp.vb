@@ -13,9 +13,9 @@ Public Interface ISegmentTyp
     ''' Late-bound callers reach each member through its DispId, so an id must stay with its member.
     ''' </summary>
     <DispId(1610743808)>
-    Function Export(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> isStruktur As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Export(<[In], MarshalAs(UnmanagedType.Struct)> Optional isStruktur As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743809)>
-    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> vDummy As Object)
+    Sub Import(<[In], MarshalAs(UnmanagedType.Struct)> vVorgabe As Object, <[In], MarshalAs(UnmanagedType.Struct)> Optional vDummy As Object = Nothing)
     <DispId(1610743810)>
     Function ObjektLeseFelder() As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743811)>
@@ -28,15 +28,15 @@ Public Interface ISegmentTyp
     ''' caller's variables.
     ''' </summary>
     <DispId(1610743813)>
-    Sub SegmentTypLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef SegmentKennung As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef TabellenNameAnzeige As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef TabellenNameDB As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef VarianteArt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef VarianteFeldNr As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef GesetzesVorlage As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ÜbersichtsFreigabe As Object)
+    Sub SegmentTypLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef SegmentKennung As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef TabellenNameAnzeige As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef TabellenNameDB As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef VarianteArt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef VarianteFeldNr As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef GesetzesVorlage As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ÜbersichtsFreigabe As Object = Nothing)
     <DispId(1610743814)>
-    Sub ModifikationsNachweisLesen(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerHinzugefügt As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef ZeitModifiziert As Object, <[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef BenutzerModifiziert As Object)
+    Sub ModifikationsNachweisLesen(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerHinzugefügt As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef ZeitModifiziert As Object = Nothing, <[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef BenutzerModifiziert As Object = Nothing)
     ''' <summary>
     ''' Only Nummer is In/Out here, so it is the one argument that can come back changed. The other
     ''' fields are input only.
     ''' </summary>
     <DispId(1610743815)>
-    Sub SegmentTypSchreiben(<[In], Out, [Optional], MarshalAs(UnmanagedType.Struct)> ByRef Nummer As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> SegmentKennung As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> TabellenNameAnzeige As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> TabellenNameDB As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> VarianteArt As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> VarianteFeldNr As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> GesetzesVorlage As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> ÜbersichtsFreigabe As Object)
+    Sub SegmentTypSchreiben(<[In], Out, MarshalAs(UnmanagedType.Struct)> Optional ByRef Nummer As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional SegmentKennung As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional TabellenNameAnzeige As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional TabellenNameDB As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional VarianteArt As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional VarianteFeldNr As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional GesetzesVorlage As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional ÜbersichtsFreigabe As Object = Nothing)
 
 
 
@@ -57,7 +57,7 @@ Public Interface ISegmentTyp
     ReadOnly Property ObjektKriterien() As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743822)>
-    Function RecordSetAusgabe(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function RecordSetAusgabe(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
 
     <DispId(1610743823)>
@@ -67,7 +67,7 @@ Public Interface ISegmentTyp
     Sub CloseObject()
 
     <DispId(1610743825)>
-    Sub OpenRecordSet(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sWhere As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> sSortedBy As Object, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> bNoReadFirst As Object)
+    Sub OpenRecordSet(<[In], MarshalAs(UnmanagedType.Struct)> Optional sWhere As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional sSortedBy As Object = Nothing, <[In], MarshalAs(UnmanagedType.Struct)> Optional bNoReadFirst As Object = Nothing)
     <DispId(1610743826)>
     Sub CloseRecordSet()
 
@@ -81,7 +81,7 @@ Public Interface ISegmentTyp
     <DispId(1610743827)>
     Function get_RecordSet(<[In], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
     <DispId(1610743829)>
-    Function Objekt(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+    Function Objekt(<[In], MarshalAs(UnmanagedType.Struct)> Optional sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 
     <DispId(1610743830)>
     ReadOnly Property Liste() As <MarshalAs(UnmanagedType.Struct)> Object
@@ -112,24 +112,24 @@ Public Interface ISegmentTyp
     <DispId(1610743839)>
     Sub Edit()
     <DispId(1610743840)>
-    Sub AddNew(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> nNummer As Object)
+    Sub AddNew(<[In], MarshalAs(UnmanagedType.Struct)> Optional nNummer As Object = Nothing)
 
     <DispId(1610743841)>
     Sub Update()
 
     <DispId(1610743842)>
-    Sub Delete(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> Nummer As Object)
+    Sub Delete(<[In], MarshalAs(UnmanagedType.Struct)> Optional Nummer As Object = Nothing)
 
     <DispId(1610743843)>
-    Sub Move(<[In]> nZeilen As Integer, <[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub Move(<[In]> nZeilen As Integer, <[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743844)>
-    Sub MoveFirst(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveFirst(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743845)>
-    Sub MoveLast(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveLast(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743846)>
-    Sub MoveNext(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MoveNext(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743847)>
-    Sub MovePrevious(<[In], [Optional], MarshalAs(UnmanagedType.Struct)> KennungLesen As Object)
+    Sub MovePrevious(<[In], MarshalAs(UnmanagedType.Struct)> Optional KennungLesen As Object = Nothing)
     <DispId(1610743848)>
     Sub Requery(<[In]> nZeilen As Integer)
 

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' on every access. Position, counts and edit state live on the server, so two reads in a row
     ''' can return different values.
     ''' </summary>
-    Public ReadOnly Property NameRecordSet() As String Implements IKonfiguration.NameRecordSet
+    Public ReadOnly Property NameRecordSet() As String
         Get
             ' The remote call is addressed by this string, so accessors use the get_/put_ form,
             ' not the bare property name. Renaming the property does not change what the server is
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public Function ObjektLeseFelderAnzahl() As Integer Implements IKonfiguration.ObjektLeseFelderAnzahl
+    Public Function ObjektLeseFelderAnzahl() As Integer
         Const CN_METHOD_NAME As String = "ObjektLeseFelderAnzahl"
         Static cp() As String = {}
         Try
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Function
 
-    Public Function ObjektSchreibFelderAnzahl() As Integer Implements IKonfiguration.ObjektSchreibFelderAnzahl
+    Public Function ObjektSchreibFelderAnzahl() As Integer
         Const CN_METHOD_NAME As String = "ObjektSchreibFelderAnzahl"
         Static cp() As String = {}
         Try
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' The setter sends the new position and returns nothing. Read the property again to see where
     ''' the server actually moved.
     ''' </summary>
-    Public Property AbsolutePosition() As Integer Implements IKonfiguration.AbsolutePosition
+    Public Property AbsolutePosition() As Integer
         Get
             Const CN_METHOD_NAME As String = "get_AbsolutePosition"
             Static cp() As String = {}
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public ReadOnly Property BOF() As Boolean Implements IKonfiguration.BOF
+    Public ReadOnly Property BOF() As Boolean
         Get
             Const CN_METHOD_NAME As String = "get_BOF"
             Static cp() As String = {}
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public ReadOnly Property Count() As Integer Implements IKonfiguration.Count
+    Public ReadOnly Property Count() As Integer
         Get
             Const CN_METHOD_NAME As String = "get_Count"
             Static cp() As String = {}
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public ReadOnly Property EOF() As Boolean Implements IKonfiguration.EOF
+    Public ReadOnly Property EOF() As Boolean
         Get
             Const CN_METHOD_NAME As String = "get_EOF"
             Static cp() As String = {}
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public ReadOnly Property LockEdits() As Boolean Implements IKonfiguration.LockEdits
+    Public ReadOnly Property LockEdits() As Boolean
         Get
             Const CN_METHOD_NAME As String = "get_LockEdits"
             Static cp() As String = {}
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public ReadOnly Property NameEnvironment() As String Implements IKonfiguration.NameEnvironment
+    Public ReadOnly Property NameEnvironment() As String
         Get
             Const CN_METHOD_NAME As String = "get_NameEnvironment"
             Static cp() As String = {}
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Both accessors pass the Single through unchanged. Any range check on the percentage happens
     ''' on the server.
     ''' </summary>
-    Public Property PercentPosition() As Single Implements IKonfiguration.PercentPosition
+    Public Property PercentPosition() As Single
         Get
             Const CN_METHOD_NAME As String = "get_PercentPosition"
             Static cp() As String = {}
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public ReadOnly Property Restartable() As Boolean Implements IKonfiguration.Restartable
+    Public ReadOnly Property Restartable() As Boolean
         Get
             Const CN_METHOD_NAME As String = "get_Restartable"
             Static cp() As String = {}
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public ReadOnly Property RowCount() As Integer Implements IKonfiguration.RowCount
+    Public ReadOnly Property RowCount() As Integer
         Get
             Const CN_METHOD_NAME As String = "get_RowCount"
             Static cp() As String = {}
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public ReadOnly Property Updatable() As Integer Implements IKonfiguration.Updatable
+    Public ReadOnly Property Updatable() As Integer
         Get
             Const CN_METHOD_NAME As String = "get_Updatable"
             Static cp() As String = {}
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public Function NummerZiehen() As Integer Implements IKonfiguration.NummerZiehen
+    Public Function NummerZiehen() As Integer
         Const CN_METHOD_NAME As String = "NummerZiehen"
         Static cp() As String = {}
         Try
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Edit, AddNew, Update and Delete are separate round trips with no client-side state between
     ''' them. Any required order between these calls is enforced only by the server.
     ''' </summary>
-    Public Sub Edit() Implements IKonfiguration.Edit
+    Public Sub Edit()
         Const CN_METHOD_NAME As String = "Edit"
         Static cp() As String = {}
         Try
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' When nNummer is omitted, Nothing is forwarded as is, so any default number comes from the
     ''' server, not from this class.
     ''' </summary>
-    Public Sub AddNew(Optional ByVal nNummer As Object = Nothing) Implements IKonfiguration.AddNew
+    Public Sub AddNew(Optional ByVal nNummer As Object = Nothing)
         Const CN_METHOD_NAME As String = "AddNew"
         Static cp() As String = {"nNummer"}
         Try
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub Update() Implements IKonfiguration.Update
+    Public Sub Update()
         Const CN_METHOD_NAME As String = "Update"
         Static cp() As String = {}
         Try
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub Delete() Implements IKonfiguration.Delete
+    Public Sub Delete()
         Const CN_METHOD_NAME As String = "Delete"
         Static cp() As String = {}
         Try
@@ -270,7 +270,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' An omitted KennungLesen is forwarded as Nothing, so the server decides what happens without
     ''' it. MoveFirst, MoveLast and MoveNext pass it on the same way.
     ''' </summary>
-    Public Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing) Implements IKonfiguration.Move
+    Public Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
         Const CN_METHOD_NAME As String = "Move"
         ' These names must stay in the same order as nZeilen and KennungLesen in the call below. A
         ' new parameter needs an entry in both places.
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing) Implements IKonfiguration.MoveFirst
+    Public Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
         Const CN_METHOD_NAME As String = "MoveFirst"
         Static cp() As String = {"KennungLesen"}
         Try
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing) Implements IKonfiguration.MoveLast
+    Public Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
         Const CN_METHOD_NAME As String = "MoveLast"
         Static cp() As String = {"KennungLesen"}
         Try
@@ -302,7 +302,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing) Implements IKonfiguration.MoveNext
+    Public Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
         Const CN_METHOD_NAME As String = "MoveNext"
         Static cp() As String = {"KennungLesen"}
         Try

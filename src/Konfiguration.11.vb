@@ -944,10 +944,10 @@ Partial Public NotInheritable Class Konfiguration
     End Function
 
     ''' <summary>
-    ''' Me(sFelder) goes through the class's default property, so the interface Item and the default
+    ''' Me(sFelder) goes through the class's default property, so the interface RecordSet and the default
     ''' indexer always reach the same member.
     ''' </summary>
-    Private Property IKonfiguration_Item(ByVal sFelder As Object) As Object Implements IKonfiguration.Item
+    Private Property IKonfiguration_Item(ByVal sFelder As Object) As Object Implements IKonfiguration.RecordSet
         Get
             IKonfiguration_Item = Me(sFelder)
         End Get

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' isStruktur defaults to Nothing and is forwarded unchanged, so the remote side decides what
 	''' an omitted value means.
 	''' </summary>
-	Public Function Export(Optional ByVal isStruktur As Object = Nothing) As Object Implements IKonfiguration.Export
+	Public Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
 		' Static, so the name array is built once and reused. Names pair by position with the
 		' values passed after them, so their order and count must match the call.
 		Static sParams As String() = {"isStruktur"}
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class Konfiguration
   ''' vDummy is sent even when the caller omits it, so the remote call always receives two named
   ''' values.
   ''' </summary>
-  Public Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing) Implements IKonfiguration.Import
+  Public Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
     Static sParams As String() = {"vVorgabe", "vDummy"}
     Try
       ' The remote name here has a leading underscore, unlike Export. This string must match the
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class Konfiguration
     End Try
   End Sub
 
-  Public Function ObjektLeseFelder() As Object Implements IKonfiguration.ObjektLeseFelder
+  Public Function ObjektLeseFelder() As Object
     ' An empty name array goes with a call that passes no values.
     Static sParams As String() = {}
     Try
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class Konfiguration
     End Try
   End Function
 
-  Public Function ObjektSchreibFelder() As Object Implements IKonfiguration.ObjektSchreibFelder
+  Public Function ObjektSchreibFelder() As Object
     Static sParams As String() = {}
     Try
       Return ClntOrbHelper.fnv_(CheckRef(), "ObjektSchreibFelder", sParams)
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class Konfiguration
     End Try
   End Function
 
-  Public Function ObjektIdentifikationsFelder() As Object Implements IKonfiguration.ObjektIdentifikationsFelder
+  Public Function ObjektIdentifikationsFelder() As Object
     Static sParams As String() = {}
     Try
       Return ClntOrbHelper.fnv_(CheckRef(), "ObjektIdentifikationsFelder", sParams)
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class Konfiguration
     End Try
   End Function
 
-  Public Sub KonfigurationLesen() Implements IKonfiguration.KonfigurationLesen
+  Public Sub KonfigurationLesen()
     Static sParams As String() = {}
     Try
       ClntOrbHelper.prc_(CheckRef(), "KonfigurationLesen", sParams)
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class Konfiguration
     End Try
   End Sub
 
-  Public Sub KonfigurationSchreiben() Implements IKonfiguration.KonfigurationSchreiben
+  Public Sub KonfigurationSchreiben()
     Static sParams As String() = {}
     Try
       ClntOrbHelper.prc_(CheckRef(), "KonfigurationSchreiben", sParams)
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class Konfiguration
   End Sub
 
 
-  Public Property KonfigurationServer() As String Implements IKonfiguration.KonfigurationServer
+  Public Property KonfigurationServer() As String
     Get
       Static sParams As String() = {}
       Try
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property ProgrammVerzeichnisClient() As String Implements IKonfiguration.ProgrammVerzeichnisClient
+  Public Property ProgrammVerzeichnisClient() As String
     Get
       Static sParams As String() = {}
       Try
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property ProgrammVerzeichnisServer() As String Implements IKonfiguration.ProgrammVerzeichnisServer
+  Public Property ProgrammVerzeichnisServer() As String
     Get
       Static sParams As String() = {}
       Try
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property DateienVerzeichnis() As String Implements IKonfiguration.DateienVerzeichnis
+  Public Property DateienVerzeichnis() As String
     Get
       Static sParams As String() = {}
       Try
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property AuftragsVerzeichnis() As String Implements IKonfiguration.AuftragsVerzeichnis
+  Public Property AuftragsVerzeichnis() As String
     Get
       Static sParams As String() = {}
       Try
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property VerfahrensVerzeichnis() As String Implements IKonfiguration.VerfahrensVerzeichnis
+  Public Property VerfahrensVerzeichnis() As String
     Get
       Static sParams As String() = {}
       Try
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property proFTAMVerzeichnisDateienZurKrankenkasse() As String Implements IKonfiguration.proFTAMVerzeichnisDateienZurKrankenkasse
+  Public Property proFTAMVerzeichnisDateienZurKrankenkasse() As String
     Get
       Static sParams As String() = {}
       Try
@@ -249,7 +249,7 @@ Partial Public NotInheritable Class Konfiguration
   End Property
 
 
-  Public Property CoCoNetVerzeichnisDateienZurKrankenkasse() As String Implements IKonfiguration.CoCoNetVerzeichnisDateienZurKrankenkasse
+  Public Property CoCoNetVerzeichnisDateienZurKrankenkasse() As String
     Get
       Static sParams As String() = {}
       Try

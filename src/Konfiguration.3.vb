@@ -10,7 +10,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
  ''' Every property in this class follows one pattern. Each Get and each Set is its own remote call
  ''' and nothing is cached here, so two reads can differ if the server's value changes between them.
  ''' </summary>
- Public Overloads Property SEDIGateVerzeichnisDateienZurKrankenkasse() As String Implements IKonfiguration.SEDIGateVerzeichnisDateienZurKrankenkasse
+ Public Overloads Property SEDIGateVerzeichnisDateienZurKrankenkasse() As String
   Get
    ' A Static local is built once per instance on first use and then reused by every later call,
    ' so this array is shared across calls rather than rebuilt each time.
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
  ''' Same pattern as above. Only the remote names differ, and each must keep the get_ or put_ prefix
  ''' in front of the property name.
  ''' </summary>
- Public Overloads Property EMailVerzeichnisDateienZurKrankenkasse() As String Implements IKonfiguration.EMailVerzeichnisDateienZurKrankenkasse
+ Public Overloads Property EMailVerzeichnisDateienZurKrankenkasse() As String
   Get
    Static p_inargs_EMailVerzeichnisDateienZurKrankenkasse() As String = {}
    Try
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property SMTPRelay() As String Implements IKonfiguration.SMTPRelay
+ Public Overloads Property SMTPRelay() As String
   Get
    Static p_inargs_SMTPRelay() As String = {}
    Try
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property IMAPServer() As String Implements IKonfiguration.IMAPServer
+ Public Overloads Property IMAPServer() As String
   Get
    Static p_inargs_IMAPServer() As String = {}
    Try
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property IMAPBox() As String Implements IKonfiguration.IMAPBox
+ Public Overloads Property IMAPBox() As String
   Get
    Static p_inargs_IMAPBox() As String = {}
    Try
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property DialogarbeitsplatzVerzeichnis() As String Implements IKonfiguration.DialogarbeitsplatzVerzeichnis
+ Public Overloads Property DialogarbeitsplatzVerzeichnis() As String
   Get
    Static p_inargs_DialogarbeitsplatzVerzeichnis() As String = {}
    Try
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
  ''' The VonKrankenkasse folders from here on use the same naming rule, so each string must be kept
  ''' in step with its property when either is renamed.
  ''' </summary>
- Public Overloads Property proFTAMVerzeichnisDateienVonKrankenkasse() As String Implements IKonfiguration.proFTAMVerzeichnisDateienVonKrankenkasse
+ Public Overloads Property proFTAMVerzeichnisDateienVonKrankenkasse() As String
   Get
    Static p_inargs_proFTAMVerzeichnisDateienVonKrankenkasse() As String = {}
    Try
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property CoCoNetVerzeichnisDateienVonKrankenkasse() As String Implements IKonfiguration.CoCoNetVerzeichnisDateienVonKrankenkasse
+ Public Overloads Property CoCoNetVerzeichnisDateienVonKrankenkasse() As String
   Get
    Static p_inargs_CoCoNetVerzeichnisDateienVonKrankenkasse() As String = {}
    Try
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property SEDIGateVerzeichnisDateienVonKrankenkasse() As String Implements IKonfiguration.SEDIGateVerzeichnisDateienVonKrankenkasse
+ Public Overloads Property SEDIGateVerzeichnisDateienVonKrankenkasse() As String
   Get
    Static p_inargs_SEDIGateVerzeichnisDateienVonKrankenkasse() As String = {}
    Try
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property EMailVerzeichnisDateienVonKrankenkasse() As String Implements IKonfiguration.EMailVerzeichnisDateienVonKrankenkasse
+ Public Overloads Property EMailVerzeichnisDateienVonKrankenkasse() As String
   Get
    Static p_inargs_EMailVerzeichnisDateienVonKrankenkasse() As String = {}
    Try
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class Konfiguration : Inherits IXRORIOObject
   End Set
  End Property
 
- Public Overloads Property ZeitstempelVerzeichnis() As String Implements IKonfiguration.ZeitstempelVerzeichnis
+ Public Overloads Property ZeitstempelVerzeichnis() As String
   Get
    Static p_inargs_ZeitstempelVerzeichnis() As String = {}
    Try

@@ -17,7 +17,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' ClntOrbHelper on the reference from CheckRef, with server errors rethrown as COMException.
 	''' String properties use fns_ and prc_vs, Short properties use fni_ and prc_vi.
 	''' </summary>
-	Public Property LoggingVerzeichnis() As String Implements IKonfiguration.LoggingVerzeichnis
+	Public Property LoggingVerzeichnis() As String
 		Get
 			' A Static local in an instance member is initialized once per instance, so this
 			' parameter-name array is built once and reused on later calls. It is empty because
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property VersionierungsVerzeichnis() As String Implements IKonfiguration.VersionierungsVerzeichnis
+	Public Property VersionierungsVerzeichnis() As String
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property AnzahlParallelerAufträge() As Short Implements IKonfiguration.AnzahlParallelerAufträge
+	Public Property AnzahlParallelerAufträge() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property TaktfrequenzProzeßFortschritt() As Short Implements IKonfiguration.TaktfrequenzProzeßFortschritt
+	Public Property TaktfrequenzProzeßFortschritt() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property TaktfrequenzProzeßRückmeldung() As Short Implements IKonfiguration.TaktfrequenzProzeßRückmeldung
+	Public Property TaktfrequenzProzeßRückmeldung() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property TaktfrequenzProzeßPrüfung() As Short Implements IKonfiguration.TaktfrequenzProzeßPrüfung
+	Public Property TaktfrequenzProzeßPrüfung() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property RestartzeitObjektserver() As Short Implements IKonfiguration.RestartzeitObjektserver
+	Public Property RestartzeitObjektserver() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property RestartzeitKommunikationKH() As Short Implements IKonfiguration.RestartzeitKommunikationKH
+	Public Property RestartzeitKommunikationKH() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property RestartzeitTerminplan() As Short Implements IKonfiguration.RestartzeitTerminplan
+	Public Property RestartzeitTerminplan() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property RestartzeitKommunikationKK() As Short Implements IKonfiguration.RestartzeitKommunikationKK
+	Public Property RestartzeitKommunikationKK() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property RestartzeitDFÜ() As Short Implements IKonfiguration.RestartzeitDFÜ
+	Public Property RestartzeitDFÜ() As Short
 		Get
 			Static s_aobjParams() As String = New String() {}
 
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class Konfiguration
 			End Try
 		End Set
 	End Property
-	Public Property CoCoNetResponderZeitRegel() As String Implements IKonfiguration.CoCoNetResponderZeitRegel
+	Public Property CoCoNetResponderZeitRegel() As String
 		Get
 			Static s_aobjParams() As String = New String() {}
 

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Nothing is held locally. Every get and set is a round trip to the server, so two reads in a
     ''' row can return different values if the server changed in between.
     ''' </summary>
-    Public Property LocalNetworkISDN As String Implements IKonfiguration.LocalNetworkISDN
+    Public Property LocalNetworkISDN As String
         Get
             ' Static keeps one array per instance, built on the first call only. A getter sends no
             ' named arguments, so the array is empty.
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property LocalNetworkX25 As String Implements IKonfiguration.LocalNetworkX25
+    Public Property LocalNetworkX25 As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property CoCoNetAmtsVorwahl As String Implements IKonfiguration.CoCoNetAmtsVorwahl
+    Public Property CoCoNetAmtsVorwahl As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ServerStartProgramm As Short Implements IKonfiguration.ServerStartProgramm
+    Public Property ServerStartProgramm As Short
         Get
             Static pc As String() = New String() {}
             Try
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property KonfigurationsVerzeichnis As String Implements IKonfiguration.KonfigurationsVerzeichnis
+    Public Property KonfigurationsVerzeichnis As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property KonfigurationsZeichencode As String Implements IKonfiguration.KonfigurationsZeichencode
+    Public Property KonfigurationsZeichencode As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property KonfigurationsSatzEnde As String Implements IKonfiguration.KonfigurationsSatzEnde
+    Public Property KonfigurationsSatzEnde As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property AktionsVerzeichnis As String Implements IKonfiguration.AktionsVerzeichnis
+    Public Property AktionsVerzeichnis As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property AktionsZeichencode As String Implements IKonfiguration.AktionsZeichencode
+    Public Property AktionsZeichencode As String
         Get
 
             Static pc As String() = New String() {}
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property AktionsSatzende As String Implements IKonfiguration.AktionsSatzende
+    Public Property AktionsSatzende As String
         Get
 
             Static pc As String() = New String() {}
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property DebugVerzeichnis As String Implements IKonfiguration.DebugVerzeichnis
+    Public Property DebugVerzeichnis As String
         Get
             Static pc As String() = New String() {}
             Try
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property DebugLevel As Byte Implements IKonfiguration.DebugLevel
+    Public Property DebugLevel As Byte
         Get
             Static pc As String() = New String() {}
             Try

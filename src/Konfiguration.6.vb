@@ -8,7 +8,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Every member is a thin remote call with no local cache. Each get or set goes through
     ''' Me.CheckRef() to the server and sees its current state.
     ''' </summary>
-    Public Property StreßKontrolle As Boolean Implements IKonfiguration.StreßKontrolle
+    Public Property StreßKontrolle As Boolean
         Get
             ' Static keeps one array per instance for this getter. The empty list means the
             ' remote get_ operation takes no named parameters.
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property EntwicklungsUmgebung As Boolean Implements IKonfiguration.EntwicklungsUmgebung
+    Public Property EntwicklungsUmgebung As Boolean
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' This setting is read-only, with no put_ call, so COM clients cannot change it through
     ''' this proxy.
     ''' </summary>
-    Public ReadOnly Property NutzerBereich As String Implements IKonfiguration.NutzerBereich
+    Public ReadOnly Property NutzerBereich As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Each property that follows uses the same get_/put_ pattern. Only the remote operation
     ''' name and the value helper differ between them.
     ''' </summary>
-    Public Property ResponderTyp As String Implements IKonfiguration.ResponderTyp
+    Public Property ResponderTyp As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property proFTAMResponderZeitregel As String Implements IKonfiguration.proFTAMResponderZeitregel
+    Public Property proFTAMResponderZeitregel As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' This value is read from and written to the remote server through the reference already
     ''' returned by CheckRef, so assigning it does not change which server this proxy talks to.
     ''' </summary>
-    Public Property CorbaServerIP As String Implements IKonfiguration.CorbaServerIP
+    Public Property CorbaServerIP As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property ResponderPrüfung As Boolean Implements IKonfiguration.ResponderPrüfung
+    Public Property ResponderPrüfung As Boolean
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property ResponderVerzeichnis As String Implements IKonfiguration.ResponderVerzeichnis
+    Public Property ResponderVerzeichnis As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property ResponderVerzeichnisAccess As String Implements IKonfiguration.ResponderVerzeichnisAccess
+    Public Property ResponderVerzeichnisAccess As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property X25Typ As String Implements IKonfiguration.X25Typ
+    Public Property X25Typ As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property InitiatorISDN As String Implements IKonfiguration.InitiatorISDN
+    Public Property InitiatorISDN As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class Konfiguration
             End Try
         End Set
     End Property
-    Public Property proFTAMAmtsVorwahl As String Implements IKonfiguration.proFTAMAmtsVorwahl
+    Public Property proFTAMAmtsVorwahl As String
         Get
             Static objectSpec As String() = New String(-1) {}
             Try

@@ -10,7 +10,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' array. Only PCSVBException is turned into a COMException; any other exception, including one
     ''' raised by CheckRef(), propagates unchanged.
     ''' </summary>
-    Public Property NummernIgnorieren() As Object Implements IKonfiguration.NummernIgnorieren
+    Public Property NummernIgnorieren() As Object
         Get
             ' A zero-length array means getters send no named parameters. Because it is Static,
             ' the array is created once and reused rather than allocated on every call.
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ResponderISDN() As Object Implements IKonfiguration.ResponderISDN
+    Public Property ResponderISDN() As Object
         Get
             Static names(-1) As String
             Try
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' "ü". Keep the wire spelling as it is when renaming or adding properties, or the call goes to
     ''' a different operation.
     ''' </summary>
-    Public Property DAVfürAOK() As String Implements IKonfiguration.DAVfürAOK
+    Public Property DAVfürAOK() As String
         Get
             Static names(-1) As String
             Try
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property VorlageFürAOK() As String Implements IKonfiguration.VorlageFürAOK
+    Public Property VorlageFürAOK() As String
         Get
             Static names(-1) As String
             Try
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property Etiketten302Rezepte() As String Implements IKonfiguration.Etiketten302Rezepte
+    Public Property Etiketten302Rezepte() As String
         Get
             Static names(-1) As String
             Try
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ZeitregelObjektServer() As String Implements IKonfiguration.ZeitregelObjektServer
+    Public Property ZeitregelObjektServer() As String
         Get
             Static names(-1) As String
             Try
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ZeitregelKommunikationKH() As String Implements IKonfiguration.ZeitregelKommunikationKH
+    Public Property ZeitregelKommunikationKH() As String
         Get
             Static names(-1) As String
             Try
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ZeitregelTerminplan() As String Implements IKonfiguration.ZeitregelTerminplan
+    Public Property ZeitregelTerminplan() As String
         Get
             Static names(-1) As String
             Try
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ZeitregelKommunikationKK() As String Implements IKonfiguration.ZeitregelKommunikationKK
+    Public Property ZeitregelKommunikationKK() As String
         Get
             Static names(-1) As String
             Try
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ZeitregelDFÜ() As String Implements IKonfiguration.ZeitregelDFÜ
+    Public Property ZeitregelDFÜ() As String
         Get
             Static names(-1) As String
             Try
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property IsKomforterfassung() As Boolean Implements IKonfiguration.IsKomforterfassung
+    Public Property IsKomforterfassung() As Boolean
         Get
             Static names(-1) As String
             Try

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' "get_" or "put_" plus the property name, with CheckRef() evaluated on every access, so no
 	''' value is kept in this class.
 	''' </summary>
-	Public Property IsKartenleser() As Boolean Implements IKonfiguration.IsKartenleser
+	Public Property IsKartenleser() As Boolean
 		Get
 			' Static, so this empty name list is built once per instance and reused by every call;
 			' getters send no arguments.
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Gibt das InstallationsVerzeichnis des Webdienstes an
 	''' </summary>
-	Public Property InstallationsVerzeichnis() As String Implements IKonfiguration.InstallationsVerzeichnis
+	Public Property InstallationsVerzeichnis() As String
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' Kennzeichen, ob bei der Rechnung mit einer Datei Kontakthauptdaten für den Mandanten(true) 
 	''' oder für jede InkrementKKG(false) angelegt werden soll
 	''' </summary>
-	Public Property DateiKHproKKG() As Boolean Implements IKonfiguration.DateiKHproKKG
+	Public Property DateiKHproKKG() As Boolean
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Stellt einen Namen bereit, mit dem der Webdienst Rechnungen eindeutig zuordnen kann(zB Pfad.Dateiname)
 	''' </summary>
-	Public Property DateiKHfürIK() As String Implements IKonfiguration.DateiKHfürIK
+	Public Property DateiKHfürIK() As String
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Stellt den Namen des Informanten bereit
 	''' </summary>
-	Public Property NameKIS() As String Implements IKonfiguration.NameKIS
+	Public Property NameKIS() As String
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' ISO-Kennzeichnung für das aktuelle Bundesland
 	''' </summary>
-	Public Property Bundesland() As String Implements IKonfiguration.Bundesland
+	Public Property Bundesland() As String
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Gibt das Sicherungs-Verzeichnis an
 	''' </summary>
-	Public Property SicherungsVerzeichnisSchnittstelle() As String Implements IKonfiguration.SicherungsVerzeichnisSchnittstelle
+	Public Property SicherungsVerzeichnisSchnittstelle() As String
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Gibt das Dateimuster für die Sicherung der Dateien an
 	''' </summary>
-	Public Property SicherungsDateimuster() As String Implements IKonfiguration.SicherungsDateimuster
+	Public Property SicherungsDateimuster() As String
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Gibt die Größe des Sicherungs-Verzeichnisses in KB an
 	''' </summary>
-	Public Property GrösseSicherungsVerzeichnis() As Integer Implements IKonfiguration.GrösseSicherungsVerzeichnis
+	Public Property GrösseSicherungsVerzeichnis() As Integer
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Gültigkeit der KonfigurationsZugriff Proxy kann mit diesem Property definiert werden (in fortlaufenden Quartalen)(JJJJQ) .
 	''' </summary>
-	Public Property SicherungSchnittstelleAb() As Integer Implements IKonfiguration.SicherungSchnittstelleAb
+	Public Property SicherungSchnittstelleAb() As Integer
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class Konfiguration
 	''' <summary>
 	''' Gibt an, ob bei der Rechnungserstellung die Daten in einer Datei für den Webservice gesichert werden sollen
 	''' </summary>
-	Public Property SicherungSchnittstelleAktiv() As Boolean Implements IKonfiguration.SicherungSchnittstelleAktiv
+	Public Property SicherungSchnittstelleAktiv() As Boolean
 		Get
 			Static fields1() As String = New String(-1) {}
 			Try

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Only PCSVBException is translated; any other exception from the helper passes through
     ''' unchanged.
     ''' </summary>
-    Public Property SicherungZippen As Boolean Implements IKonfiguration.SicherungZippen
+    Public Property SicherungZippen As Boolean
         Get
             ' A Static local is created once per instance and reused on every call. An empty name
             ' list means the remote operation receives no arguments.
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property Einzelquittierung301 As Boolean Implements IKonfiguration.Einzelquittierung301
+    Public Property Einzelquittierung301 As Boolean
         Get
             Static s_args As String() = New String() {}
             Try
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property VerzeichnisAuftragsQuittung As String Implements IKonfiguration.VerzeichnisAuftragsQuittung
+    Public Property VerzeichnisAuftragsQuittung As String
         Get
             Static s_args As String() = New String() {}
             Try
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property ProzesseInvis As Boolean Implements IKonfiguration.ProzesseInvis
+    Public Property ProzesseInvis As Boolean
         Get
             Static s_args As String() = New String() {}
             Try
@@ -99,7 +99,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Property XSDVerzeichnis As String Implements IKonfiguration.XSDVerzeichnis
+    Public Property XSDVerzeichnis As String
         Get
             Static s_args As String() = New String() {}
             Try
@@ -119,7 +119,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object Implements IKonfiguration.RecordSetAusgabe
+    Public Function RecordSetAusgabe(Optional ByVal sFelder As Object = Nothing) As Object
         Static s_args As String() = {"sFelder"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef(), "RecordSetAusgabe", s_args, sFelder)
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' As the default property, obj(x) reads through get_RecordSet and writes through
     ''' put_RecordSet, with x passed as sFelder.
     ''' </summary>
-    Default Public Property RecordSet(ByVal sFelder As Object) As Object Implements IKonfiguration.RecordSet
+    Default Public Property RecordSet(ByVal sFelder As Object) As Object
         Get
             Static s_args As String() = {"sFelder"}
             Try
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class Konfiguration
         End Set
     End Property
 
-    Public Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object Implements IKonfiguration.Objekt
+    Public Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object
         Static s_args As String() = {"sFelder"}
         Try
             Return ClntOrbHelper.fnv_vv(CheckRef(), "Objekt", s_args, sFelder)
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Function
 
-    Public Sub OpenObject(ByVal sSessionId As String) Implements IKonfiguration.OpenObject
+    Public Sub OpenObject(ByVal sSessionId As String)
         Static s_args As String() = {"sSessionId"}
         Try
             ClntOrbHelper.prc_vs(CheckRef(), "OpenObject", s_args, sSessionId)
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub CloseObject() Implements IKonfiguration.CloseObject
+    Public Sub CloseObject()
         Static s_args As String() = New String() {}
         Try
             ClntOrbHelper.prc_(CheckRef(), "CloseObject", s_args)
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' Omitted optional arguments are forwarded as Nothing in their fixed positions; how Nothing is
     ''' handled is left to the server.
     ''' </summary>
-    Public Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing) Implements IKonfiguration.OpenRecordSet
+    Public Sub OpenRecordSet(Optional ByVal sWhere As Object = Nothing, Optional ByVal sSortedBy As Object = Nothing, Optional ByVal bNoReadFirst As Object = Nothing)
         Static s_args As String() = {"sWhere", "sSortedBy", "bNoReadFirst"}
         Try
             ClntOrbHelper.prc_vvvvvv(CheckRef(), "OpenRecordSet", s_args, sWhere, sSortedBy, bNoReadFirst)
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub CloseRecordSet() Implements IKonfiguration.CloseRecordSet
+    Public Sub CloseRecordSet()
         Static s_args As String() = New String() {}
         Try
             ClntOrbHelper.prc_(CheckRef(), "CloseRecordSet", s_args)
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Property Feld(ByVal sFeldName As String) As Object Implements IKonfiguration.Feld
+    Public Property Feld(ByVal sFeldName As String) As Object
         Set(value As Object)
             ' The field name precedes the value, matching the order of arguments to prc_vsvv.
             Static s_args As String() = {"sFeldName", "value"}
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class Konfiguration
         End Get
     End Property
 
-    Public Sub AOKZuordnenStarten() Implements IKonfiguration.AOKZuordnenStarten
+    Public Sub AOKZuordnenStarten()
         Static s_args As String() = New String() {}
         Try
             ClntOrbHelper.prc_(CheckRef(), "AOKZuordnenStarten", s_args)
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class Konfiguration
         End Try
     End Sub
 
-    Public Sub DAVerzeichnisAbgleichen(Optional ByVal sVerzeichnis As Object = Nothing) Implements IKonfiguration.DAVerzeichnisAbgleichen
+    Public Sub DAVerzeichnisAbgleichen(Optional ByVal sVerzeichnis As Object = Nothing)
         Static s_args As String() = {"sVerzeichnis"}
         Try
             ClntOrbHelper.prc_vv(CheckRef(), "DAVerzeichnisAbgleichen", s_args, sVerzeichnis)
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class Konfiguration
     ''' <summary>
     ''' Read-only: only get_NameConnection is forwarded, and there is no setter.
     ''' </summary>
-    Public ReadOnly Property NameConnection As String Implements IKonfiguration.NameConnection
+    Public ReadOnly Property NameConnection As String
         Get
             Static s_args As String() = New String() {}
             Try

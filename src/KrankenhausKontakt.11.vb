@@ -5,7 +5,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
    Implements IKrankenhausKontakt
 
 #Region "Properties"
-   Public Property PercentPosition() As Single Implements IKrankenhausKontakt.PercentPosition
+   Public Property PercentPosition() As Single
       Get
          'Immer 1, wenn proxy ins Form als Grid gebinded ist
          Static sNoArgs(-1) As String
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Set
    End Property
 
-   Public ReadOnly Property Restartable() As Boolean Implements IKrankenhausKontakt.Restartable
+   Public ReadOnly Property Restartable() As Boolean
       Get
          '-> (Bestimmt, ob container restartable ist) ---------------------------------------------------------------------
          Static sNoArgs(-1) As String
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Get
    End Property
 
-   Public ReadOnly Property RowCount() As Integer Implements IKrankenhausKontakt.RowCount
+   Public ReadOnly Property RowCount() As Integer
       Get
          '-> (Bestimmt, wieviele rows jetzt im container sind) ------------------------------------------------------------
          Static sNoArgs(-1) As String
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
    ''' This is an Integer rather than a Boolean, so callers must compare it against the server's
    ''' levels and not treat it as True or False.
    ''' </summary>
-   Public ReadOnly Property Updatable() As Integer Implements IKrankenhausKontakt.Updatable
+   Public ReadOnly Property Updatable() As Integer
       Get
          '-> (Bestimmt, in wieweit sich der Datensatz editieren laesst) ---------------------------------------------------
          Static sNoArgs(-1) As String
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
    ''' <summary>
    ''' Every call asks the server for a new number, so do not call this only to read a value.
    ''' </summary>
-   Public Function NummerZiehen() As Integer Implements IKrankenhausKontakt.NummerZiehen
+   Public Function NummerZiehen() As Integer
       '-> (Vergibt eine neue Nummer aus der Tabelle IXRORIONummern) --------------------------------------------------------
       Static sNoArgs(-1) As String
 
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
 #End Region
 
 #Region "Subs"
-   Public Sub Edit() Implements IKrankenhausKontakt.Edit
+   Public Sub Edit()
       '-> (Editiert momentanen Datensatz) ------------------------------------------------------------------------------
       Static sNoArgs(-1) As String
 
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
    ''' An omitted nNummer is still sent under its name as Nothing. What the server then does with
    ''' it is up to the server.
    ''' </summary>
-   Public Sub AddNew(Optional ByVal nNummer As Object = Nothing) Implements IKrankenhausKontakt.AddNew
+   Public Sub AddNew(Optional ByVal nNummer As Object = Nothing)
       '-> (Legt neuen Datensatz an) ------------------------------------------------------------------------------------
       Static sNamedArgs As String() = {"nNummer"}
 
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
    ''' <summary>
    ''' Edit or AddNew must come first. Until then the server holds the changes.
    ''' </summary>
-   Public Sub Update() Implements IKrankenhausKontakt.Update
+   Public Sub Update()
       '-> (Bestaetigt Edit oder Insert) --------------------------------------------------------------------------------
       Static sNoArgs(-1) As String
 
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
    End Sub
 
-   Public Sub Delete() Implements IKrankenhausKontakt.Delete
+   Public Sub Delete()
       '-> (Loescht Datensatz) ------------------------------------------------------------------------------------------
       Static sNoArgs(-1) As String
 
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
    ''' <summary>
    ''' KennungLesen is sent as given, including Nothing when it is omitted.
    ''' </summary>
-   Public Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing) Implements IKrankenhausKontakt.Move
+   Public Sub Move(ByVal nZeilen As Integer, Optional ByVal KennungLesen As Object = Nothing)
       '-> (Bewegt Datensatzzeiger (nZeilen = -1 bis 1) oder gesamter Datensatzzeiger (nZeilen = 0) ) -------------------
       Static sNamedArgs As String() = {"nZeilen", "KennungLesen"}
 
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
    End Sub
 
-   Public Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing) Implements IKrankenhausKontakt.MoveFirst
+   Public Sub MoveFirst(Optional ByVal KennungLesen As Object = Nothing)
       '-> (Setzt Datenzeiger auf den ersten Datensatz) -----------------------------------------------------------------
       Static sNamedArgs As String() = {"KennungLesen"}
 
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
    End Sub
 
-   Public Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing) Implements IKrankenhausKontakt.MoveLast
+   Public Sub MoveLast(Optional ByVal KennungLesen As Object = Nothing)
       '-> (Setzt Datenzeiger auf den letzten Datensatz) ----------------------------------------------------------------
       Static sNamedArgs As String() = {"KennungLesen"}
 
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
    End Sub
 
-   Public Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing) Implements IKrankenhausKontakt.MoveNext
+   Public Sub MoveNext(Optional ByVal KennungLesen As Object = Nothing)
       '-> (Setzt Datenzeiger auf den naechsten Datensatz) --------------------------------------------------------------
       Static sNamedArgs As String() = {"KennungLesen"}
 
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
    End Sub
 
-   Public Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing) Implements IKrankenhausKontakt.MovePrevious
+   Public Sub MovePrevious(Optional ByVal KennungLesen As Object = Nothing)
       '-> (Setzt Datenzeiger auf den vorigen Datensatz) ----------------------------------------------------------------
       Static sNamedArgs As String() = {"KennungLesen"}
 
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
    End Sub
 
-   Public Sub Requery(ByVal nZeilen As Integer) Implements IKrankenhausKontakt.Requery
+   Public Sub Requery(ByVal nZeilen As Integer)
       '-> (Laesst Container nach Kriterien neu aufbauen (-1 = Alle, 0 = Kriterien aendern) -----------------------------
       Static sNamedArgs As String() = {"nZeilen"}
 

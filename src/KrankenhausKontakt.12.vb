@@ -32,7 +32,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
                                     r.sStraße,
                                     r.sStatus,
                                     r.sKIS,
-                                    r.sPCSVersion,
+                                    r.sIXRORIOVersion,
                                     r.lKontaktZahl,
                                     r.dZeitpunktErsterKontakt,
                                     r.dZeitpunktLetzterKontakt,

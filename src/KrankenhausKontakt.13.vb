@@ -373,16 +373,16 @@ Partial Public NotInheritable Class KrankenhausKontakt
 
 
     ''' <summary>
-    ''' The brackets only escape the names, so this is the same as Item(sFeldName) = Value. The
-    ''' field name is passed on unchanged, so an unknown name is handled by the underlying Item
+    ''' The brackets only escape the names, so this is the same as Feld(sFeldName) = Value. The
+    ''' field name is passed on unchanged, so an unknown name is handled by the underlying Feld
     ''' alone.
     ''' </summary>
-    Private Property IKrankenhausKontakt_Item(sFeldName As String) As Object Implements IKrankenhausKontakt.Item
+    Private Property IKrankenhausKontakt_Item(sFeldName As String) As Object Implements IKrankenhausKontakt.Feld
         Get
-            Return Item(sFeldName)
+            Return Feld(sFeldName)
         End Get
         Set
-            [Item](sFeldName) = [Value]
+            [Feld](sFeldName) = [Value]
         End Set
     End Property
 

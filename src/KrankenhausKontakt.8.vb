@@ -6,10 +6,176 @@ Partial Public NotInheritable Class KrankenhausKontakt
   Implements IKrankenhausKontakt
 #Region "Domain"
   ''' <summary>
+  ''' The members that the IKrankenhausKontakt forwarders in KrankenhausKontakt.13.vb call and no part
+  ''' declared, in the shape of EV295 below.
+  ''' </summary>
+  Public Property X400Zertifikat As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_X400Zertifikat", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_X400Zertifikat", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property Prozessgesperrt As Boolean
+    Get
+      Static names As String() = {}
+      Try
+        Return fnb_(CheckRef, "get_Prozessgesperrt", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As Boolean)
+      Static names As String() = {"value"}
+      Try
+        prc_vb(CheckRef, "put_Prozessgesperrt", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property Sicherungspfad As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_Sicherungspfad", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_Sicherungspfad", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property EV3011 As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_EV3011", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_EV3011", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property EV3014 As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_EV3014", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_EV3014", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property EV302 As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_EV302", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_EV302", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property EV105 As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_EV105", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_EV105", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property EV300 As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_EV300", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_EV300", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  Public Property EVDALE As String
+    Get
+      Static names As String() = {}
+      Try
+        Return fns_(CheckRef, "get_EVDALE", names)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Get
+    Set(ByVal value As String)
+      Static names As String() = {"value"}
+      Try
+        prc_vs(CheckRef, "put_EVDALE", names, value)
+      Catch x As PCSVBException
+        Throw New COMException(x.p_description, &H800A0000 + x.number)
+      End Try
+    End Set
+  End Property
+  ''' <summary>
   ''' Each property is a plain pass-through with no local cache. Every read and every write is its
   ''' own remote call, so reading the same property twice costs two round trips.
   ''' </summary>
-  Public Property EV295 As String Implements IKrankenhausKontakt.EV295
+  Public Property EV295 As String
     Get
       ' Static keeps one array per instance, so it is not rebuilt on each read. It is empty
       ' because the getter sends no arguments.
@@ -41,7 +207,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
   ''' This has the same shape as EV295. Only the property name inside the get_ and put_ strings
   ''' differs, and it must match its own property, or a different remote field is read or written.
   ''' </summary>
-  Public Property EVEDIKUR As String Implements IKrankenhausKontakt.EVEDIKUR
+  Public Property EVEDIKUR As String
     Get
       Static names As String() = {}
       Try
@@ -62,7 +228,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
   ''' <summary>
   ''' No XML is parsed or checked here. The value goes to and from the server as a plain string.
   ''' </summary>
-  Public Property EV3014XML As String Implements IKrankenhausKontakt.EV3014XML
+  Public Property EV3014XML As String
     Get
       Static names As String() = {}
       Try
@@ -80,7 +246,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property EVPKV As String Implements IKrankenhausKontakt.EVPKV
+  Public Property EVPKV As String
     Get
       Static names As String() = {}
       Try
@@ -98,7 +264,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property EV3011BG As String Implements IKrankenhausKontakt.EV3011BG
+  Public Property EV3011BG As String
     Get
       Static names As String() = {}
       Try
@@ -116,7 +282,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LV3011 As String Implements IKrankenhausKontakt.LV3011
+  Public Property LV3011 As String
     Get
       Static names As String() = {}
       Try
@@ -134,7 +300,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LV3014 As String Implements IKrankenhausKontakt.LV3014
+  Public Property LV3014 As String
     Get
       Static names As String() = {}
       Try
@@ -152,7 +318,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LV302 As String Implements IKrankenhausKontakt.LV302
+  Public Property LV302 As String
     Get
       Static names As String() = {}
       Try
@@ -170,7 +336,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LV105 As String Implements IKrankenhausKontakt.LV105
+  Public Property LV105 As String
     Get
       Static names As String() = {}
       Try
@@ -188,7 +354,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LV300 As String Implements IKrankenhausKontakt.LV300
+  Public Property LV300 As String
     Get
       Static names As String() = {}
       Try
@@ -206,7 +372,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LVDALE As String Implements IKrankenhausKontakt.LVDALE
+  Public Property LVDALE As String
     Get
       Static names As String() = {}
       Try
@@ -224,7 +390,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
       End Try
     End Set
   End Property
-  Public Property LV295 As String Implements IKrankenhausKontakt.LV295
+  Public Property LV295 As String
     Get
       Static names As String() = {}
       Try

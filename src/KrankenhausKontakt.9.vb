@@ -9,7 +9,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
     ''' "put_" plus the property name, and the helper is chosen to match the property's type.
     ''' Renaming a property does not rename the server operation string.
     ''' </summary>
-    Public Property LVEDIKUR() As String Implements IKrankenhausKontakt.LVEDIKUR
+    Public Property LVEDIKUR() As String
         Get
             ' Static locals in an instance member are created once per instance, not on every
             ' call. The array is empty because a plain getter passes no arguments.
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property LV3014XML() As String Implements IKrankenhausKontakt.LV3014XML
+    Public Property LV3014XML() As String
         Get
             Static s_params As String() = {}
             
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property LVPKV() As String Implements IKrankenhausKontakt.LVPKV
+    Public Property LVPKV() As String
         Get
             Static s_params As String() = {}
             
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property LV3011BG() As String Implements IKrankenhausKontakt.LV3011BG
+    Public Property LV3011BG() As String
         Get
             Static s_params As String() = {}
             
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property BetriebsSystem() As String Implements IKrankenhausKontakt.BetriebsSystem
+    Public Property BetriebsSystem() As String
         Get
             Static s_params As String() = {}
             
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property NegativListeMelden() As Boolean Implements IKrankenhausKontakt.NegativListeMelden
+    Public Property NegativListeMelden() As Boolean
         Get
             Static s_params As String() = {}
             
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property Framework2035() As Boolean Implements IKrankenhausKontakt.Framework2035
+    Public Property Framework2035() As Boolean
         Get
             Static s_params As String() = {}
             
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property Framework40() As Boolean Implements IKrankenhausKontakt.Framework40
+    Public Property Framework40() As Boolean
         Get
             Static s_params As String() = {}
             
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Set
     End Property
 
-    Public Property ProxyInfo() As String Implements IKrankenhausKontakt.ProxyInfo
+    Public Property ProxyInfo() As String
         Get
             Static s_params As String() = {}
             
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
     ''' field name is sent to the server unchanged, and any check of whether it exists happens
     ''' there. The getter returns Object because a field may hold any type.
     ''' </summary>
-    Default Public Property Feld(ByVal sFeldName As String) As Object Implements IKrankenhausKontakt.Feld
+    Default Public Property Feld(ByVal sFeldName As String) As Object
         Get
             Static s_params As String() = {"sFeldName"}
             
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
     ''' This property and the two below it are read-only. No put_ operation is called for them, so
     ''' COM callers cannot set them through this interface.
     ''' </summary>
-    Public ReadOnly Property ObjektKennung() As Object Implements IKrankenhausKontakt.ObjektKennung
+    Public ReadOnly Property ObjektKennung() As Object
         Get
             Static s_params As String() = {}
             
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Get
     End Property
 
-    Public ReadOnly Property ObjektEintrag() As String Implements IKrankenhausKontakt.ObjektEintrag
+    Public ReadOnly Property ObjektEintrag() As String
         Get
             Static s_params As String() = {}
             
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
         End Get
     End Property
 
-    Public ReadOnly Property ObjektKriterien() As Object Implements IKrankenhausKontakt.ObjektKriterien
+    Public ReadOnly Property ObjektKriterien() As Object
         Get
             Static s_params As String() = {}
             

@@ -1233,7 +1233,7 @@ Optional ByVal nNummer = Nothing
 
 
 	Public Sub Move(ByVal nZeilen As Integer,
-Optional ByVal KennungLesen = Nothing
+Optional ByVal KennungLesen As Object = Nothing
 ) Implements IPositionsnummern.Move
 		Static s() As String = {
 			"nZeilen",

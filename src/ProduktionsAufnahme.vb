@@ -141,9 +141,8 @@ Public NotInheritable Class ProduktionsAufnahme
     End Function
 
     ''' <summary>
-    ''' This is not part of IProduktionsAufnahme, so COM clients cannot reach it. All nine
-    ''' parameters are ByRef, and RecordLesen relies on the values coming back through them. An
-    ''' omitted argument arrives as Nothing, and its value is then lost to the caller.
+    ''' All nine parameters are ByRef, and RecordLesen relies on the values coming back through
+    ''' them. An omitted argument arrives as Nothing, and its value is then lost to the caller.
     ''' </summary>
     Public Sub ProduktionsAufnahmeLesen( _
         Optional ByRef nNummer As Object = Nothing, _
@@ -154,7 +153,8 @@ Public NotInheritable Class ProduktionsAufnahme
         Optional ByRef bIsDrucken As Object = Nothing, _
         Optional ByRef bIsAktiv As Object = Nothing, _
         Optional ByRef dAktivAb As Object = Nothing, _
-        Optional ByRef lTestVerfahren As Object = Nothing)
+        Optional ByRef lTestVerfahren As Object = Nothing) _
+        Implements IProduktionsAufnahme.ProduktionsAufnahmeLesen
 
         ' These names are in the same order as the parameters above and the Record fields.
         Static sParamName() As String = {"nNummer", "sKennung", "lGesetzesVorlage", "sIKKrankenkassenGruppe", "sIKKH", "bIsDrucken", "bIsAktiv", "dAktivAb", "lTestVerfahren"}
@@ -167,15 +167,16 @@ Public NotInheritable Class ProduktionsAufnahme
     End Sub
 
     ''' <summary>
-    ''' This is not on the COM interface either. The four values come back through ByRef parameters
-    ''' in the order shown. The parameter names keep the ü spelling, while the matching property
-    ''' getters call operations spelt with ue. Each string has to stay exactly as written.
+    ''' The four values come back through ByRef parameters in the order shown. The parameter names
+    ''' keep the ü spelling, while the matching property getters call operations spelt with ue.
+    ''' Each string has to stay exactly as written.
     ''' </summary>
     Public Sub ModifikationsNachweisLesen( _
         Optional ByRef sZeitHinzugefügt As Object = Nothing, _
         Optional ByRef sBenutzerHinzugefügt As Object = Nothing, _
         Optional ByRef sZeitModifiziert As Object = Nothing, _
-        Optional ByRef sBenutzerModifiziert As Object = Nothing)
+        Optional ByRef sBenutzerModifiziert As Object = Nothing) _
+        Implements IProduktionsAufnahme.ModifikationsNachweisLesen
 
         Static sParamName() As String = {"sZeitHinzugefügt", "sBenutzerHinzugefügt", "sZeitModifiziert", "sBenutzerModifiziert"}
         Try
@@ -188,7 +189,7 @@ Public NotInheritable Class ProduktionsAufnahme
 
     ''' <summary>
     ''' No number is written here, so this call cannot change nNummer, and RecordSchreiben drops
-    ''' Record.nNummer. This is not on the COM interface. Omitted arguments are sent as Nothing.
+    ''' Record.nNummer. Omitted arguments are sent as Nothing.
     ''' </summary>
     Public Sub ProduktionsAufnahmeSchreiben( _
         Optional sKennung As Object = Nothing, _
@@ -198,7 +199,8 @@ Public NotInheritable Class ProduktionsAufnahme
         Optional bIsDrucken As Object = Nothing, _
         Optional bIsAktiv As Object = Nothing, _
         Optional dAktivAb As Object = Nothing, _
-        Optional lTestVerfahren As Object = Nothing)
+        Optional lTestVerfahren As Object = Nothing) _
+        Implements IProduktionsAufnahme.ProduktionsAufnahmeSchreiben
 
         ' Eight names for eight values, in the order of the parameter list.
         Static sParamName() As String = {"sKennung", "lGesetzesVorlage", "sIKKrankenkassenGruppe", "sIKKH", "bIsDrucken", "bIsAktiv", "dAktivAb", "lTestVerfahren"}
@@ -913,8 +915,7 @@ Public NotInheritable Class ProduktionsAufnahme
         End Try
     End Function
     '50.030.20  (get/let) Eigenschaft: RecordSet 
-    Public Property RecordSet(ByVal sFelder As Object) As Object _
-        Implements IProduktionsAufnahme.RecordSet
+    Public Property RecordSet(ByVal sFelder As Object) As Object
         Get
             Static sParamName() As String = {"sFelder"}
             Try
@@ -936,6 +937,12 @@ Public NotInheritable Class ProduktionsAufnahme
             End Try
         End Set
     End Property
+    Private Sub IProduktionsAufnahme_set_RecordSet(ByVal sFelder As Object, ByVal value As Object) Implements IProduktionsAufnahme.set_RecordSet
+        RecordSet(sFelder) = value
+    End Sub
+    Private Function IProduktionsAufnahme_get_RecordSet(ByVal sFelder As Object) As Object Implements IProduktionsAufnahme.get_RecordSet
+        Return RecordSet(sFelder)
+    End Function
     '50.030.30  (sub) Methode: Objekt 
     Public Function Objekt(Optional ByVal sFelder As Object = Nothing) As Object _
         Implements IProduktionsAufnahme.Objekt

@@ -1097,11 +1097,11 @@ Public NotInheritable Class Protokoll
     ''' <summary>
     ''' The arguments are forwarded ByRef, so values written by ProtokollLesen reach the COM caller.
     ''' </summary>
-    Private Sub IProtokoll_ProtokollLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sTyp As Object = Nothing, Optional ByRef nCode As Object = Nothing, Optional ByRef nObjektTyp As Object = Nothing, Optional ByRef nObjektNr As Object = Nothing, Optional ByRef sBenutzer As Object = Nothing, Optional ByRef sZeitPunkt As Object = Nothing, Optional ByRef sMeldung As Object = Nothing, Optional ByRef nAnzahlVorkommnisse As Object = Nothing, Optional ByRef nErstesVorkommnis As Object = Nothing, Optional ByRef sIKIP As Object = Nothing)
+    Private Sub IProtokoll_ProtokollLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sTyp As Object = Nothing, Optional ByRef nCode As Object = Nothing, Optional ByRef nObjektTyp As Object = Nothing, Optional ByRef nObjektNr As Object = Nothing, Optional ByRef sBenutzer As Object = Nothing, Optional ByRef sZeitPunkt As Object = Nothing, Optional ByRef sMeldung As Object = Nothing, Optional ByRef nAnzahlVorkommnisse As Object = Nothing, Optional ByRef nErstesVorkommnis As Object = Nothing, Optional ByRef sIKIP As Object = Nothing) Implements IProtokoll.ProtokollLesen
         ProtokollLesen(nNummer, sTyp, nCode, nObjektTyp, nObjektNr, sBenutzer, sZeitPunkt, sMeldung, nAnzahlVorkommnisse, nErstesVorkommnis, sIKIP)
     End Sub
 
-    Private Sub IProtokoll_ProtokollSchreiben(Optional ByVal sTyp As Object = Nothing, Optional ByVal nCode As Object = Nothing, Optional ByVal nObjektTyp As Object = Nothing, Optional ByVal nObjektNr As Object = Nothing, Optional ByVal sBenutzer As Object = Nothing, Optional ByVal sZeitPunkt As Object = Nothing, Optional ByVal sMeldung As Object = Nothing, Optional ByVal nAnzahlVorkommnisse As Object = Nothing, Optional ByVal nErstesVorkommnis As Object = Nothing, Optional ByVal sIKIP As Object = Nothing)
+    Private Sub IProtokoll_ProtokollSchreiben(Optional ByVal sTyp As Object = Nothing, Optional ByVal nCode As Object = Nothing, Optional ByVal nObjektTyp As Object = Nothing, Optional ByVal nObjektNr As Object = Nothing, Optional ByVal sBenutzer As Object = Nothing, Optional ByVal sZeitPunkt As Object = Nothing, Optional ByVal sMeldung As Object = Nothing, Optional ByVal nAnzahlVorkommnisse As Object = Nothing, Optional ByVal nErstesVorkommnis As Object = Nothing, Optional ByVal sIKIP As Object = Nothing) Implements IProtokoll.ProtokollSchreiben
         ProtokollSchreiben(sTyp, nCode, nObjektTyp, nObjektNr, sBenutzer, sZeitPunkt, sMeldung, nAnzahlVorkommnisse, nErstesVorkommnis, sIKIP)
     End Sub
 

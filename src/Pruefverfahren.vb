@@ -983,15 +983,15 @@ Public NotInheritable Class Pruefverfahren
 		Return ObjektIdentifikationsFelder()
 	End Function
 
-	Private Sub PrüfverfahrenLesen_V2(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef sTyp As Object = Nothing, Optional ByRef lGesetzesVorlageNr As Object = Nothing, Optional ByRef lSequenzNr As Object = Nothing, Optional ByRef sOLESchlüssel As Object = Nothing, Optional ByRef vPrüfverfahrenZuordnung As Object = Nothing, Optional ByRef HinweisText As Object = Nothing)
+	Private Sub PrüfverfahrenLesen_V2(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef sTyp As Object = Nothing, Optional ByRef lGesetzesVorlageNr As Object = Nothing, Optional ByRef lSequenzNr As Object = Nothing, Optional ByRef sOLESchlüssel As Object = Nothing, Optional ByRef vPrüfverfahrenZuordnung As Object = Nothing, Optional ByRef HinweisText As Object = Nothing) Implements IPruefverfahren.PrüfverfahrenLesen
 		Call PrüfverfahrenLesen(nNummer, sKennung, sTyp, lGesetzesVorlageNr, lSequenzNr, sOLESchlüssel, vPrüfverfahrenZuordnung, HinweisText)
 	End Sub
 
-	Private Sub ModifikationsNachweisLesen_V2(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
+	Private Sub ModifikationsNachweisLesen_V2(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements IPruefverfahren.ModifikationsNachweisLesen
 		Call ModifikationsNachweisLesen(sZeitHinzugefügt, sBenutzerHinzugefügt, sZeitModifiziert, sBenutzerModifiziert)
 	End Sub
 
-	Private Sub PrüfverfahrenSchreiben_V2(Optional ByVal sKennung As Object = Nothing, Optional ByVal sTyp As Object = Nothing, Optional ByVal lGesetzesVorlageNr As Object = Nothing, Optional ByVal lSequenzNr As Object = Nothing, Optional ByVal sOLESchlüssel As Object = Nothing, Optional ByVal vPrüfverfahrenZuordnung As Object = Nothing, Optional ByVal HinweisText As Object = Nothing)
+	Private Sub PrüfverfahrenSchreiben_V2(Optional ByVal sKennung As Object = Nothing, Optional ByVal sTyp As Object = Nothing, Optional ByVal lGesetzesVorlageNr As Object = Nothing, Optional ByVal lSequenzNr As Object = Nothing, Optional ByVal sOLESchlüssel As Object = Nothing, Optional ByVal vPrüfverfahrenZuordnung As Object = Nothing, Optional ByVal HinweisText As Object = Nothing) Implements IPruefverfahren.PrüfverfahrenSchreiben
 		Call PrüfverfahrenSchreiben(sKennung, sTyp, lGesetzesVorlageNr, lSequenzNr, sOLESchlüssel, vPrüfverfahrenZuordnung, HinweisText)
 	End Sub
 

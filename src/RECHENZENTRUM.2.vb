@@ -90,8 +90,7 @@ Optional ByVal Kommunikation As Object = Nothing)
 End Sub
 
 
-Public ReadOnly Property Nummer() As Integer _
-    Implements IRechenZentrum.Nummer
+Public ReadOnly Property Nummer() As Integer
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -108,8 +107,7 @@ End Property
 ''' <summary>
 ''' Zeitpunkt der Erstellung
 ''' </summary>
-Public ReadOnly Property ZeitHinzugefügt() As String _
-    Implements IRechenZentrum.ZeitHinzugefügt
+Public ReadOnly Property ZeitHinzugefügt() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -126,8 +124,7 @@ End Property
 ''' <summary>
 ''' Bearbeiter bei Erstellung
 ''' </summary>
-Public ReadOnly Property BenutzerHinzugefügt() As String _
-    Implements IRechenZentrum.BenutzerHinzugefügt
+Public ReadOnly Property BenutzerHinzugefügt() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -144,8 +141,7 @@ End Property
 ''' <summary>
 ''' Zeitpunkt der letzten Änderung
 ''' </summary>
-Public ReadOnly Property ZeitModifiziert() As String _
-    Implements IRechenZentrum.ZeitModifiziert
+Public ReadOnly Property ZeitModifiziert() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -162,8 +158,7 @@ End Property
 ''' <summary>
 ''' Bearbeiter bei letzter Änderung
 ''' </summary>
-Public ReadOnly Property BenutzerModifiziert() As String _
-    Implements IRechenZentrum.BenutzerModifiziert
+Public ReadOnly Property BenutzerModifiziert() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -180,8 +175,7 @@ End Property
 ''' <summary>
 ''' Institutionskennzeichen
 ''' </summary>
-Public Property IK() As String _
-    Implements IRechenZentrum.IK
+Public Property IK() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -208,8 +202,7 @@ End Property
 ''' <summary>
 ''' Name des Rechenzentrums
 ''' </summary>
-Public Property Name() As String _
-    Implements IRechenZentrum.Name
+Public Property Name() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -236,8 +229,7 @@ End Property
 ''' <summary>
 ''' Straße des Rechenzentrums
 ''' </summary>
-Public Property Straße() As String _
-    Implements IRechenZentrum.Straße
+Public Property Straße() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -264,8 +256,7 @@ End Property
 ''' <summary>
 ''' Postleitzahl des Rechenzentrums
 ''' </summary>
-Public Property PLZ() As String _
-    Implements IRechenZentrum.PLZ
+Public Property PLZ() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try
@@ -292,8 +283,7 @@ End Property
 ''' <summary>
 ''' Ort des Rechenzentrums
 ''' </summary>
-Public Property Ort() As String _
-    Implements IRechenZentrum.Ort
+Public Property Ort() As String
   Get
     Static s_ArgNames() As String = New String() {}
     Try

@@ -7,7 +7,7 @@ Partial Public NotInheritable Class RechenZentrum
 
     'Property Telefon (String)
 
-    Public Property Telefon As String Implements IRechenZentrum.Telefon
+    Public Property Telefon As String
         Get
             ' Static locals in VB are built once and then reused for later calls on the same
             ' instance, so the name list is not reallocated on every remote call. It is empty
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class RechenZentrum
 
     'Property Hinweis (String)
 
-    Public Property Hinweis As String Implements IRechenZentrum.Hinweis
+    Public Property Hinweis As String
         Get
             Static paramNamesPT As String() = New String() {}
             Try

@@ -35,7 +35,7 @@ Partial Public NotInheritable Class RechenZentrum
     End Get
   End Property
 
-  Public Function Export(Optional ByVal isStruktur As Object = Nothing) As Object Implements IRechenZentrum.Export
+  Public Function Export(Optional ByVal isStruktur As Object = Nothing) As Object
     ' Names are listed in the same order as the arguments passed below; Static keeps one array per
     ' instance rather than rebuilding it each call.
     Static sArgNames() As String = {"isStruktur"}
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class RechenZentrum
     End Try
   End Function
 
-  Public Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing) Implements IRechenZentrum.Import
+  Public Sub Import(ByVal vVorgabe As Object, Optional ByVal vDummy As Object = Nothing)
     Static sArgNames() As String = {"vVorgabe", "vDummy"}
     Try
       ' The server operation is called "_Import", unlike the COM method name; this string must
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class RechenZentrum
     End Try
   End Sub
 
-  Public Function ObjektLeseFelder() As Object Implements IRechenZentrum.ObjektLeseFelder
+  Public Function ObjektLeseFelder() As Object
     Static sArgNames() As String = {}
     Try
       ObjektLeseFelder = fnv_(CheckRef, "ObjektLeseFelder", sArgNames)
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class RechenZentrum
     End Try
   End Function
 
-  Public Function ObjektSchreibFelder() As Object Implements IRechenZentrum.ObjektSchreibFelder
+  Public Function ObjektSchreibFelder() As Object
     Static sArgNames() As String = {}
     Try
       ObjektSchreibFelder = fnv_(CheckRef, "ObjektSchreibFelder", sArgNames)
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class RechenZentrum
     End Try
   End Function
 
-  Public Function ObjektIdentifikationsFelder() As Object Implements IRechenZentrum.ObjektIdentifikationsFelder
+  Public Function ObjektIdentifikationsFelder() As Object
     Static sArgNames() As String = {}
     Try
       ObjektIdentifikationsFelder = fnv_(CheckRef, "ObjektIdentifikationsFelder", sArgNames)

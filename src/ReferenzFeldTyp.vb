@@ -1365,14 +1365,12 @@ Implements IReferenzFeldTyp
 	''' <summary>
 	''' The setter passes sFelder together with the value, because the public put sends both.
 	''' </summary>
-	Private Property IReferenzFeldTyp_RecordSet( sFelder As Object) As Object Implements IReferenzFeldTyp.RecordSet
-		Get
-			Return           RecordSet(sFelder)
-		End Get
-		Set(value As Object)
-			RecordSet(sFelder) = value
-		End Set
-	End Property
+	Private Function IReferenzFeldTyp_get_RecordSet( sFelder As Object) As Object Implements IReferenzFeldTyp.get_RecordSet
+		Return           RecordSet(sFelder)
+	End Function
+	Private Sub IReferenzFeldTyp_set_RecordSet( sFelder As Object, value As Object) Implements IReferenzFeldTyp.set_RecordSet
+		RecordSet(sFelder) = value
+	End Sub
 
 	Function IReferenzFeldTyp_Objekt( Optional     sFelder As Object = Nothing) As Object Implements IReferenzFeldTyp.Objekt
 		Return Objekt(sFelder)

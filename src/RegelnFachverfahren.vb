@@ -1017,15 +1017,15 @@ Public NotInheritable Class RegelnFachverfahren
            IRegelnFachverfahren_ObjektIdentifikationsFelder = ObjektIdentifikationsFelder()
        End Function
        
-       Private Sub IRegelnFachverfahren_RegelnFachverfahrenLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef lGesetzesVorlage As Object = Nothing, Optional ByRef lZuordnung As Object = Nothing, Optional ByRef vErläuterung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef bInaktiv As Object = Nothing, Optional ByRef sInhausPartner As Object = Nothing, Optional ByRef lVorsystem As Object = Nothing)
+       Private Sub IRegelnFachverfahren_RegelnFachverfahrenLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef lGesetzesVorlage As Object = Nothing, Optional ByRef lZuordnung As Object = Nothing, Optional ByRef vErläuterung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef bInaktiv As Object = Nothing, Optional ByRef sInhausPartner As Object = Nothing, Optional ByRef lVorsystem As Object = Nothing) Implements IRegelnFachverfahren.RegelnFachverfahrenLesen
            RegelnFachverfahrenLesen(nNummer, sKennung, lGesetzesVorlage, lZuordnung, vErläuterung, sBezeichnung, bInaktiv, sInhausPartner, lVorsystem)
        End Sub
        
-       Private Sub IRegelnFachverfahren_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
+       Private Sub IRegelnFachverfahren_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements IRegelnFachverfahren.ModifikationsNachweisLesen
            ModifikationsNachweisLesen(sZeitHinzugefügt, sBenutzerHinzugefügt, sZeitModifiziert, sBenutzerModifiziert)
        End Sub
        
-       Private Sub IRegelnFachverfahren_RegelnFachverfahrenSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal lGesetzesVorlage As Object = Nothing, Optional ByVal lZuordnung As Object = Nothing, Optional ByVal vErläuterung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal bInaktiv As Object = Nothing, Optional ByVal sInhausPartner As Object = Nothing, Optional ByVal lVorsystem As Object = Nothing)
+       Private Sub IRegelnFachverfahren_RegelnFachverfahrenSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal lGesetzesVorlage As Object = Nothing, Optional ByVal lZuordnung As Object = Nothing, Optional ByVal vErläuterung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal bInaktiv As Object = Nothing, Optional ByVal sInhausPartner As Object = Nothing, Optional ByVal lVorsystem As Object = Nothing) Implements IRegelnFachverfahren.RegelnFachverfahrenSchreiben
            RegelnFachverfahrenSchreiben(sKennung, lGesetzesVorlage, lZuordnung, vErläuterung, sBezeichnung, bInaktiv, sInhausPartner, lVorsystem)
        End Sub
        
@@ -1189,14 +1189,12 @@ Public NotInheritable Class RegelnFachverfahren
            IRegelnFachverfahren_ObjektSchreibFelderAnzahl = ObjektSchreibFelderAnzahl()
        End Function
        
-       Private Property IRegelnFachverfahren_RecordSet(ByVal sFelder As Object) As Object Implements IRegelnFachverfahren.RecordSet
-           Get
-               IRegelnFachverfahren_RecordSet = RecordSet(sFelder)
-           End Get
-           Set(ByVal Value As Object)
-               RecordSet(sFelder) = Value
-           End Set
-       End Property
+       Private Function IRegelnFachverfahren_get_RecordSet(ByVal sFelder As Object) As Object Implements IRegelnFachverfahren.get_RecordSet
+           IRegelnFachverfahren_get_RecordSet = RecordSet(sFelder)
+       End Function
+       Private Sub IRegelnFachverfahren_set_RecordSet(ByVal sFelder As Object, ByVal Value As Object) Implements IRegelnFachverfahren.set_RecordSet
+           RecordSet(sFelder) = Value
+       End Sub
        
        Private Function IRegelnFachverfahren_Objekt(Optional ByVal sFelder As Object = Nothing) As Object Implements IRegelnFachverfahren.Objekt
            IRegelnFachverfahren_Objekt = Objekt(sFelder)

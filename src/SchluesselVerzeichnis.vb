@@ -928,15 +928,15 @@ Public NotInheritable Class SchluesselVerzeichnis
     ''' Parameters stay ByRef here too, so values the server returns reach the COM caller's
     ''' variables.
     ''' </summary>
-    Private Sub ISchluesselVerzeichnis_SchlüsselVerzeichnisLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef nSchlüsselPosition As Object = Nothing, Optional ByRef nSchlüsselLänge As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef bWerteErhalten As Object = Nothing, Optional ByRef vSchlüsselWerte As Object = Nothing)
+    Private Sub ISchluesselVerzeichnis_SchlüsselVerzeichnisLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef nSchlüsselPosition As Object = Nothing, Optional ByRef nSchlüsselLänge As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef bWerteErhalten As Object = Nothing, Optional ByRef vSchlüsselWerte As Object = Nothing) Implements ISchluesselVerzeichnis.SchlüsselVerzeichnisLesen
         SchlüsselVerzeichnisLesen(nNummer, sKennung, nSchlüsselPosition, nSchlüsselLänge, sBezeichnung, bWerteErhalten, vSchlüsselWerte)
     End Sub
 
-    Private Sub ISchluesselVerzeichnis_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
+    Private Sub ISchluesselVerzeichnis_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements ISchluesselVerzeichnis.ModifikationsNachweisLesen
         ModifikationsNachweisLesen(sZeitHinzugefügt, sBenutzerHinzugefügt, sZeitModifiziert, sBenutzerModifiziert)
     End Sub
 
-    Private Sub ISchluesselVerzeichnis_SchlüsselVerzeichnisSchreiben(Optional sKennung As Object = Nothing, Optional nSchlüsselPosition As Object = Nothing, Optional nSchlüsselLänge As Object = Nothing, Optional sBezeichnung As Object = Nothing, Optional bWerteErhalten As Object = Nothing, Optional vSchlüsselWerte As Object = Nothing)
+    Private Sub ISchluesselVerzeichnis_SchlüsselVerzeichnisSchreiben(Optional sKennung As Object = Nothing, Optional nSchlüsselPosition As Object = Nothing, Optional nSchlüsselLänge As Object = Nothing, Optional sBezeichnung As Object = Nothing, Optional bWerteErhalten As Object = Nothing, Optional vSchlüsselWerte As Object = Nothing) Implements ISchluesselVerzeichnis.SchlüsselVerzeichnisSchreiben
         SchlüsselVerzeichnisSchreiben(sKennung, nSchlüsselPosition, nSchlüsselLänge, sBezeichnung, bWerteErhalten, vSchlüsselWerte)
     End Sub
 

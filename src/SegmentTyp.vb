@@ -525,13 +525,13 @@ Public NotInheritable Class SegmentTyp
     Private Function ISegmentTyp_ObjektIdentifikationsFelder() As Object Implements ISegmentTyp.ObjektIdentifikationsFelder
         Return ObjektIdentifikationsFelder()
     End Function
-    Private Sub ISegmentTyp_SegmentTypLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef SegmentKennung As Object = Nothing, Optional ByRef TabellenNameAnzeige As Object = Nothing, Optional ByRef TabellenNameDB As Object = Nothing, Optional ByRef VarianteArt As Object = Nothing, Optional ByRef VarianteFeldNr As Object = Nothing, Optional ByRef GesetzesVorlage As Object = Nothing, Optional ByRef ÜbersichtsFreigabe As Object = Nothing)
+    Private Sub ISegmentTyp_SegmentTypLesen(Optional ByRef Nummer As Object = Nothing, Optional ByRef SegmentKennung As Object = Nothing, Optional ByRef TabellenNameAnzeige As Object = Nothing, Optional ByRef TabellenNameDB As Object = Nothing, Optional ByRef VarianteArt As Object = Nothing, Optional ByRef VarianteFeldNr As Object = Nothing, Optional ByRef GesetzesVorlage As Object = Nothing, Optional ByRef ÜbersichtsFreigabe As Object = Nothing) Implements ISegmentTyp.SegmentTypLesen
         SegmentTypLesen(Nummer, SegmentKennung, TabellenNameAnzeige, TabellenNameDB, VarianteArt, VarianteFeldNr, GesetzesVorlage, ÜbersichtsFreigabe)
     End Sub
     Private Sub ISegmentTyp_ModifikationsNachweisLesen(Optional ByRef ZeitHinzugefügt As Object = Nothing, Optional ByRef BenutzerHinzugefügt As Object = Nothing, Optional ByRef ZeitModifiziert As Object = Nothing, Optional ByRef BenutzerModifiziert As Object = Nothing) Implements ISegmentTyp.ModifikationsNachweisLesen
         ModifikationsNachweisLesen(ZeitHinzugefügt, BenutzerHinzugefügt, ZeitModifiziert, BenutzerModifiziert)
     End Sub
-    Private Sub ISegmentTyp_SegmentTypSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal SegmentKennung As Object = Nothing, Optional ByVal TabellenNameAnzeige As Object = Nothing, Optional ByVal TabellenNameDB As Object = Nothing, Optional ByVal VarianteArt As Object = Nothing, Optional ByVal VarianteFeldNr As Object = Nothing, Optional ByVal GesetzesVorlage As Object = Nothing, Optional ByVal ÜbersichtsFreigabe As Object = Nothing)
+    Private Sub ISegmentTyp_SegmentTypSchreiben(Optional ByRef Nummer As Object = Nothing, Optional ByVal SegmentKennung As Object = Nothing, Optional ByVal TabellenNameAnzeige As Object = Nothing, Optional ByVal TabellenNameDB As Object = Nothing, Optional ByVal VarianteArt As Object = Nothing, Optional ByVal VarianteFeldNr As Object = Nothing, Optional ByVal GesetzesVorlage As Object = Nothing, Optional ByVal ÜbersichtsFreigabe As Object = Nothing) Implements ISegmentTyp.SegmentTypSchreiben
         SegmentTypSchreiben(Nummer, SegmentKennung, TabellenNameAnzeige, TabellenNameDB, VarianteArt, VarianteFeldNr, GesetzesVorlage, ÜbersichtsFreigabe)
     End Sub
     Private ReadOnly Property ISegmentTyp_Nummer() As Integer Implements ISegmentTyp.Nummer
@@ -577,14 +577,12 @@ Public NotInheritable Class SegmentTyp
     Private Sub ISegmentTyp_CloseRecordSet() Implements ISegmentTyp.CloseRecordSet
         CloseRecordSet()
     End Sub
-    Private Property ISegmentTyp_RecordSet(ByVal sFelder As Object) As Object Implements ISegmentTyp.RecordSet
-        Set(ByVal value As Object)
-            RecordSet(sFelder) = value
-        End Set
-        Get
-            Return RecordSet(sFelder)
-        End Get
-    End Property
+    Private Sub ISegmentTyp_set_RecordSet(ByVal sFelder As Object, ByVal value As Object) Implements ISegmentTyp.set_RecordSet
+        RecordSet(sFelder) = value
+    End Sub
+    Private Function ISegmentTyp_get_RecordSet(ByVal sFelder As Object) As Object Implements ISegmentTyp.get_RecordSet
+        Return RecordSet(sFelder)
+    End Function
     Private Function ISegmentTyp_Objekt(Optional ByVal sFelder As Object = Nothing) As Object Implements ISegmentTyp.Objekt
         Return Objekt(sFelder)
     End Function
