@@ -22,6 +22,16 @@ Module Program
         Console.WriteLine("SessionAnmelden(""beispiel""): " & oSession.SessionAnmelden("beispiel", "geheim", "", dLetztesLogin) & ", letztes Login: " & CStr(dLetztesLogin))
         Console.WriteLine("SessionAnmelden(""beispiel""): " & oSession.SessionAnmelden("beispiel", "geheim", "", dLetztesLogin) & ", letztes Login: " & CStr(dLetztesLogin))
         Console.WriteLine("SessionAnmelden(""""): " & oSession.SessionAnmelden("", "", "", dLetztesLogin))
+
+        ' One object of a proxy class: written through KrankenhausSchreiben, read back through
+        ' KrankenhausLesen and Feld.
+        Dim oKrankenhaus As New Krankenhaus()
+        Dim vNummer As Object = Nothing
+        oKrankenhaus.KrankenhausSchreiben(vNummer, IK:="260100001", Name:="Beispielklinik", Ort:="Bonn")
+        Dim vIK As Object = Nothing, vName As Object = Nothing, vOrt As Object = Nothing
+        oKrankenhaus.KrankenhausLesen(vNummer, IK:=vIK, Name:=vName, Ort:=vOrt)
+        Console.WriteLine("Krankenhaus " & CStr(vNummer) & ": " & CStr(vIK) & ", " & CStr(vName) & ", " & CStr(vOrt) & "; Feld(""Name""): " & CStr(oKrankenhaus.Feld("Name")))
+        oKrankenhaus.Dispose()
         oSession.Dispose()
 
         oClient.Disconnect()

@@ -6,9 +6,8 @@ Imports Xunit
 ' through <X>Schreiben (or Feld) comes back through <X>Lesen, Feld and RecordLesen; Dispose ends the
 ' remote object.
 Public Class GroupADTests
-    Shared Sub New()
-        Dim sDir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "GroupADTests")).FullName
-        Call New CorbaClient().InitClient("HTTP", "localhost", sDir)
+    Public Sub New()
+        Verbinden("HTTP")
     End Sub
 
     <Theory>

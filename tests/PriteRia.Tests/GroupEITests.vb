@@ -6,7 +6,7 @@ Imports Xunit
 ' Session.CreateObject (ClntOrbHelper.ObjectIn), its record written and read back, Dispose.
 Public Class GroupEITests
     Private Shared Function Anmelden() As Session
-        Call New CorbaClient().InitClient("HTTP", "localhost", Path.GetTempPath())
+        Verbinden("HTTP")
         Return New Session()
     End Function
 

@@ -6,7 +6,7 @@ Imports Xunit
 ' The proxy classes of group K (KHGesellschaft ... Krankenkassengruppe) against the stand-in server.
 Public Class GroupKTests
     Public Sub New()
-        Call New CorbaClient().InitClient("HTTP", "localhost", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "GroupKTests")).FullName)
+        Verbinden("HTTP")
     End Sub
 
     ' A value of type t that differs from field to field (i) and from the type's default.

@@ -7,10 +7,9 @@ Imports Xunit
 ' Class group L-O (issue 10): each proxy class writes its record to the stand-in server and reads
 ' it back through its own members, from CorbaClient.InitClient on.
 Public Class GroupLOTests
-    Private Shared ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "GroupLOTests")).FullName
 
     Public Sub New()
-        Call New CorbaClient().InitClient("HTTP", "localhost", Dir)
+        Verbinden("HTTP")
     End Sub
 
     ' A value for a field or argument, of the type its record field (or parameter) has; values

@@ -6,8 +6,8 @@ Imports Xunit
 ' The proxy classes of group P-S through the stand-in server, as a caller uses them: New X(),
 ' <X>Schreiben, <X>Lesen, RecordLesen / RecordSchreiben, properties, Feld, Dispose.
 Public Class GroupPSTests
-    Shared Sub New()
-        Call New CorbaClient().InitClient("HTTP", "localhost", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "GroupPSTests")).FullName)
+    Public Sub New()
+        Verbinden("HTTP")
     End Sub
 
     Public Shared Iterator Function Klassen() As IEnumerable(Of Object())

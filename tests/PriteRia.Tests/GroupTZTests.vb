@@ -6,10 +6,9 @@ Imports Xunit
 ' Class group T-Z (issue 12): each proxy class writes its record to the stand-in server and reads
 ' it back through its own members, from CorbaClient.InitClient on.
 Public Class GroupTZTests
-    Private Shared ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "GroupTZTests")).FullName
 
     Public Sub New()
-        Call New CorbaClient().InitClient("HTTP", "localhost", Dir)
+        Verbinden("HTTP")
     End Sub
 
     ' A value of type t (or of the type of the record field of that name), differing by name.
