@@ -228,8 +228,8 @@ Partial Public NotInheritable Class Leistungserbringer
 
 
     ''' <summary>
-    ''' Overridden only to attach the interface implementation. Reads and writes go straight to the
-    ''' base class.
+    ''' Reads and writes go straight to the base class; the interface reaches it through the forwarder
+    ''' in Leistungserbringer.12.vb.
     ''' </summary>
     Public Overrides Property StringRef() As String
         Get
@@ -241,8 +241,7 @@ Partial Public NotInheritable Class Leistungserbringer
     End Property
 
     ''' <summary>
-    ''' Same as StringRef: the override exists to implement the interface, and the base class keeps
-    ''' the behaviour.
+    ''' Same as StringRef: the base class keeps the behaviour.
     ''' </summary>
     Public Overrides Property NoDestroy() As Boolean
         Get
