@@ -5,14 +5,6 @@ Imports Xunit
 ' The stand-in ORB (stubs/IDB.Orb) through PriteRia's own code, in both forms: "CORBA" (binary)
 ' and "HTTP" (labelled).
 Public Class OrbTests
-    Private Shared ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "OrbTests")).FullName
-
-    Private Shared Sub Connect(protokoll As String)
-        Dim c As New CorbaClient()
-        c.Disconnect()
-        c.InitClient(protokoll, "localhost", Dir)
-    End Sub
-
     ' Sent value, value handed back as sent into the ByRef argument, value read back from the
     ' server's store (read without a value of the caller to steer it).
     Public Shared Iterator Function Werte() As IEnumerable(Of Object())
@@ -43,7 +35,7 @@ Public Class OrbTests
 
     <Theory, MemberData(NameOf(Werte))>
     Public Sub VariantsGoOutAndComeBack(p As String, wert As Object, zurueck As Object, gespeichert As Object)
-        Connect(p)
+        Verbinden(p)
         Dim s As New Session()
         If wert Is GetType(Session) Then
             wert = New Session()
@@ -59,7 +51,7 @@ Public Class OrbTests
 
     <Theory, InlineData("CORBA"), InlineData("HTTP")>
     Public Sub UnionVariantsComeBack(p As String)
-        Connect(p)
+        Verbinden(p)
         Dim u(3) As PCSVBVariant, seq As New PCSVBVariantSeq()
         For i = 0 To 3
             u(i) = New PCSVBVariant()
@@ -89,7 +81,7 @@ Public Class OrbTests
 
     <Fact>
     Public Sub TypeCodesAreKeptByIdAndAnysHandBackWhatWasInserted()
-        Connect("CORBA")
+        Verbinden("CORBA")
         Assert.Same(PCSVBVariant.TypeCode(), PCSVBVariant.TypeCode())
         Dim e = PCSVBException.extractFromAny(PCSVBException.cloneAsAny(New PCSVBException("") With {.number = 7, .p_description = "d", .Source = "s"}))
         Assert.Equal({CObj(7), "d", "s"}, {e.number, e.p_description, e.Source})
@@ -98,18 +90,18 @@ Public Class OrbTests
     <Fact>
     Public Sub TraceFileGetsInitWithProxiesRequestsAndErrors()
         Dim traceDir = Path.Combine(Path.GetTempPath(), "CorbaTrace")
-        File.WriteAllText(Path.Combine(Dir, "belveVik.ini"), "[HTTP]" & vbCrLf & "proxy1=host:8080" & vbCrLf)
+        File.WriteAllText(Path.Combine(Ordner, "belveVik.ini"), "[HTTP]" & vbCrLf & "proxy1=host:8080" & vbCrLf)
         Dim vorher = Directory.Exists(traceDir)
         Directory.CreateDirectory(traceDir)
         Try
-            Connect("HTTP")
+            Verbinden("HTTP")
             Assert.ThrowsAny(Of Exception)(Sub() Call New Session().CreateObject(""))
             Dim t = File.ReadAllText(Path.Combine(traceDir, Process.GetCurrentProcess().Id & ".txt"))
             Assert.Matches("init .*http=True.*proxy1:host:8080(?s).*request SessionFactory NewSession.*request \S+ CreateObject.*error", t)
         Finally
             Call New CorbaClient().Disconnect()
             If Not vorher Then Directory.Delete(traceDir, True)
-            File.Delete(Path.Combine(Dir, "belveVik.ini"))
+            File.Delete(Path.Combine(Ordner, "belveVik.ini"))
         End Try
     End Sub
 End Class

@@ -8,15 +8,9 @@ Imports Xunit
 Public Class ServerTests
     Private Shared ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ServerTests")).FullName
 
-    Private Shared Sub Connect(protokoll As String)
-        Dim c As New CorbaClient()
-        c.Disconnect()
-        c.InitClient(protokoll, "localhost", Dir)
-    End Sub
-
     <Theory, InlineData("CORBA"), InlineData("HTTP")>
     Public Sub SignInGivesThePreviousSignInOfTheKennung(p As String)
-        Connect(p)
+        Verbinden(p)
         Dim s As New Session(), d As Object = Nothing, k = Guid.NewGuid().ToString()
         Assert.False(s.SessionAnmelden("", "pw", "1", d))
         Dim before = Now.AddSeconds(-1)
@@ -28,7 +22,7 @@ Public Class ServerTests
 
     <Theory, InlineData("CORBA"), InlineData("HTTP")>
     Public Sub ModulesComeFromTheModulesFolder(p As String)
-        Connect(p)
+        Verbinden(p)
         Dim f = Path.Combine(Dir, "Modul.txt")
         File.WriteAllText(f, "Inhalt " & p)
         Environment.SetEnvironmentVariable("PRITERIA_MODULES", Dir)
@@ -41,7 +35,7 @@ Public Class ServerTests
 
     <Theory, InlineData("CORBA"), InlineData("HTTP")>
     Public Sub FieldsAreKeptButLicenceQuestionsStayFalse(p As String)
-        Connect(p)
+        Verbinden(p)
         Dim s As New Session()
         s.DialogText = "Hallo " & p
         s.LizenzErmitteln()
@@ -54,7 +48,7 @@ Public Class ServerTests
 
     <Theory, InlineData("CORBA"), InlineData("HTTP")>
     Public Sub ObjectsNeedAClassAndAreGoneAfterDispose(p As String)
-        Connect(p)
+        Verbinden(p)
         Dim s As New Session(), t As New Session()
         Assert.Equal(-2146828288 + 5, Assert.Throws(Of COMException)(Sub() s.CreateObject("")).ErrorCode)
         Dim sRef = s.StringRef
