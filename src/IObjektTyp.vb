@@ -26,110 +26,116 @@ Public Interface IObjektTyp
 	<DispId(1610743815)>
 	Function ObjektIdentifikationsFelder() As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743816)>
-	ReadOnly Property Nummer As Integer
+	Sub ObjektTypLesen(<MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sKennung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sBezeichnung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sKlassenName As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef bImportExistiert As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef bExportExistiert As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef bDruckListeExistiert As Object = Nothing)
 	<DispId(1610743817)>
-	ReadOnly Property ZeitHinzugefügt As <MarshalAs(UnmanagedType.BStr)> String
+	Sub ModifikationsNachweisLesen(<MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitHinzugefügt As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerHinzugefügt As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sZeitModifiziert As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sBenutzerModifiziert As Object = Nothing)
 	<DispId(1610743818)>
-	ReadOnly Property BenutzerHinzugefügt As <MarshalAs(UnmanagedType.BStr)> String
+	Sub ObjektTypSchreiben(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sKennung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sBezeichnung As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sKlassenName As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bImportExistiert As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bExportExistiert As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bDruckListeExistiert As Object = Nothing)
 	<DispId(1610743819)>
-	ReadOnly Property ZeitModifiziert As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property Nummer As Integer
 	<DispId(1610743820)>
-	ReadOnly Property BenutzerModifiziert As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property ZeitHinzugefügt As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743821)>
-	Property Kennung As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property BenutzerHinzugefügt As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743822)>
+	ReadOnly Property ZeitModifiziert As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743823)>
+	ReadOnly Property BenutzerModifiziert As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743824)>
+	Property Kennung As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743826)>
 	Property Bezeichnung As <MarshalAs(UnmanagedType.BStr)> String
-	<DispId(1610743825)>
+	<DispId(1610743828)>
 	Property KlassenName As <MarshalAs(UnmanagedType.BStr)> String
-	<DispId(1610743827)>
+	<DispId(1610743830)>
 	Property ImportExistiert As Boolean
-	<DispId(1610743829)>
+	<DispId(1610743832)>
 	Property ExportExistiert As Boolean
-	<DispId(1610743831)>
+	<DispId(1610743834)>
 	Property DruckListeExistiert As Boolean
-	<DispId(1610743833)>
-	Property Feld(<MarshalAs(UnmanagedType.BStr)> ByVal sFeldName As String) As <MarshalAs(UnmanagedType.Struct)> Object
-	<DispId(1610743835)>
-	ReadOnly Property ObjektKennung As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743836)>
-	ReadOnly Property ObjektEintrag As <MarshalAs(UnmanagedType.BStr)> String
-	<DispId(1610743837)>
-	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
+	Property Feld(<MarshalAs(UnmanagedType.BStr)> ByVal sFeldName As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743838)>
-	Function RecordSetAusgabe(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
+	ReadOnly Property ObjektKennung As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743839)>
-	Sub OpenObject(<MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
+	ReadOnly Property ObjektEintrag As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743840)>
-	Sub CloseObject()
+	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743841)>
-	Sub OpenRecordSet(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
+	Function RecordSetAusgabe(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743842)>
-	Sub CloseRecordSet()
+	Sub OpenObject(<MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
 	<DispId(1610743843)>
-	Function ObjektLeseFelderAnzahl() As Integer
+	Sub CloseObject()
 	<DispId(1610743844)>
-	Function ObjektSchreibFelderAnzahl() As Integer
+	Sub OpenRecordSet(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 	<DispId(1610743845)>
-	Property RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Sub CloseRecordSet()
+	<DispId(1610743846)>
+	Function ObjektLeseFelderAnzahl() As Integer
 	<DispId(1610743847)>
-	Function Objekt(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function ObjektSchreibFelderAnzahl() As Integer
 	<DispId(1610743848)>
-	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
-	<DispId(1610743849)>
-	Function FeldLesen(<MarshalAs(UnmanagedType.BStr)> ByRef Feld As String, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	Property RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743850)>
-	Function FelderLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Objekt(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743851)>
-	Function RecordSetLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743852)>
-	Property AbsolutePosition As Integer
+	Function FeldLesen(<MarshalAs(UnmanagedType.BStr)> ByRef Feld As String, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	<DispId(1610743853)>
+	Function FelderLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743854)>
-	ReadOnly Property BOF As Boolean
+	Function RecordSetLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743855)>
-	ReadOnly Property Count As Integer
-	<DispId(1610743856)>
-	ReadOnly Property EOF As Boolean
+	Property AbsolutePosition As Integer
 	<DispId(1610743857)>
-	ReadOnly Property LockEdits As Boolean
+	ReadOnly Property BOF As Boolean
 	<DispId(1610743858)>
-	ReadOnly Property NameEnvironment As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property Count As Integer
 	<DispId(1610743859)>
-	ReadOnly Property NameConnection As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property EOF As Boolean
 	<DispId(1610743860)>
-	ReadOnly Property NameRecordSet As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property LockEdits As Boolean
 	<DispId(1610743861)>
-	Property PercentPosition As Single
+	ReadOnly Property NameEnvironment As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743862)>
+	ReadOnly Property NameConnection As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743863)>
-	ReadOnly Property Restartable As Boolean
+	ReadOnly Property NameRecordSet As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743864)>
-	ReadOnly Property RowCount As Integer
-	<DispId(1610743865)>
-	ReadOnly Property Updatable As Integer
+	Property PercentPosition As Single
 	<DispId(1610743866)>
-	Function NummerZiehen() As Integer
+	ReadOnly Property Restartable As Boolean
 	<DispId(1610743867)>
-	Sub Edit()
+	ReadOnly Property RowCount As Integer
 	<DispId(1610743868)>
-	Sub AddNew(<MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
+	ReadOnly Property Updatable As Integer
 	<DispId(1610743869)>
-	Sub Update()
+	Function NummerZiehen() As Integer
 	<DispId(1610743870)>
-	Sub Delete()
+	Sub Edit()
 	<DispId(1610743871)>
-	Sub Move(ByVal nZeilen As Integer, <MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub AddNew(<MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
 	<DispId(1610743872)>
-	Sub MoveFirst(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub Update()
 	<DispId(1610743873)>
-	Sub MoveLast(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub Delete()
 	<DispId(1610743874)>
-	Sub MoveNext(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub Move(ByVal nZeilen As Integer, <MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743875)>
-	Sub MovePrevious(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub MoveFirst(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743876)>
-	Sub Requery(ByVal nZeilen As Integer)
+	Sub MoveLast(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743877)>
-	Property StringRef As <MarshalAs(UnmanagedType.BStr)> String
+	Sub MoveNext(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	<DispId(1610743878)>
+	Sub MovePrevious(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743879)>
+	Sub Requery(ByVal nZeilen As Integer)
+	<DispId(1610743880)>
+	Property StringRef As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743882)>
 	Property NoDestroy As Boolean
 	
 End Interface

@@ -1086,15 +1086,15 @@ Public NotInheritable Class ObjektTyp
     ''' <summary>
     ''' Keeps every parameter ByRef, so values filled in by ObjektTypLesen reach the COM caller.
     ''' </summary>
-    Private Sub IObjektTyp_ObjektTypLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef sKlassenName As Object = Nothing, Optional ByRef bImportExistiert As Object = Nothing, Optional ByRef bExportExistiert As Object = Nothing, Optional ByRef bDruckListeExistiert As Object = Nothing)
+    Private Sub IObjektTyp_ObjektTypLesen(Optional ByRef nNummer As Object = Nothing, Optional ByRef sKennung As Object = Nothing, Optional ByRef sBezeichnung As Object = Nothing, Optional ByRef sKlassenName As Object = Nothing, Optional ByRef bImportExistiert As Object = Nothing, Optional ByRef bExportExistiert As Object = Nothing, Optional ByRef bDruckListeExistiert As Object = Nothing) Implements IObjektTyp.ObjektTypLesen
         Me.ObjektTypLesen(nNummer, sKennung, sBezeichnung, sKlassenName, bImportExistiert, bExportExistiert, bDruckListeExistiert)
     End Sub
 
-    Private Sub IObjektTyp_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing)
+    Private Sub IObjektTyp_ModifikationsNachweisLesen(Optional ByRef sZeitHinzugefügt As Object = Nothing, Optional ByRef sBenutzerHinzugefügt As Object = Nothing, Optional ByRef sZeitModifiziert As Object = Nothing, Optional ByRef sBenutzerModifiziert As Object = Nothing) Implements IObjektTyp.ModifikationsNachweisLesen
         Me.ModifikationsNachweisLesen(sZeitHinzugefügt, sBenutzerHinzugefügt, sZeitModifiziert, sBenutzerModifiziert)
     End Sub
 
-    Private Sub IObjektTyp_ObjektTypSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal sKlassenName As Object = Nothing, Optional ByVal bImportExistiert As Object = Nothing, Optional ByVal bExportExistiert As Object = Nothing, Optional ByVal bDruckListeExistiert As Object = Nothing)
+    Private Sub IObjektTyp_ObjektTypSchreiben(Optional ByVal sKennung As Object = Nothing, Optional ByVal sBezeichnung As Object = Nothing, Optional ByVal sKlassenName As Object = Nothing, Optional ByVal bImportExistiert As Object = Nothing, Optional ByVal bExportExistiert As Object = Nothing, Optional ByVal bDruckListeExistiert As Object = Nothing) Implements IObjektTyp.ObjektTypSchreiben
         Me.ObjektTypSchreiben(sKennung, sBezeichnung, sKlassenName, bImportExistiert, bExportExistiert, bDruckListeExistiert)
     End Sub
 
