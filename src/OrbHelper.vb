@@ -116,8 +116,10 @@ Friend Module OrbHelper
                             If oStream.readSeqEnd() Then Exit For
                             ls.Add(readVariant(oStream, Nothing))
                         Next
+                        oStream.readSeqEnd()
                         lss.Add(ls.ToArray)
                     Next
+                    oStream.readSeqEnd()
                     ret = toMatrix(lss)
                 Case "a"
                     ret = sameType(Convert.FromBase64String(oStream.readString()), oOrigVal)
@@ -182,8 +184,10 @@ Friend Module OrbHelper
                             If oStream.readSeqEnd() Then Exit For
                             ls.Add(readVariant(oStream, Nothing))
                         Next
+                        oStream.readSeqEnd()
                         lss.Add(ls.ToArray)
                     Next
+                    oStream.readSeqEnd()
                     ret = toMatrix(lss)
                 Case Else
                     Throw New Exception("Unbekannter TypeCode")
@@ -274,10 +278,10 @@ Friend Module OrbHelper
                     writeDate(oStream, vWert)
                 Case VariantType.Currency, VariantType.Decimal
                     Dim dec As Decimal = vWert
-                    ' A whole-valued Decimal or Currency is sent as Integer tag 3 with a 32-bit
-                    ' value and comes back through readLong, not readDecimal. For example, 42.00D
+                    ' A whole-valued Decimal or Currency within the 32-bit range is sent as Integer
+                    ' tag 3 and comes back through readLong, not readDecimal. For example, 42.00D
                     ' travels as 3, 42, while 42.5D travels as 14 followed by the full decimal.
-                    If dec = Decimal.Round(dec) Then
+                    If dec = Decimal.Round(dec) AndAlso dec >= Integer.MinValue AndAlso dec <= Integer.MaxValue Then
                         oStream.writeLong(3)
                         oStream.writeLong(Convert.ToInt32(dec))
                     Else

@@ -413,7 +413,7 @@ Public Class Stream
                     writeDouble(CDate(vWert).ToOADate())
                 Case VariantType.Decimal
                     Dim dec As Decimal = vWert
-                    If dec = Decimal.Round(dec) Then
+                    If dec = Decimal.Round(dec) AndAlso dec >= Integer.MinValue AndAlso dec <= Integer.MaxValue Then
                         writeLong(3)
                         writeLong(Convert.ToInt32(dec))
                     Else

@@ -22,6 +22,8 @@ Public Class OrbTests
             Yield {p, 42D, 42D, If(h, CObj(42D), 42)}
             Yield {p, New Byte() {1, 255}, If(h, New Byte() {1, 255}, New Object() {CByte(1), CByte(255)}), If(h, New Byte() {1, 255}, New Object() {CByte(1), CByte(255)})}
         Next
+        ' Whole, but past the 32-bit range: goes as a decimal, not as Integer tag 3.
+        Yield {"CORBA", 3000000000D, 3000000000D, 3000000000D}
     End Function
 
     Private Shared Sub Gleich(erwartet As Object, wert As Object)
