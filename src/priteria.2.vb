@@ -63,28 +63,33 @@ Public Class CorbaClient
       Else
         ClntOrbHelper.oOrb = IDB.Orb.Orb.init("", "", "0", 258, "", "", "", 4, False, bSsl, bHttp, Nothing, proxies.ToArray())
       End If
-      ClntOrbHelper.oOrb.RelativeConnReuseTimeout = 1800000
-      ClntOrbHelper.oOrb.RelativeRoundtripTimeout = 1800000
+      Try
+        ClntOrbHelper.oOrb.RelativeConnReuseTimeout = 1800000
+        ClntOrbHelper.oOrb.RelativeRoundtripTimeout = 1800000
 
-      ' When the configured server is the local stunnel endpoint, the real server is read from the
-      ' [PCS] connect entry of stunnel.conf, defaulting to 127.0.0.1. It is stored back both
-      ' globally and for the current Windows user.
-      If Server = "127.0.0.1" And File.Exists(Path.Combine(ProgrammVerzeichnis, "stunnel", "stunnel.conf")) Then
-        Server = GetPrivateProfileStringFull("PCS", "connect", Server, Path.Combine(ProgrammVerzeichnis, "stunnel", "stunnel.conf"))
-        WritePrivateProfileString("Global", "ServerName", Server, Path.Combine(ProgrammVerzeichnis, "belveVik.ini"))
-        WritePrivateProfileString("User." & Environment.UserName, "ServerName", Server, Path.Combine(ProgrammVerzeichnis, "belveVik.ini"))
-      End If
+        ' When the configured server is the local stunnel endpoint, the real server is read from the
+        ' [PCS] connect entry of stunnel.conf, defaulting to 127.0.0.1. It is stored back both
+        ' globally and for the current Windows user.
+        If Server = "127.0.0.1" And File.Exists(Path.Combine(ProgrammVerzeichnis, "stunnel", "stunnel.conf")) Then
+          Server = GetPrivateProfileStringFull("PCS", "connect", Server, Path.Combine(ProgrammVerzeichnis, "stunnel", "stunnel.conf"))
+          WritePrivateProfileString("Global", "ServerName", Server, Path.Combine(ProgrammVerzeichnis, "belveVik.ini"))
+          WritePrivateProfileString("User." & Environment.UserName, "ServerName", Server, Path.Combine(ProgrammVerzeichnis, "belveVik.ini"))
+        End If
 
-      ' A server without a port gets 1905, e.g. "host" becomes "host:1905". Any value containing a
-      ' colon is left unchanged.
-      If Not Server.Contains(":") Then
-        Server &= ":1905"
-      End If
+        ' A server without a port gets 1905, e.g. "host" becomes "host:1905". Any value containing a
+        ' colon is left unchanged.
+        If Not Server.Contains(":") Then
+          Server &= ":1905"
+        End If
 
-      ' Example result: "corbaloc:ssliop:1.2@host:1905/SessionFactory".
-      ClntOrbHelper.oFactRef = DirectCast(ClntOrbHelper.oOrb.stringToObject("corbaloc:" & If(bSsl, "ssliop", "iiop") & ":1.2@" & Server & "/SessionFactory"), IDB.Orb.OrbObjRef)
-      ClntOrbHelper.oFactory = New SessionFactory()
-      ClntOrbHelper.oFactory.NoDestroy = True
+        ' Example result: "corbaloc:ssliop:1.2@host:1905/SessionFactory".
+        ClntOrbHelper.oFactRef = DirectCast(ClntOrbHelper.oOrb.stringToObject("corbaloc:" & If(bSsl, "ssliop", "iiop") & ":1.2@" & Server & "/SessionFactory"), IDB.Orb.OrbObjRef)
+        ClntOrbHelper.oFactory = New SessionFactory()
+        ClntOrbHelper.oFactory.NoDestroy = True
+      Catch
+        ClntOrbHelper.oOrb = Nothing
+        Throw
+      End Try
     End SyncLock
   End Sub
 

@@ -35,6 +35,8 @@ Public Class ClntOrbHelperTests
     Public Sub DisconnectEndsTheConnectionAndInitClientSetsItUpAgain()
         Client.Disconnect()
         Assert.Contains("InitClient", Assert.Throws(Of InvalidOperationException)(Function() New Session()).Message)
+        ' A set-up that fails half way leaves no connection behind that would stop the next one.
+        Assert.ThrowsAny(Of Exception)(Sub() Client.InitClient("HTTP", Nothing, Dir))
         Client.InitClient("HTTP", "localhost", Dir)
         Assert.True(New Session().SessionAnmelden("k", "pw", "1", Nothing))
     End Sub
