@@ -20,110 +20,114 @@ Public Interface ILEAbrSchluessel
 	<DispId(1610743812)>
 	Function ObjektIdentifikationsFelder() As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743813)>
-	ReadOnly Property Nummer As Integer
+	Sub LeistungserbringerAbrechnungsschlüsselLesen(<MarshalAs(UnmanagedType.Struct)> Optional ByRef nNummer As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sLeistungserbringerIK As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sKrankenkassenIK As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sAbrechnungsCode As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sTarifKennzeichen As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sRechnungsArt As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef lGesetzesVorlage As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef sUmsatzsteuernummer As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef bUmsatzsteuerBefreit As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByRef vSkontoTabelle As Object = Nothing)
 	<DispId(1610743814)>
-	Property LeistungserbringerIK As <MarshalAs(UnmanagedType.BStr)> String
+	Sub LeistungserbringerAbrechnungsschlüsselSchreiben(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sLeistungserbringerIK As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sKrankenkassenIK As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sAbrechnungsCode As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sTarifKennzeichen As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sRechnungsArt As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal lGesetzesVorlage As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sUmsatzsteuernummer As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bUmsatzsteuerBefreit As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal vSkontoTabelle As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal dGültigAb As Object = Nothing)
+	<DispId(1610743815)>
+	ReadOnly Property Nummer As Integer
 	<DispId(1610743816)>
-	Property KrankenkassenIK As <MarshalAs(UnmanagedType.BStr)> String
+	Property LeistungserbringerIK As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743818)>
-	Property AbrechnungsCode As <MarshalAs(UnmanagedType.BStr)> String
+	Property KrankenkassenIK As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743820)>
-	Property Tarifkennzeichen As <MarshalAs(UnmanagedType.BStr)> String
+	Property AbrechnungsCode As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743822)>
-	Property Rechnungsart As <MarshalAs(UnmanagedType.BStr)> String
+	Property Tarifkennzeichen As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743824)>
-	Property GesetzesVorlage As Integer
+	Property Rechnungsart As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743826)>
-	Property Umsatzsteuernummer As <MarshalAs(UnmanagedType.BStr)> String
+	Property GesetzesVorlage As Integer
 	<DispId(1610743828)>
-	Property UmsatzsteuerBefreit As Boolean
+	Property Umsatzsteuernummer As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743830)>
-	Property SkontoTabelle As <MarshalAs(UnmanagedType.Struct)> Object
+	Property UmsatzsteuerBefreit As Boolean
 	<DispId(1610743832)>
-	Property GültigAb As Date
+	Property SkontoTabelle As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743834)>
-	Property Feld(<MarshalAs(UnmanagedType.BStr)> ByVal sFeldName As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	Property GültigAb As Date
 	<DispId(1610743836)>
-	ReadOnly Property ObjektKennung As <MarshalAs(UnmanagedType.Struct)> Object
-	<DispId(1610743837)>
-	ReadOnly Property ObjektEintrag As <MarshalAs(UnmanagedType.BStr)> String
+	Property Feld(<MarshalAs(UnmanagedType.BStr)> ByVal sFeldName As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743838)>
-	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
+	ReadOnly Property ObjektKennung As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743839)>
-	Function RecordSetAusgabe(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
+	ReadOnly Property ObjektEintrag As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743840)>
-	Sub OpenObject(<MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
+	ReadOnly Property ObjektKriterien As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743841)>
-	Sub CloseObject()
+	Function RecordSetAusgabe(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743842)>
-	Sub OpenRecordSet(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
+	Sub OpenObject(<MarshalAs(UnmanagedType.BStr)> ByVal sSessionId As String)
 	<DispId(1610743843)>
-	Sub CloseRecordSet()
+	Sub CloseObject()
 	<DispId(1610743844)>
-	Function ObjektLeseFelderAnzahl() As Integer
+	Sub OpenRecordSet(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sWhere As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal sSortedBy As Object = Nothing, <MarshalAs(UnmanagedType.Struct)> Optional ByVal bNoReadFirst As Object = Nothing)
 	<DispId(1610743845)>
-	Function ObjektSchreibFelderAnzahl() As Integer
+	Sub CloseRecordSet()
 	<DispId(1610743846)>
-	Property RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function ObjektLeseFelderAnzahl() As Integer
+	<DispId(1610743847)>
+	Function ObjektSchreibFelderAnzahl() As Integer
 	<DispId(1610743848)>
-	Function Objekt(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
-	<DispId(1610743849)>
-	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
+	Property RecordSet(<MarshalAs(UnmanagedType.Struct)> ByVal sFelder As Object) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743850)>
-	Function FeldLesen(<MarshalAs(UnmanagedType.BStr)> ByRef Feld As String, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function Objekt(<MarshalAs(UnmanagedType.Struct)> Optional ByVal sFelder As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743851)>
-	Function FelderLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	ReadOnly Property Liste As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743852)>
-	Function RecordSetLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	Function FeldLesen(<MarshalAs(UnmanagedType.BStr)> ByRef Feld As String, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743853)>
-	Property AbsolutePosition As Integer
+	Function FelderLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
+	<DispId(1610743854)>
+	Function RecordSetLesen(<MarshalAs(UnmanagedType.Struct)> ByVal Felder As Object, <MarshalAs(UnmanagedType.BStr)> ByVal Where As String) As <MarshalAs(UnmanagedType.Struct)> Object
 	<DispId(1610743855)>
-	ReadOnly Property BOF As Boolean
-	<DispId(1610743856)>
-	ReadOnly Property Count As Integer
+	Property AbsolutePosition As Integer
 	<DispId(1610743857)>
-	ReadOnly Property EOF As Boolean
+	ReadOnly Property BOF As Boolean
 	<DispId(1610743858)>
-	ReadOnly Property LockEdits As Boolean
+	ReadOnly Property Count As Integer
 	<DispId(1610743859)>
-	ReadOnly Property NameEnvironment As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property EOF As Boolean
 	<DispId(1610743860)>
-	ReadOnly Property NameConnection As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property LockEdits As Boolean
 	<DispId(1610743861)>
-	ReadOnly Property NameRecordSet As <MarshalAs(UnmanagedType.BStr)> String
+	ReadOnly Property NameEnvironment As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743862)>
-	Property PercentPosition As Single
+	ReadOnly Property NameConnection As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743863)>
+	ReadOnly Property NameRecordSet As <MarshalAs(UnmanagedType.BStr)> String
 	<DispId(1610743864)>
-	ReadOnly Property Restartable As Boolean
-	<DispId(1610743865)>
-	ReadOnly Property RowCount As Integer
+	Property PercentPosition As Single
 	<DispId(1610743866)>
-	ReadOnly Property Updatable As Integer
+	ReadOnly Property Restartable As Boolean
 	<DispId(1610743867)>
-	Function NummerZiehen() As Integer
+	ReadOnly Property RowCount As Integer
 	<DispId(1610743868)>
-	Sub Edit()
+	ReadOnly Property Updatable As Integer
 	<DispId(1610743869)>
-	Sub AddNew(<MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
+	Function NummerZiehen() As Integer
 	<DispId(1610743870)>
-	Sub Update()
+	Sub Edit()
 	<DispId(1610743871)>
-	Sub Delete()
+	Sub AddNew(<MarshalAs(UnmanagedType.Struct)> Optional ByVal nNummer As Object = Nothing)
 	<DispId(1610743872)>
-	Sub Move(ByVal nZeilen As Integer, <MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub Update()
 	<DispId(1610743873)>
-	Sub MoveFirst(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub Delete()
 	<DispId(1610743874)>
-	Sub MoveLast(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub Move(ByVal nZeilen As Integer, <MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743875)>
-	Sub MoveNext(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub MoveFirst(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743876)>
-	Sub MovePrevious(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	Sub MoveLast(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743877)>
-	Sub Requery(ByVal nZeilen As Integer)
+	Sub MoveNext(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
 	<DispId(1610743878)>
-	Property StringRef As <MarshalAs(UnmanagedType.BStr)> String
+	Sub MovePrevious(<MarshalAs(UnmanagedType.Struct)> Optional ByVal KennungLesen As Object = Nothing)
+	<DispId(1610743879)>
+	Sub Requery(ByVal nZeilen As Integer)
 	<DispId(1610743880)>
+	Property StringRef As <MarshalAs(UnmanagedType.BStr)> String
+	<DispId(1610743882)>
 	Property NoDestroy As Boolean
 	
 End Interface
