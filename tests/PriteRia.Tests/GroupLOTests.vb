@@ -4,7 +4,7 @@ Imports System.Runtime.InteropServices
 Imports PriteRia
 Imports Xunit
 
-' Class group L-O (issue 10): each proxy class writes its record to the stand-in server and reads
+' Class group L-O: each proxy class writes its record to the stand-in server and reads
 ' it back through its own members, from CorbaClient.InitClient on.
 Public Class GroupLOTests
 

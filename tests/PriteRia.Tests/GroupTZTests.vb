@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports PriteRia
 Imports Xunit
 
-' Class group T-Z (issue 12): each proxy class writes its record to the stand-in server and reads
+' Class group T-Z: each proxy class writes its record to the stand-in server and reads
 ' it back through its own members, from CorbaClient.InitClient on.
 Public Class GroupTZTests
 
