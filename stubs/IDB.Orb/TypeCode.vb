@@ -1,6 +1,6 @@
 ' Stand-in for the ORB library IDB.Orb (not the real product): type codes, kept by the ORB by
 ' repository id, and the Any that holds values of a type code, as the type classes in
-' src/priteria.2.vb and src/IXRORIOTypes.vb use them.
+' src/CorbaClient.vb and src/IXRORIOTypes.vb use them.
 
 ''' <summary>Kinds of type codes (numbered as the CORBA TCKind).</summary>
 Public Enum CBType

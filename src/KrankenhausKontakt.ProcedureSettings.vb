@@ -6,7 +6,7 @@ Partial Public NotInheritable Class KrankenhausKontakt
   Implements IKrankenhausKontakt
 #Region "Domain"
   ''' <summary>
-  ''' The members that the IKrankenhausKontakt forwarders in KrankenhausKontakt.13.vb call and no part
+  ''' The members that the IKrankenhausKontakt forwarders in KrankenhausKontakt.InterfaceMembers.vb call and no part
   ''' declared, in the shape of EV295 below.
   ''' </summary>
   Public Property X400Zertifikat As String

@@ -229,7 +229,7 @@ Partial Public NotInheritable Class Leistungserbringer
 
     ''' <summary>
     ''' Reads and writes go straight to the base class; the interface reaches it through the forwarder
-    ''' in Leistungserbringer.12.vb.
+    ''' in Leistungserbringer.InterfaceMembers.vb.
     ''' </summary>
     Public Overrides Property StringRef() As String
         Get
