@@ -88,9 +88,7 @@ Partial Public NotInheritable Class Leistungserbringer
 
 
     ''' <summary>
-    ''' The form-related properties (105, 300, 295) differ only in their operation names. Fax300 and
-    ''' Fax295 are not the same: this class has no AnsprechpartnerFax295, and adding one requires
-    ''' the interface, the server operation and this wrapper together.
+    ''' The form-related properties (105, 300, 295) differ only in their operation names.
     ''' </summary>
     Public Property Ansprechpartner105 As String
         Get
