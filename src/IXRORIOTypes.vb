@@ -115,6 +115,7 @@ Public Class PCSVBVariantSeq
             _seqArr(i) = New PCSVBVariant()
             _seqArr(i).initByRead(oIn)
         Next
+        oIn.readSeqEnd()
     End Sub
 
     Sub writeMe(ByVal oOut As IDB.Orb.Stream, ByVal maxLen As Integer)
@@ -263,6 +264,7 @@ Public Class PCSVBVariantSeqSeq
             ' Inner sequences are read with maxLen 0, that is, unbounded.
             _seqArr(i).initByRead(oIn, 0)
         Next
+        oIn.readSeqEnd()
     End Sub
 
     Sub writeMe(ByVal oOut As IDB.Orb.Stream, ByVal maxLen As Integer)

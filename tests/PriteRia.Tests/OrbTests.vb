@@ -67,6 +67,8 @@ Public Class OrbTests
         For Each x In u
             x.writeMe(r.InArg)
         Next
+        seq.writeMe(r.InArg, 0)
+        r.InArg.writeString("y")
         Assert.False(r.invokeReqst())
         r.OutRes.readStructStart("_a")
         Dim b(3) As PCSVBVariant
@@ -74,6 +76,9 @@ Public Class OrbTests
             b(i) = New PCSVBVariant()
             b(i).initByRead(r.OutRes)
         Next
+        Dim s As New PCSVBVariantSeq()
+        s.initByRead(r.OutRes, 0)
+        Assert.Equal({3, CObj("y")}, {s.Length, r.OutRes.readString(0, "")})
         Assert.Equal(45000.5, b(0).get_datValue().dummy)
         Assert.Equal(448, b(1).get_errValue().dummy)
         Dim a = b(3).get_ar1Value()
